@@ -1,0 +1,56 @@
+Partial Class frmIndex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents dtgEyes As System.Windows.Forms.DataGridView
+    Friend WithEvents btnDeleteEyes As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateEyes As System.Windows.Forms.Button
+    Friend WithEvents btnSaveEyes As System.Windows.Forms.Button
+    Friend WithEvents txtEyes As System.Windows.Forms.TextBox
+    Friend WithEvents tlpEinaim As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblEyes As System.Windows.Forms.Label
+    Friend WithEvents tlpSugSear As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblHairType As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteHairType As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateHairType As System.Windows.Forms.Button
+    Friend WithEvents btnSaveHairType As System.Windows.Forms.Button
+    Friend WithEvents txtHairType As System.Windows.Forms.TextBox
+    Friend WithEvents dtgHairType As System.Windows.Forms.DataGridView
+    Friend WithEvents tlpTzevaSear As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblHairColor As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteHairColor As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateHairColor As System.Windows.Forms.Button
+    Friend WithEvents btnSaveHairColor As System.Windows.Forms.Button
+    Friend WithEvents txtHairColor As System.Windows.Forms.TextBox
+    Friend WithEvents dtgHairColor As System.Windows.Forms.DataGridView
+    Friend WithEvents tlpGufType As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblGuf As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteGuf As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateGuf As System.Windows.Forms.Button
+    Friend WithEvents btnSaveGuf As System.Windows.Forms.Button
+    Friend WithEvents txtGuf As System.Windows.Forms.TextBox
+    Friend WithEvents dtgGuf As System.Windows.Forms.DataGridView
+    Friend WithEvents tlpMotza As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteMotza As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateMotza As System.Windows.Forms.Button
+    Friend WithEvents btnSaveMotza As System.Windows.Forms.Button
+    Friend WithEvents txtMotza As System.Windows.Forms.TextBox
+    Friend WithEvents dtgMotza As System.Windows.Forms.DataGridView
+    Friend WithEvents tlpSfatEm As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblSafa As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteSafa As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateSafa As System.Windows.Forms.Button
+    Friend WithEvents btnSaveSafa As System.Windows.Forms.Button
+    Friend WithEvents txtSafa As System.Windows.Forms.TextBox
+    Friend WithEvents dtgSafa As System.Windows.Forms.DataGridView
+    Friend WithEvents tlpZikaLaDat As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblDat As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteDat As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateDat As System.Windows.Forms.Button
+    Friend WithEvents btnSaveDat As System.Windows.Forms.Button
+    Friend WithEvents txtDat As System.Windows.Forms.TextBox
+    Friend WithEvents dtgDat As System.Windows.Forms.DataGridView
+    Friend WithEvents tlpHaskala As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblHaskala As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteHaskala As System.Windows.Forms.Button
+End Class
