@@ -17,7 +17,7 @@ Module Variables
     ''' <summary>
     ''' Built once when the module initializes, so the database file must sit beside the executable.
     ''' </summary>
-    Public DbSource As String = ("Data Source=" & Variables.App_Path() & "\Renterel.mdb; Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+    Public DbSource As String = ("Data Source=" & Variables.App_Path() & "Renterel.mdb; Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
 
     ''' <summary>
     ''' Fields below start as Nothing, zero, False or Date.MinValue until a screen assigns them.
@@ -81,5 +81,14 @@ Module Variables
     Public MalePic As String
     Public FemalePic As String
     Public NoPic As String
+
+    ''' <summary>
+    ''' The default pictures that a card without a photo shows: the placeholders in Pics.
+    ''' </summary>
+    Public Sub HagderMaleFemaleNoPic()
+        MalePic = App_Path() & "Pics/male.jpg"
+        FemalePic = App_Path() & "Pics/female.jpg"
+        NoPic = App_Path() & "Pics/NoPic.jpg"
+    End Sub
 
 End Module

@@ -19,11 +19,11 @@ Public Class frmGibuy
         Me.Cursor = Cursors.WaitCursor
         Dim zman, pathRenterel, pathPics, pathDb, pathCompleteDB, pathCompPics As String
         zman = Format(Now, "hh-mm-ss")
-        pathPics = "\Pics"
-        pathCompleteDB = "\Renterel.mdb"
-        pathDb = App_Path() & "\Renterel.mdb"
+        pathPics = "/Pics"
+        pathCompleteDB = "/Renterel.mdb"
+        pathDb = App_Path() & "Renterel.mdb"
         ' Day and month come from DatePart without zero padding; the time part comes from zman.
-        pathRenterel = txtDirectoryDestination.Text & "\GibuyRenterel-" & DatePart("d", Now) & "-" & DatePart("m", Now) & "-" & DatePart("yyyy", Now) & "-" & zman
+        pathRenterel = txtDirectoryDestination.Text & "/GibuyRenterel-" & DatePart("d", Now) & "-" & DatePart("m", Now) & "-" & DatePart("yyyy", Now) & "-" & zman
         System.IO.Directory.CreateDirectory(pathRenterel)
         pathCompPics = pathRenterel & pathPics
         System.IO.Directory.CreateDirectory(pathCompPics)
@@ -32,7 +32,7 @@ Public Class frmGibuy
         pathPics = App_Path() & "Pics"
         My.Computer.FileSystem.CopyDirectory(pathPics, pathCompPics, True)
         Me.Cursor = Cursors.Default
-        MsgBox("הגיבוי בוצע בהצלחה", vbRtlReading + vbInformation + vbOKOnly, "גיבוי")
+        MsgBox("הגיבוי בוצע בהצלחה", vbMsgBoxRtlReading + vbInformation + vbOKOnly, "גיבוי")
 
         Me.Close()
         ' Close does not end this handler, so the log entry is still appended after the form

@@ -114,7 +114,7 @@ Public Class frmMainRenterel
             lblEmail.Text = ds.Tables("PirteyEsek").Rows(0).Item("Email")
             UserEmail = lblEmail.Text
             UserEmailGmailSisma = ds.Tables("PirteyEsek").Rows(0).Item("SadeText1")
-            LogoEsek = App_Path() & "\pics\" & ds.Tables("PirteyEsek").Rows(0).Item("Logo")
+            LogoEsek = App_Path() & "Pics/" & ds.Tables("PirteyEsek").Rows(0).Item("Logo")
 
             imgLogo.Load(LogoEsek)
             imgLogo.SizeMode = PictureBoxSizeMode.Zoom
@@ -135,7 +135,7 @@ Public Class frmMainRenterel
                 Try
                     Me.Cursor = Cursors.WaitCursor
                     Dim DownLink As String = "http://www.software-house.example/progrun/renterel/download/NoPic.jpg"
-                    Dim DownSaveTo As String = App_Path() & "\Pics\NoPic.jpg"
+                    Dim DownSaveTo As String = App_Path() & "Pics/NoPic.jpg"
                     ' The arguments are: no progress UI, a connection timeout of 200000 ms (200
                     ' s), and overwrite of an existing file. The logo is not reloaded in this run.
                     My.Computer.Network.DownloadFile(DownLink, DownSaveTo, "", "", False, 200000, True)
@@ -381,6 +381,7 @@ Public Class frmMainRenterel
         ds.Tables("Knisot").Rows.Add(selectedRow)
         da.Update(ds, "Knisot")
         con.Close()
+        HagderMaleFemaleNoPic()
     End Sub
 
     Private Sub KamutTizkorotLoButzuo()

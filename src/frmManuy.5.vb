@@ -154,7 +154,7 @@ Partial Public Class frmManuy
                 ' month 3, day 7 and 2:05:09 in the afternoon give "pic" & OdShem & year & "37" &
                 ' "02-05-09.png".
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ShemTmunaMain = DestinationFile
             Case 2
@@ -176,7 +176,7 @@ Partial Public Class frmManuy
                 ShaaNow = Format(Now, "hh-mm-ss")
                 KovetzExtension = Mid(NativManuyMain, Len(NativManuyMain) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 NativManuyMain = DestinationFile
         End Select
@@ -204,7 +204,7 @@ Partial Public Class frmManuy
                 ShaaNow = Format(Now, "hh-mm-ss")
                 KovetzExtension = Mid(ShemTmuna1, Len(ShemTmuna1) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ShemTmuna1 = DestinationFile
             Case 2
@@ -223,7 +223,7 @@ Partial Public Class frmManuy
                 ShaaNow = Format(Now, "hh-mm-ss")
                 KovetzExtension = Mid(NativManuy1, Len(NativManuy1) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 NativManuy1 = DestinationFile
         End Select
@@ -245,7 +245,7 @@ Partial Public Class frmManuy
                 ShaaNow = Format(Now, "hh-mm-ss")
                 KovetzExtension = Mid(ShemTmuna2, Len(ShemTmuna2) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ShemTmuna2 = DestinationFile
             Case 2
@@ -264,7 +264,7 @@ Partial Public Class frmManuy
                 ShaaNow = Format(Now, "hh-mm-ss")
                 KovetzExtension = Mid(NativManuy2, Len(NativManuy2) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 NativManuy2 = DestinationFile
         End Select
@@ -286,7 +286,7 @@ Partial Public Class frmManuy
                 ShaaNow = Format(Now, "hh-mm-ss")
                 KovetzExtension = Mid(ShemTmuna3, Len(ShemTmuna3) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ShemTmuna3 = DestinationFile
             Case 2
@@ -305,7 +305,7 @@ Partial Public Class frmManuy
                 ShaaNow = Format(Now, "hh-mm-ss")
                 KovetzExtension = Mid(NativManuy3, Len(NativManuy3) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 NativManuy3 = DestinationFile
         End Select

@@ -4,6 +4,10 @@ Partial Public Class frmManuy
     Inherits System.Windows.Forms.Form
 
 #Region " Variables Definitions "
+    Private Enum EnumManuyIndicator As Byte
+        Roeh = 1
+        Zachai = 2
+    End Enum
 
 #End Region
 
@@ -46,7 +50,7 @@ Partial Public Class frmManuy
                 ' day 12 and month 11 day 2 both give "112".
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 ' The Pics folder under App_Path() must already exist or Save throws. After this
                 ' the field holds the copy's path, so a later Zachai call stops at the folder
                 ' check instead of copying again.
@@ -85,7 +89,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(NativManuy4, Len(NativManuy4) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
@@ -124,7 +128,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(ShemTmuna5, Len(ShemTmuna5) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
@@ -157,7 +161,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(NativManuy5, Len(NativManuy5) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
@@ -196,7 +200,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(ShemTmuna6, Len(ShemTmuna6) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
@@ -229,7 +233,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(NativManuy6, Len(NativManuy6) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
@@ -268,7 +272,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(ShemTmuna7, Len(ShemTmuna7) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
@@ -301,7 +305,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(NativManuy7, Len(NativManuy7) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
@@ -340,7 +344,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(ShemTmuna8, Len(ShemTmuna8) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
@@ -373,7 +377,7 @@ Partial Public Class frmManuy
                 KovetzExtension = Mid(NativManuy8, Len(NativManuy8) - 2, 3)
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
-                DestinationFile = App_Path() & "Pics\" & ShemKovetzChadash
+                DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db

@@ -56,7 +56,7 @@ Partial Public Class frmManuy
                                     KovetzExtension
 
 
-                DestinationFile = App_Path() & "Pics\" & _
+                DestinationFile = App_Path() & "Pics/" & _
                                          ShemKovetzChadash
 
                 ' The data is always written as JPEG, while the file name keeps the source
@@ -81,7 +81,7 @@ Partial Public Class frmManuy
                 strFilePath = fi.DirectoryName
 
                 ' DirectoryName has no trailing separator, so this compares against "Pics" without
-                ' the backslash that DestinationFile adds. Both forms assume App_Path() ends with
+                ' the separator that DestinationFile adds. Both forms assume App_Path() ends with
                 ' a separator. A path already inside Pics, including one set by an earlier call,
                 ' is not copied again.
                 If strFilePath = App_Path() & "Pics" Then
@@ -108,7 +108,7 @@ Partial Public Class frmManuy
                                     KovetzExtension
 
 
-                DestinationFile = App_Path() & "Pics\" & _
+                DestinationFile = App_Path() & "Pics/" & _
                                          ShemKovetzChadash
 
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
@@ -161,7 +161,7 @@ Partial Public Class frmManuy
                                     KovetzExtension
 
 
-                DestinationFile = App_Path() & "Pics\" & _
+                DestinationFile = App_Path() & "Pics/" & _
                                          ShemKovetzChadash
 
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
@@ -205,7 +205,7 @@ Partial Public Class frmManuy
                                     KovetzExtension
 
 
-                DestinationFile = App_Path() & "Pics\" & _
+                DestinationFile = App_Path() & "Pics/" & _
                                          ShemKovetzChadash
 
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)

@@ -6,7 +6,7 @@ Partial Public Class frmSearch
     ''' every action button after them, and refreshes the photo, the call and meeting counts, and
     ''' the email address.
     ''' </summary>
-    Private Sub dtgManuyList_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgManuyList_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgManuyList.CellEnter
         Dim intCurrentRowIndex As Integer
         Dim C As Integer
         ' CurrentRow is read before the error handler is set, so it must not be Nothing when this
@@ -106,14 +106,14 @@ Partial Public Class frmSearch
         ' These three file names are loaded from the pics folder under App_Path. Any other value
         ' is passed to PictureBox.Load unchanged, as a path or URL.
         If tmpCheck = "male.jpg" Or tmpCheck = "female.jpg" Or tmpCheck = "NoPic.jpg" Then
-            picMain.Load(App_Path() & "\pics\" & tmpCheck)
+            picMain.Load(App_Path() & "Pics/" & tmpCheck)
         Else : picMain.Load(tmpCheck)
         End If
 
         picMain.SizeMode = PictureBoxSizeMode.Zoom
     End Sub
 
-    Private Sub btnManuyShow_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnManuyShow_Click(sender As Object, e As System.EventArgs) Handles btnManuyShow.Click
         ManuyIndicator = 2
         KoteretManuy = "כרטיס מנוי של " & lblShemManuy.Text
         ' The card opens at this form's size, centred on the screen.
@@ -130,13 +130,13 @@ Partial Public Class frmSearch
         LoadManuy()
     End Sub
 
-    Private Sub btnManuyShow_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub btnManuyShow_MouseLeave(sender As Object, e As System.EventArgs) Handles btnManuyShow.MouseLeave
 
         btnManuyShow.BackgroundImage = btnBlue.BackgroundImage
         btnManuyShow.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnManuyShow_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnManuyShow_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnManuyShow.MouseMove
 
         ' Hover styling shared by the action buttons: btnGreen's background with a hand cursor on
         ' move, and btnBlue's with the default cursor on leave.
@@ -145,7 +145,7 @@ Partial Public Class frmSearch
 
     End Sub
 
-    Private Sub btnManuyDelete_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnManuyDelete_Click(sender As Object, e As System.EventArgs) Handles btnManuyDelete.Click
         Dim ansr As Long
         dsDE.Clear()
         ' Counts subscribers with GenderIdChoose, the id taken from the gender grid. Deletion is
@@ -196,32 +196,32 @@ Partial Public Class frmSearch
         End If
     End Sub
 
-    Private Sub btnManuyDelete_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub btnManuyDelete_MouseLeave(sender As Object, e As System.EventArgs) Handles btnManuyDelete.MouseLeave
 
         btnManuyDelete.BackgroundImage = btnBlue.BackgroundImage
         btnManuyDelete.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnManuyDelete_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnManuyDelete_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnManuyDelete.MouseMove
 
         btnManuyDelete.BackgroundImage = btnGreen.BackgroundImage
         btnManuyDelete.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub picMain_Click(sender As Object, e As System.EventArgs)
+    Private Sub picMain_Click(sender As Object, e As System.EventArgs) Handles picMain.Click
         frmPicSingle.picMain.Image = picMain.Image
         frmPicSingle.ShowDialog()
     End Sub
 
-    Private Sub picMain_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub picMain_MouseLeave(sender As Object, e As System.EventArgs) Handles picMain.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub picMain_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picMain_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles picMain.MouseMove
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub btnMevukash_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnMevukash_Click(sender As Object, e As System.EventArgs) Handles btnMevukash.Click
         dsMV.Clear()
         sqlMV = "SELECT ManuyId,MegilW,AdGilW,MishpachtiIdW,MotzaIdW,SafaIdW,DatIdW,HaskalaIdW,GufIdW,RemarkW FROM tblManuy WHERE ManuyId = ?"
         daMV = New OleDb.OleDbDataAdapter(sqlMV, con)
@@ -250,7 +250,7 @@ Partial Public Class frmSearch
                 ' whose column 0 equals the wanted id and then stops. If nothing matches, the
                 ' grid's selection is left unchanged.
                 If dtgGender.Rows(C).Cells(0).Value = 3 Then
-                    dtgGender.Rows(C).Cells(1).Selected = True
+                    dtgGender.CurrentCell = dtgGender.Rows(C).Cells(1)
                     dtgGender.Select()
                     Exit For
                 End If
@@ -260,7 +260,7 @@ Partial Public Class frmSearch
             C = 0
             For Each rowOtherGender In dtgGender.Rows
                 If dtgGender.Rows(C).Cells(0).Value = 2 Then
-                    dtgGender.Rows(C).Cells(1).Selected = True
+                    dtgGender.CurrentCell = dtgGender.Rows(C).Cells(1)
                     dtgGender.Select()
                     Exit For
                 End If
@@ -273,7 +273,7 @@ Partial Public Class frmSearch
             ' The wanted ids come from the single row loaded above. Rows(0) requires that the id
             ' exists in tblManuy.
             If dtgMishpachti.Rows(C).Cells(0).Value = dsMV.Tables("MevukashWanted").Rows(0).Item("MishpachtiIdW") Then
-                dtgMishpachti.Rows(C).Cells(1).Selected = True
+                dtgMishpachti.CurrentCell = dtgMishpachti.Rows(C).Cells(1)
                 dtgMishpachti.Select()
                 Exit For
             End If
@@ -283,7 +283,7 @@ Partial Public Class frmSearch
         C = 0
         For Each rowMotza In dtgMotza.Rows
             If dtgMotza.Rows(C).Cells(0).Value = dsMV.Tables("MevukashWanted").Rows(0).Item("MotzaIdW") Then
-                dtgMotza.Rows(C).Cells(1).Selected = True
+                dtgMotza.CurrentCell = dtgMotza.Rows(C).Cells(1)
                 dtgMotza.Select()
                 Exit For
             End If
@@ -293,7 +293,7 @@ Partial Public Class frmSearch
         C = 0
         For Each rowSafa In dtgSafa.Rows
             If dtgSafa.Rows(C).Cells(0).Value = dsMV.Tables("MevukashWanted").Rows(0).Item("SafaIdW") Then
-                dtgSafa.Rows(C).Cells(1).Selected = True
+                dtgSafa.CurrentCell = dtgSafa.Rows(C).Cells(1)
                 dtgSafa.Select()
                 Exit For
             End If
@@ -303,7 +303,7 @@ Partial Public Class frmSearch
         C = 0
         For Each rowDat In dtgDat.Rows
             If dtgDat.Rows(C).Cells(0).Value = dsMV.Tables("MevukashWanted").Rows(0).Item("DatIdW") Then
-                dtgDat.Rows(C).Cells(1).Selected = True
+                dtgDat.CurrentCell = dtgDat.Rows(C).Cells(1)
                 dtgDat.Select()
                 Exit For
             End If
@@ -313,7 +313,7 @@ Partial Public Class frmSearch
         C = 0
         For Each rowHaskala In dtgHaskala.Rows
             If dtgHaskala.Rows(C).Cells(0).Value = dsMV.Tables("MevukashWanted").Rows(0).Item("HaskalaIdW") Then
-                dtgHaskala.Rows(C).Cells(1).Selected = True
+                dtgHaskala.CurrentCell = dtgHaskala.Rows(C).Cells(1)
                 dtgHaskala.Select()
                 Exit For
             End If
@@ -323,20 +323,20 @@ Partial Public Class frmSearch
         C = 0
         For Each rowGuf In dtgGuf.Rows
             If dtgGuf.Rows(C).Cells(0).Value = dsMV.Tables("MevukashWanted").Rows(0).Item("GufIdW") Then
-                dtgGuf.Rows(C).Cells(1).Selected = True
+                dtgGuf.CurrentCell = dtgGuf.Rows(C).Cells(1)
                 dtgGuf.Select()
                 Exit For
             End If
             C = C + 1
         Next
     End Sub
-    Private Sub btnMevukash_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub btnMevukash_MouseLeave(sender As Object, e As System.EventArgs) Handles btnMevukash.MouseLeave
 
         btnMevukash.BackgroundImage = btnBlue.BackgroundImage
         btnMevukash.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnMevukash_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnMevukash_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnMevukash.MouseMove
 
         btnMevukash.BackgroundImage = btnGreen.BackgroundImage
         btnMevukash.Cursor = Cursors.Hand
@@ -364,12 +364,12 @@ Partial Public Class frmSearch
         lstAdGil.Text = lstMegil.Text
 
     End Sub
-    Private Sub lstMegil_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub lstMegil_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles lstMegil.SelectedIndexChanged
         Megil = lstMegil.Text
         Call LoadAdGil()
 
     End Sub
-    Private Sub lstAdGil_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub lstAdGil_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles lstAdGil.SelectedIndexChanged
         AdGil = lstAdGil.Text
         ' While KnisaRishonaLeSearch is 1, no handler here calls LoadManuy. This one also forces
         ' AdGil to 64.
@@ -385,11 +385,11 @@ Partial Public Class frmSearch
         ' With MultiSelect off, selecting row 0 replaces any earlier selection. Rows(0) requires
         ' the grid to have at least one row.
         dtgGender.MultiSelect = False
-        dtgGender.Rows(0).Cells(1).Selected = True
+        dtgGender.CurrentCell = dtgGender.Rows(0).Cells(1)
         dtgGender.Select()
     End Sub
 
-    Private Sub dtgGender_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgGender_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgGender.CellEnter
         Dim intCurrentRowIndex As Integer
         Dim C As Integer
         intCurrentRowIndex = dtgGender.CurrentRow.Index
@@ -424,7 +424,7 @@ Partial Public Class frmSearch
         End With
 
     End Sub
-    Private Sub dtgMishpachti_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgMishpachti_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgMishpachti.CellEnter
         Dim intCurrentRowIndex As Integer
         Dim C As Integer
         intCurrentRowIndex = dtgMishpachti.CurrentRow.Index
@@ -452,10 +452,10 @@ Partial Public Class frmSearch
     End Sub
     Private Sub MishpachtiClick()
         dtgMishpachti.MultiSelect = False
-        dtgMishpachti.Rows(0).Cells(1).Selected = True
+        dtgMishpachti.CurrentCell = dtgMishpachti.Rows(0).Cells(1)
         dtgMishpachti.Select()
     End Sub
-    Private Sub dtgMotza_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgMotza_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgMotza.CellEnter
         Dim intCurrentRowIndex As Integer
         Dim C As Integer
         intCurrentRowIndex = dtgMotza.CurrentRow.Index
@@ -476,7 +476,7 @@ Partial Public Class frmSearch
             LoadManuy()
         End If
     End Sub
-    Private Sub dtgSafa_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgSafa_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgSafa.CellEnter
         Dim intCurrentRowIndex As Integer
         Dim C As Integer
         intCurrentRowIndex = dtgSafa.CurrentRow.Index
@@ -497,7 +497,7 @@ Partial Public Class frmSearch
             LoadManuy()
         End If
     End Sub
-    Private Sub dtgDat_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgDat_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgDat.CellEnter
         Dim intCurrentRowIndex As Integer
         Dim C As Integer
         intCurrentRowIndex = dtgDat.CurrentRow.Index
@@ -518,7 +518,7 @@ Partial Public Class frmSearch
             LoadManuy()
         End If
     End Sub
-    Private Sub dtgHaskala_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgHaskala_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgHaskala.CellEnter
         Dim intCurrentRowIndex As Integer
         Dim C As Integer
         intCurrentRowIndex = dtgHaskala.CurrentRow.Index
@@ -539,7 +539,7 @@ Partial Public Class frmSearch
             LoadManuy()
         End If
     End Sub
-    Private Sub dtgGuf_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgGuf_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgGuf.CellEnter
         Dim intCurrentRowIndex As Integer
         Dim C As Integer
         intCurrentRowIndex = dtgGuf.CurrentRow.Index
@@ -561,7 +561,7 @@ Partial Public Class frmSearch
             LoadManuy()
         End If
     End Sub
-    Private Sub btnSaveSearchManuy_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnSaveSearchManuy_Click(sender As Object, e As System.EventArgs) Handles btnSaveSearchManuy.Click
         With frmMevukash
             .Text = btnSaveSearchManuy.Text
             .lblKoteret.Text = btnSaveSearchManuy.Text
@@ -570,63 +570,63 @@ Partial Public Class frmSearch
         ' the current subscriber.
         frmMevukash.ShowDialog()
     End Sub
-    Private Sub btnSaveSearchManuy_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub btnSaveSearchManuy_MouseLeave(sender As Object, e As System.EventArgs) Handles btnSaveSearchManuy.MouseLeave
 
         btnSaveSearchManuy.BackgroundImage = btnBlue.BackgroundImage
         btnSaveSearchManuy.Cursor = Cursors.Default
     End Sub
-    Private Sub btnSaveSearchManuy_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnSaveSearchManuy_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnSaveSearchManuy.MouseMove
 
         btnSaveSearchManuy.BackgroundImage = btnGreen.BackgroundImage
         btnSaveSearchManuy.Cursor = Cursors.Hand
     End Sub
-    Private Sub btnSichot_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnSichot_Click(sender As Object, e As System.EventArgs) Handles btnSichot.Click
         frmSichot.ShowDialog()
     End Sub
-    Private Sub btnSichot_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub btnSichot_MouseLeave(sender As Object, e As System.EventArgs) Handles btnSichot.MouseLeave
 
         btnSichot.BackgroundImage = btnBlue.BackgroundImage
         btnSichot.Cursor = Cursors.Default
     End Sub
-    Private Sub btnSichot_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnSichot_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnSichot.MouseMove
 
         btnSichot.BackgroundImage = btnGreen.BackgroundImage
         btnSichot.Cursor = Cursors.Hand
     End Sub
-    Private Sub btnPgishot_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnPgishot_Click(sender As Object, e As System.EventArgs) Handles btnPgishot.Click
         PgishotTypeIndicator = 2
         frmPgishotList.ShowDialog()
     End Sub
-    Private Sub btnPgishot_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub btnPgishot_MouseLeave(sender As Object, e As System.EventArgs) Handles btnPgishot.MouseLeave
 
         btnPgishot.BackgroundImage = btnBlue.BackgroundImage
         btnPgishot.Cursor = Cursors.Default
     End Sub
-    Private Sub btnPgishot_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnPgishot_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnPgishot.MouseMove
 
         btnPgishot.BackgroundImage = btnGreen.BackgroundImage
         btnPgishot.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub btnEmail_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnEmail_Click(sender As Object, e As System.EventArgs) Handles btnEmail.Click
         EmailIndicator = 1
         frmEmail.txtSubject.Text = "הודעה עבור " & lblShemManuy.Text
         frmEmail.ShowDialog()
     End Sub
 
-    Private Sub btnEmail_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub btnEmail_MouseLeave(sender As Object, e As System.EventArgs) Handles btnEmail.MouseLeave
 
         btnEmail.BackgroundImage = btnBlue.BackgroundImage
         btnEmail.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnEmail_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnEmail_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles btnEmail.MouseMove
 
         btnEmail.BackgroundImage = btnGreen.BackgroundImage
         btnEmail.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub btnShowAll_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnShowAll_Click(sender As Object, e As System.EventArgs) Handles btnShowAll.Click
         Me.Cursor = Cursors.WaitCursor
 
         ' Resets the age range to its full 18 to 64 and selects the first row of the criteria
@@ -643,7 +643,7 @@ Partial Public Class frmSearch
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnManuyExtra_Click(sender As Object, e As System.EventArgs)
+    Private Sub btnManuyExtra_Click(sender As Object, e As System.EventArgs) Handles btnManuyExtra.Click
         frmManuyExtra.ShowDialog()
     End Sub
 End Class

@@ -7,12 +7,12 @@ Imports System.Globalization
 Partial Public Class frmSearch
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnManuyExtra_MouseLeave(sender As System.Object, e As System.EventArgs)
+    Private Sub btnManuyExtra_MouseLeave(sender As System.Object, e As System.EventArgs) Handles btnManuyExtra.MouseLeave
         btnManuyExtra.BackgroundImage = btnBlue.BackgroundImage
         btnManuyExtra.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub btnManuyExtra_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnManuyExtra_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles btnManuyExtra.MouseMove
         btnManuyExtra.BackgroundImage = btnGreen.BackgroundImage
         btnManuyExtra.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
@@ -371,7 +371,7 @@ Partial Public Class frmSearch
             lblEmail.Text = ds.Tables("PirteyEsek").Rows(0)("Email")
             UserEmail = lblEmail.Text
             UserEmailGmailSisma = ds.Tables("PirteyEsek").Rows(0)("SadeText1") 'The E-mail Password
-            LogoEsek = App_Path() & "\pics\" & ds.Tables("PirteyEsek").Rows(0)("Logo")
+            LogoEsek = App_Path() & "Pics/" & ds.Tables("PirteyEsek").Rows(0)("Logo")
             imgLogo.Load(LogoEsek)
             imgLogo.SizeMode = PictureBoxSizeMode.Zoom
         Catch ex As Exception
@@ -390,7 +390,7 @@ Partial Public Class frmSearch
                 Try
                     Me.Cursor = Cursors.WaitCursor
                     dir = "http://software.example/renterel/download/NoPic.jpg"
-                    Dim target As String = App_Path() & "\Pics\" & "NoPic.jpg"
+                    Dim target As String = App_Path() & "Pics/" & "NoPic.jpg"
                     My.Computer.Network.DownloadFile(dir, target, "", "", False, 200000, True)
                     Me.Cursor = Cursors.Default
 
@@ -479,13 +479,13 @@ Partial Public Class frmSearch
         con.Close()
     End Sub
 
-    Private Sub btnShidrug_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnShidrug_Click(sender As System.Object, e As System.EventArgs) Handles btnShidrug.Click
         frmShonot.ShowDialog()
 
     End Sub
 
     ' Click on the button to add a first entry form menuyim
-    Private Sub btnKartisNew_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnKartisNew_Click(sender As System.Object, e As System.EventArgs) Handles btnKartisNew.Click
         ManuyIndicator = 1
         KoteretManuy = "הוספת מנוי חדש"
         With frmManuy
@@ -502,12 +502,12 @@ Partial Public Class frmSearch
 
     'Here we are seeing a change of background on the button when moving on it 
 
-    Private Sub btnKartisNew_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btnKartisNew_MouseLeave(sender As Object, e As EventArgs) Handles btnKartisNew.MouseLeave
         btnKartisNew.BackgroundImage = btnBlue.BackgroundImage
         btnKartisNew.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub btnKartisNew_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub btnKartisNew_MouseMove(sender As Object, e As MouseEventArgs) Handles btnKartisNew.MouseMove
         btnKartisNew.BackgroundImage = btnGreen.BackgroundImage
         btnKartisNew.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
@@ -515,7 +515,7 @@ Partial Public Class frmSearch
 
     'open the selected forms meetings list
 
-    Private Sub btnPgishotMain_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnPgishotMain_Click(sender As System.Object, e As System.EventArgs) Handles btnPgishotMain.Click
         PgishotTypeIndicator = 1
         frmPgishotList.ShowDialog()
 
@@ -524,12 +524,12 @@ Partial Public Class frmSearch
 
 
     'Here we are seeing a change of background on the button when moving on it 
-    Private Sub btnPgishotMain_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btnPgishotMain_MouseLeave(sender As Object, e As EventArgs) Handles btnPgishotMain.MouseLeave
         btnPgishotMain.BackgroundImage = btnBlue.BackgroundImage
         btnPgishotMain.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub btnPgishotMain_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub btnPgishotMain_MouseMove(sender As Object, e As MouseEventArgs) Handles btnPgishotMain.MouseMove
         btnPgishotMain.BackgroundImage = btnGreen.BackgroundImage
         btnPgishotMain.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
@@ -537,67 +537,67 @@ Partial Public Class frmSearch
 
     'open the selected forms Tasks
 
-    Private Sub btnTizkorot_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnTizkorot_Click(sender As System.Object, e As System.EventArgs) Handles btnTizkorot.Click
         frmTizkorot.ShowDialog()
 
         KamutTizkorotLoButzuo()
 
     End Sub
     'Here we are seeing a change of background on the button when moving on it 
-    Private Sub btnTizkorot_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btnTizkorot_MouseLeave(sender As Object, e As EventArgs) Handles btnTizkorot.MouseLeave
         btnTizkorot.BackgroundImage = btnBlue.BackgroundImage
         btnTizkorot.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub btnTizkorot_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub btnTizkorot_MouseMove(sender As Object, e As MouseEventArgs) Handles btnTizkorot.MouseMove
         btnTizkorot.BackgroundImage = btnGreen.BackgroundImage
         btnTizkorot.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
     'open the selected forms Files
 
-    Private Sub btnShonot_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnShonot_Click(sender As System.Object, e As System.EventArgs) Handles btnShonot.Click
         frmShonot.ShowDialog()
 
     End Sub
     'Here we are seeing a change of background on the button when moving on it 
-    Private Sub btnShonot_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btnShonot_MouseLeave(sender As Object, e As EventArgs) Handles btnShonot.MouseLeave
         btnShonot.BackgroundImage = btnBlue.BackgroundImage
         btnShonot.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub btnShonot_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub btnShonot_MouseMove(sender As Object, e As MouseEventArgs) Handles btnShonot.MouseMove
         btnShonot.BackgroundImage = btnGreen.BackgroundImage
         btnShonot.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
     'Open of the form data index
-    Private Sub btnIndex_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnIndex_Click(sender As System.Object, e As System.EventArgs) Handles btnIndex.Click
         frmIndex.ShowDialog()
         Peilut &= "נכנס לטופס אינדקסים" & Now & vbNewLine
     End Sub
 
     'Here we are seeing a change of background on the button when moving on it 
-    Private Sub btnIndex_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btnIndex_MouseLeave(sender As Object, e As EventArgs) Handles btnIndex.MouseLeave
         btnIndex.BackgroundImage = btnBlue.BackgroundImage
         btnIndex.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub btnIndex_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub btnIndex_MouseMove(sender As Object, e As MouseEventArgs) Handles btnIndex.MouseMove
         btnIndex.BackgroundImage = btnGreen.BackgroundImage
         btnIndex.Cursor = System.Windows.Forms.Cursors.Hand
     End Sub
 
     'Open of the form business details 
 
-    Private Sub btnEsek_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnEsek_Click(sender As System.Object, e As System.EventArgs) Handles btnEsek.Click
         frmBus.ShowDialog()
 
     End Sub
 
     'Change the value of a variable according to the type of user
 
-    Private Sub chkZihuy_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkZihuy_CheckedChanged(sender As Object, e As EventArgs) Handles chkZihuy.CheckedChanged
 
         ManuyZihuy = chkZihuy.CheckState
 
@@ -605,7 +605,7 @@ Partial Public Class frmSearch
 
     ' click directive in data grid view gender
 
-    Private Sub dtgGender_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dtgGender_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgGender.CellContentClick
 
     End Sub
 End Class

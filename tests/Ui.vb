@@ -1,0 +1,92 @@
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Runs the program's forms on one UI thread, as the program does, and answers their modal windows:
+''' each message box is recorded (caption, then text) and answered from Answers (OK when empty); any
+''' other modal window is handed to OnModal and then closed.
+''' </summary>
+Public Module Ui
+    Public ReadOnly Said As New List(Of String)
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+    Public OnModal As Action(Of Form)
+    Private host As Form
+    Private busy As Boolean
+
+    Public Sub Run(action As Action)
+        If host Is Nothing Then
+            Dim ready As New ManualResetEvent(False)
+            Dim t As New Thread(Sub()
+                                    host = New Form
+                                    Dim h = host.Handle
+                                    Dim tmr As New System.Windows.Forms.Timer With {.Interval = 50}
+                                    AddHandler tmr.Tick, AddressOf Tick
+                                    tmr.Start()
+                                    ready.Set()
+                                    Application.Run()
+                                End Sub)
+            t.SetApartmentState(ApartmentState.STA)
+            t.IsBackground = True
+            t.Start()
+            ready.WaitOne()
+        End If
+        host.Invoke(action)
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs)
+        If busy Then Return
+        busy = True
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible OrElse Not f.Modal Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Said.Add(f.Text & ": " & CStr(text?.GetValue(f)))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+            ElseIf OnModal IsNot Nothing Then
+                Dim handler = OnModal
+                OnModal = Nothing
+                handler(f)
+                If f.Visible Then f.Close()
+            End If
+        Next
+        busy = False
+    End Sub
+
+    ''' <summary>The captions and texts said so far, joined, and cleared.</summary>
+    Public Function TakeSaid() As String
+        Dim all = String.Join(vbLf, Said)
+        Said.Clear()
+        Return all
+    End Function
+
+    ''' <summary>Lays a new database beside the program from its schema, and clears what was said.</summary>
+    Public Sub FreshDb(Optional extraSql As String = "")
+        Dim path = AppDomain.CurrentDomain.BaseDirectory & "Renterel.mdb"
+        If IO.File.Exists(path) Then IO.File.Delete(path)
+        Exec(IO.File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "Renterel.sql") & extraSql)
+        Said.Clear()
+        Answers.Clear()
+        OnModal = Nothing
+    End Sub
+
+    Public Sub Exec(sql As String)
+        Using c As New SqliteConnection("Data Source=" & AppDomain.CurrentDomain.BaseDirectory & "Renterel.mdb")
+            c.Open()
+            Using cmd As New SqliteCommand(sql, c)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public Function Query(sql As String) As DataTable
+        Dim t As New DataTable
+        Using da As New SqliteDataAdapter(sql, "Data Source=" & AppDomain.CurrentDomain.BaseDirectory & "Renterel.mdb")
+            da.Fill(t)
+        End Using
+        Return t
+    End Function
+
+    Public Function Scalar(sql As String) As Object
+        Return Query(sql).Rows(0)(0)
+    End Function
+End Module
