@@ -1,10 +1,11 @@
 Imports System.Threading
 Imports Mono.Data.Sqlite
+Imports Renterel
 
 ''' <summary>
 ''' Runs the program's forms on one UI thread, as the program does, and answers their modal windows:
 ''' each message box is recorded (caption, then text) and answered from Answers (OK when empty); any
-''' other modal window is handed to OnModal and then closed.
+''' other modal window is handed to OnModal (or recorded when none is set) and then closed.
 ''' </summary>
 Public Module Ui
     Public ReadOnly Said As New List(Of String)
@@ -42,14 +43,19 @@ Public Module Ui
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Said.Add(f.Text & ": " & CStr(text?.GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
-            ElseIf OnModal IsNot Nothing Then
+            Else
                 Dim handler = OnModal
                 OnModal = Nothing
-                handler(f)
+                If handler Is Nothing Then Said.Add("modal: " & f.Text) Else handler(f)
                 If f.Visible Then f.Close()
             End If
         Next
         busy = False
+    End Sub
+
+    ''' <summary>Clicks a control as the mouse does (for those that have no PerformClick).</summary>
+    Public Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     ''' <summary>The captions and texts said so far, joined, and cleared.</summary>
@@ -68,6 +74,17 @@ Public Module Ui
         Answers.Clear()
         OnModal = Nothing
     End Sub
+
+    ''' <summary>Starts the program as its user does: the main window opens (and stays open behind the test).</summary>
+    Public Function Start() As frmMainRenterel
+        Dim main As frmMainRenterel = Nothing
+        Run(Sub()
+                main = New frmMainRenterel
+                main.Show()
+            End Sub)
+        TakeSaid()
+        Return main
+    End Function
 
     Public Sub Exec(sql As String)
         Using c As New SqliteConnection("Data Source=" & AppDomain.CurrentDomain.BaseDirectory & "Renterel.mdb")

@@ -1,0 +1,138 @@
+Imports Renterel
+
+''' <summary>The search window (frmSearch), as the main window's "שידוכים" opens it.</summary>
+<Collection("UI")>
+Public Class SearchTests
+    Private f As frmSearch
+
+    ''' <summary>Starts the program and opens the search window.</summary>
+    Private Sub OpenSearch()
+        Start()
+        Run(Sub()
+                f = New frmSearch
+                f.Show()
+            End Sub)
+    End Sub
+
+    Private Function Names() As String
+        Dim all As New List(Of String)
+        Run(Sub()
+                For Each r As DataGridViewRow In f.dtgManuyList.Rows
+                    all.Add(CStr(r.Cells(2).Value))
+                Next
+            End Sub)
+        Return String.Join(",", all)
+    End Function
+
+    Private Sub Choose(grid As Func(Of DataGridView), row As Integer)
+        Run(Sub() grid().CurrentCell = grid().Rows(row).Cells(1))
+    End Sub
+
+    <Fact>
+    Public Sub OpeningShowsTheMenuCriteriaAndList()
+        FreshDb()
+        AddManuy("דני", "כהן", 2, 30)
+        OpenSearch()
+        Run(Sub()
+                Assert.Equal(Format(Today, "dd/MM/yyyy"), f.lblDate.Text)
+                Assert.Equal(47, f.lstMegil.Items.Count)
+                Assert.Equal(3, f.dtgGender.Rows.Count)
+                Assert.Equal("שפת אם", f.dtgSafa.Columns(1).HeaderText)
+                Assert.Equal("מצב משפחתי", f.dtgMishpachti.Columns(1).HeaderText)
+                Assert.Equal("דני כהן", f.lblShemManuy.Text)
+                Assert.Equal("", TakeSaid())
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GenderAgesAndCriteriaFilterTheList()
+        FreshDb()
+        AddManuy("אבי", "לוי", 2, 30, datId:=2)
+        AddManuy("בתיה", "כץ", 3, 25)
+        AddManuy("גדי", "פרץ", 2, 40, mishpachtiId:=3, datId:=4)
+        OpenSearch()
+        Assert.Equal("אבי,בתיה,גדי", Names())
+        Choose(Function() f.dtgGender, 1)
+        Assert.Equal("אבי,גדי", Names())
+        Run(Sub() f.lstMegil.Text = "35")
+        Assert.Equal("", Names())
+        Run(Sub() f.lstAdGil.Text = "45")
+        Assert.Equal("גדי", Names())
+        Run(Sub() f.btnShowAll.PerformClick())
+        Assert.Equal("אבי,גדי", Names())
+        Choose(Function() f.dtgDat, 3)
+        Assert.Equal("גדי", Names())
+        Choose(Function() f.dtgMishpachti, 1)
+        Assert.Equal("", Names())
+        Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingASubscriberNamesTheButtonsWithTheCounts()
+        FreshDb()
+        Dim avi = AddManuy("אבי", "לוי", 2, 30, picMain:="male.jpg")
+        Dim batya = AddManuy("בתיה", "כץ", 3, 25)
+        Exec($"INSERT INTO tblSichot (ManuyId, Sdate, Stime, Sicha) VALUES ({batya}, '2026-01-01 00:00:00', '10:00', 'שיחה');" &
+             $"INSERT INTO tblPgishot (Pdate, Ptime, MaleManuyId, FemaleManuyId, Butza) VALUES ('2026-01-01 00:00:00', '10:00', {avi}, {batya}, 0);")
+        OpenSearch()
+        Choose(Function() f.dtgManuyList, 1)
+        Run(Sub()
+                Assert.Equal("בתיה כץ", f.lblShemManuy.Text)
+                Assert.Equal("1 שיחות עם בתיה כץ", f.btnSichot.Text)
+                Assert.Equal("1 פגישות של בתיה כץ", f.btnPgishot.Text)
+                Assert.Equal("פתח כרטיס של בתיה כץ", f.btnManuyShow.Text)
+                f.chkZihuy.Checked = False
+            End Sub)
+        Choose(Function() f.dtgManuyList, 0)
+        Run(Sub()
+                Assert.Equal("אבי", f.lblShemManuy.Text)
+                Assert.Equal("שיחות עם אבי", f.btnSichot.Text)
+                Assert.NotNull(f.picMain.Image)
+                f.chkZihuy.Checked = True
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenCardShowsTheChosenSubscriberAndThePhotoShowsLarge()
+        FreshDb()
+        AddManuy("אבי", "לוי", 2, 30)
+        OpenSearch()
+        Dim card As String = Nothing
+        OnModal = Sub(m) card = m.Text
+        Run(Sub() f.btnManuyShow.PerformClick())
+        Assert.Equal("כרטיס מנוי של אבי לוי", card)
+        Dim big As Image = Nothing
+        OnModal = Sub(m) big = CType(m, frmPicSingle).picMain.Image
+        Run(Sub() Click(f.picMain))
+        Assert.NotNull(big)
+        Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAsksAndRefusesTheLastOfAGenderOrOneWithAMeeting()
+        FreshDb()
+        Dim avi = AddManuy("אבי", "לוי", 2, 30)
+        Dim gadi = AddManuy("גדי", "פרץ", 2, 40)
+        Dim batya = AddManuy("בתיה", "כץ", 3, 25)
+        OpenSearch()
+        Choose(Function() f.dtgGender, 2)
+        Run(Sub() f.btnManuyDelete.PerformClick())
+        Assert.Contains("שגיאה", TakeSaid())
+        Choose(Function() f.dtgGender, 1)
+        Answers.Enqueue(DialogResult.No)
+        Run(Sub() f.btnManuyDelete.PerformClick())
+        Assert.Contains("ביטול מחיקה", TakeSaid())
+        Exec($"INSERT INTO tblPgishot (Pdate, Ptime, MaleManuyId, FemaleManuyId, Butza) VALUES ('2026-01-01 00:00:00', '10:00', {avi}, {batya}, 0)")
+        Run(Sub() f.btnManuyDelete.PerformClick())
+        Assert.Contains("מנוי זה מופיע ברשימת הפגישות", TakeSaid())
+        Choose(Function() f.dtgManuyList, 1)
+        Answers.Enqueue(DialogResult.Yes)
+        Run(Sub() f.btnManuyDelete.PerformClick())
+        Assert.Contains("המחיקה בוצעה בהצלחה", TakeSaid())
+        Assert.Equal(0L, Scalar($"SELECT COUNT(*) FROM tblManuy WHERE ManuyId = {gadi}"))
+        Assert.Equal("אבי", Names())
+        Run(Sub() f.Close())
+    End Sub
+End Class
