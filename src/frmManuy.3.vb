@@ -166,7 +166,7 @@ Partial Public Class frmManuy
                 ' MultiSelect is turned off before the cell is selected so each trait grid holds a
                 ' single choice.
                 dtgHairColor.MultiSelect = False
-                dtgHairColor.Rows(HairColorRowIndex).Cells(1).Selected = True
+                dtgHairColor.CurrentCell = dtgHairColor.Rows(HairColorRowIndex).Cells(1)
                 dtgHairColor.Select()
                 Exit For
             End If
@@ -177,7 +177,7 @@ Partial Public Class frmManuy
         For HairTypeRowIndex = 0 To dtgHairType.RowCount - 1
             If dtgHairType.Rows(HairTypeRowIndex).Cells(0).Value = HairTypeIdShow Then
                 dtgHairType.MultiSelect = False
-                dtgHairType.Rows(HairTypeRowIndex).Cells(1).Selected = True
+                dtgHairType.CurrentCell = dtgHairType.Rows(HairTypeRowIndex).Cells(1)
                 dtgHairType.Select()
                 Exit For
             End If
@@ -188,7 +188,7 @@ Partial Public Class frmManuy
         For EyesRowIndex = 0 To dtgEyes.RowCount - 1
             If dtgEyes.Rows(EyesRowIndex).Cells(0).Value = EyesIdShow Then
                 dtgEyes.MultiSelect = False
-                dtgEyes.Rows(EyesRowIndex).Cells(1).Selected = True
+                dtgEyes.CurrentCell = dtgEyes.Rows(EyesRowIndex).Cells(1)
                 dtgEyes.Select()
                 Exit For
             End If
@@ -199,7 +199,7 @@ Partial Public Class frmManuy
         For GufRowIndex = 0 To dtgGuf.RowCount - 1
             If dtgGuf.Rows(GufRowIndex).Cells(0).Value = GufIdShow Then
                 dtgGuf.MultiSelect = False
-                dtgGuf.Rows(GufRowIndex).Cells(1).Selected = True
+                dtgGuf.CurrentCell = dtgGuf.Rows(GufRowIndex).Cells(1)
                 dtgGuf.Select()
                 Exit For
             End If
@@ -210,7 +210,7 @@ Partial Public Class frmManuy
         For HaskalaRowIndex = 0 To dtgHaskala.RowCount - 1
             If dtgHaskala.Rows(HaskalaRowIndex).Cells(0).Value = HaskalaIdShow Then
                 dtgHaskala.MultiSelect = False
-                dtgHaskala.Rows(HaskalaRowIndex).Cells(1).Selected = True
+                dtgHaskala.CurrentCell = dtgHaskala.Rows(HaskalaRowIndex).Cells(1)
                 dtgHaskala.Select()
                 Exit For
             End If
@@ -221,7 +221,7 @@ Partial Public Class frmManuy
         For DatRowIndex = 0 To dtgDat.RowCount - 1
             If dtgDat.Rows(DatRowIndex).Cells(0).Value = DatIdShow Then
                 dtgDat.MultiSelect = False
-                dtgDat.Rows(DatRowIndex).Cells(1).Selected = True
+                dtgDat.CurrentCell = dtgDat.Rows(DatRowIndex).Cells(1)
                 dtgDat.Select()
                 Exit For
             End If
@@ -232,7 +232,7 @@ Partial Public Class frmManuy
         For SafaRowIndex = 0 To dtgSafa.RowCount - 1
             If dtgSafa.Rows(SafaRowIndex).Cells(0).Value = SafaIdShow Then
                 dtgSafa.MultiSelect = False
-                dtgSafa.Rows(SafaRowIndex).Cells(1).Selected = True
+                dtgSafa.CurrentCell = dtgSafa.Rows(SafaRowIndex).Cells(1)
                 dtgSafa.Select()
                 Exit For
             End If
@@ -243,7 +243,7 @@ Partial Public Class frmManuy
         For MotzaRowIndex = 0 To dtgMotza.RowCount - 1
             If dtgMotza.Rows(MotzaRowIndex).Cells(0).Value = MotzaIdShow Then
                 dtgMotza.MultiSelect = False
-                dtgMotza.Rows(MotzaRowIndex).Cells(1).Selected = True
+                dtgMotza.CurrentCell = dtgMotza.Rows(MotzaRowIndex).Cells(1)
                 dtgMotza.Select()
                 Exit For
             End If
@@ -254,7 +254,7 @@ Partial Public Class frmManuy
         For MishpachtiRowIndex = 0 To dtgMishpachti.RowCount - 1
             If dtgMishpachti.Rows(MishpachtiRowIndex).Cells(0).Value = MishpachtiIdShow Then
                 dtgMishpachti.MultiSelect = False
-                dtgMishpachti.Rows(MishpachtiRowIndex).Cells(1).Selected = True
+                dtgMishpachti.CurrentCell = dtgMishpachti.Rows(MishpachtiRowIndex).Cells(1)
                 dtgMishpachti.Select()
                 Exit For
             End If
@@ -265,7 +265,7 @@ Partial Public Class frmManuy
         For GenderRowIndex = 0 To dtgGender.RowCount - 1
             If dtgGender.Rows(GenderRowIndex).Cells(0).Value = GenderIdShow Then
                 dtgGender.MultiSelect = False
-                dtgGender.Rows(GenderRowIndex).Cells(1).Selected = True
+                dtgGender.CurrentCell = dtgGender.Rows(GenderRowIndex).Cells(1)
                 dtgGender.Select()
                 Exit For
             End If

@@ -386,7 +386,7 @@ Partial Public Class frmManuy
             dr.Item("pic8") = NativManuy8
             CopyPic9()
             dr.Item("pic9") = NativManuy9
-            CopyPic1()
+            CopyPic10()
             dr.Item("pic10") = NativManuy10
             dr.Item("Paeil") = chkPaeil.CheckState
 

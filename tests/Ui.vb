@@ -13,6 +13,7 @@ Public Module Ui
     Public OnModal As Action(Of Form)
     Private host As Form
     Private busy As Boolean
+    Private failure As Exception
 
     Public Sub Run(action As Action)
         If host Is Nothing Then
@@ -32,25 +33,44 @@ Public Module Ui
             ready.WaitOne()
         End If
         host.Invoke(action)
+        If OnModal IsNot Nothing Then failure = If(failure, New Exception("no modal window opened"))
+        OnModal = Nothing
+        Dim failed = failure
+        failure = Nothing
+        If failed IsNot Nothing Then Throw New Exception("Modal window: " & failed.Message, failed)
     End Sub
+
+    Private ReadOnly handling As New HashSet(Of Form)
 
     Private Sub Tick(sender As Object, e As EventArgs)
         If busy Then Return
         busy = True
+        Dim modal As Form = Nothing
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Visible OrElse Not f.Modal Then Continue For
+            If Not f.Visible OrElse Not f.Modal OrElse handling.Contains(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Said.Add(f.Text & ": " & CStr(text?.GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             Else
-                Dim handler = OnModal
-                OnModal = Nothing
-                If handler Is Nothing Then Said.Add("modal: " & f.Text) Else handler(f)
-                If f.Visible Then f.Close()
+                modal = f
             End If
         Next
         busy = False
+        If modal Is Nothing Then Return
+        Dim handler = OnModal
+        OnModal = Nothing
+        handling.Add(modal)
+        ' The handler runs outside this Tick, so that the timer answers the windows that it opens in turn.
+        host.BeginInvoke(Sub()
+                             Try
+                                 If handler Is Nothing Then Said.Add("modal: " & modal.Text) Else handler(modal)
+                             Catch ex As Exception
+                                 failure = ex
+                             End Try
+                             If modal.Visible Then modal.Close()
+                             handling.Remove(modal)
+                         End Sub)
     End Sub
 
     ''' <summary>Clicks a control as the mouse does (for those that have no PerformClick).</summary>
