@@ -115,13 +115,14 @@ Public Class frmMevukash
         ' If the stored upper age is below the stored lower age, it is not among the items and
         ' cannot be selected.
         lstAdGil.Text = ds.Tables("ManuyMevukash").Rows(0)("AdGilW")
+        txtRemarkW.Text = ds.Tables("ManuyMevukash").Rows(0)("RemarkW")
         '-----------------------------------------------------------------------------------------------------------------------------------------
         Dim c As Integer = 0
         ' This compares the hidden id column with the stored id and stops at the first match. The
         ' counter c runs alongside the For Each so that Rows(c) is the same row as row.
         For Each row As DataGridViewRow In dtgMishpachti.Rows
             If dtgMishpachti.Rows(c).Cells(0).Value = ds.Tables("ManuyMevukash").Rows(0)("MishpachtiIdW") Then
-                dtgMishpachti.Rows(c).Cells(1).Selected = True
+                dtgMishpachti.CurrentCell = dtgMishpachti.Rows(c).Cells(1)
                 dtgMishpachti.Select()
                 Exit For
             End If
@@ -131,7 +132,7 @@ Public Class frmMevukash
         c = 0
         For Each row As DataGridViewRow In dtgMotza.Rows
             If dtgMotza.Rows(c).Cells(0).Value = ds.Tables("ManuyMevukash").Rows(0)("MotzaIdW") Then
-                dtgMotza.Rows(c).Cells(1).Selected = True
+                dtgMotza.CurrentCell = dtgMotza.Rows(c).Cells(1)
                 dtgMotza.Select()
                 Exit For
             End If
@@ -141,7 +142,7 @@ Public Class frmMevukash
         c = 0
         For Each row As DataGridViewRow In dtgSafa.Rows
             If dtgSafa.Rows(c).Cells(0).Value = ds.Tables("ManuyMevukash").Rows(0)("SafaIdW") Then
-                dtgSafa.Rows(c).Cells(1).Selected = True
+                dtgSafa.CurrentCell = dtgSafa.Rows(c).Cells(1)
                 dtgSafa.Select()
                 Exit For
             End If
@@ -151,7 +152,7 @@ Public Class frmMevukash
         c = 0
         For Each row As DataGridViewRow In dtgDat.Rows
             If dtgDat.Rows(c).Cells(0).Value = ds.Tables("ManuyMevukash").Rows(0)("DatIdW") Then
-                dtgDat.Rows(c).Cells(1).Selected = True
+                dtgDat.CurrentCell = dtgDat.Rows(c).Cells(1)
                 dtgDat.Select()
                 Exit For
             End If
@@ -161,7 +162,7 @@ Public Class frmMevukash
         c = 0
         For Each row As DataGridViewRow In dtgHaskala.Rows
             If dtgHaskala.Rows(c).Cells(0).Value = ds.Tables("ManuyMevukash").Rows(0)("HaskalaIdW") Then
-                dtgHaskala.Rows(c).Cells(1).Selected = True
+                dtgHaskala.CurrentCell = dtgHaskala.Rows(c).Cells(1)
                 dtgHaskala.Select()
                 Exit For
             End If
@@ -171,7 +172,7 @@ Public Class frmMevukash
         c = 0
         For Each row As DataGridViewRow In dtgGuf.Rows
             If dtgGuf.Rows(c).Cells(0).Value = ds.Tables("ManuyMevukash").Rows(0)("GufIdW") Then
-                dtgGuf.Rows(c).Cells(1).Selected = True
+                dtgGuf.CurrentCell = dtgGuf.Rows(c).Cells(1)
                 dtgGuf.Select()
                 Exit For
             End If
@@ -203,7 +204,7 @@ Public Class frmMevukash
         dtgGuf.MultiSelect = False
         ' Rows(0) throws if the lookup table is empty, as in the other ...Click subs, so each
         ' lookup table needs at least one row.
-        dtgGuf.Rows(0).Cells(1).Selected = True
+        dtgGuf.CurrentCell = dtgGuf.Rows(0).Cells(1)
         dtgGuf.Select()
     End Sub
     '===============================================================================================================
@@ -222,7 +223,7 @@ Public Class frmMevukash
     End Sub
     Private Sub HaskalaClick()
         dtgHaskala.MultiSelect = False
-        dtgHaskala.Rows(0).Cells(1).Selected = True
+        dtgHaskala.CurrentCell = dtgHaskala.Rows(0).Cells(1)
         dtgHaskala.Select()
     End Sub
 
@@ -242,7 +243,7 @@ Public Class frmMevukash
     End Sub
     Private Sub DatClick()
         dtgDat.MultiSelect = False
-        dtgDat.Rows(0).Cells(1).Selected = True
+        dtgDat.CurrentCell = dtgDat.Rows(0).Cells(1)
         dtgDat.Select()
     End Sub
     '==============================================================================================================
@@ -261,7 +262,7 @@ Public Class frmMevukash
     End Sub
     Private Sub SafaClick()
         dtgSafa.MultiSelect = False
-        dtgSafa.Rows(0).Cells(1).Selected = True
+        dtgSafa.CurrentCell = dtgSafa.Rows(0).Cells(1)
         dtgSafa.Select()
     End Sub
 
@@ -281,7 +282,7 @@ Public Class frmMevukash
     End Sub
     Private Sub MotzaClick()
         dtgMotza.MultiSelect = False
-        dtgMotza.Rows(0).Cells(1).Selected = True
+        dtgMotza.CurrentCell = dtgMotza.Rows(0).Cells(1)
         dtgMotza.Select()
     End Sub
     '==============================================================================================================
@@ -303,7 +304,7 @@ Public Class frmMevukash
     End Sub
     Private Sub MishpachtiClick()
         dtgMishpachti.MultiSelect = False
-        dtgMishpachti.Rows(0).Cells(1).Selected = True
+        dtgMishpachti.CurrentCell = dtgMishpachti.Rows(0).Cells(1)
         dtgMishpachti.Select()
     End Sub
 
