@@ -127,9 +127,9 @@ Public Class frmPgishot
 
     Private Sub FemaleClick()
         dtgFemale.MultiSelect = False
-        ' Selecting a cell raises CellEnter, which fills txtFemaleName and the chosen id before
-        ' any click. Rows(0) requires at least one candidate.
-        dtgFemale.Rows(0).Cells(2).Selected = True
+        ' Making the cell current raises CellEnter, which fills txtFemaleName and the chosen id
+        ' before any click. Rows(0) requires at least one candidate.
+        dtgFemale.CurrentCell = dtgFemale.Rows(0).Cells(2)
         dtgFemale.Select()
     End Sub
 
@@ -201,9 +201,9 @@ Public Class frmPgishot
 
     Private Sub MaleClick()
         dtgMale.MultiSelect = False
-        ' Selecting a cell raises CellEnter, which fills txtMaleName and the chosen id before any
-        ' click. Rows(0) requires at least one candidate.
-        dtgMale.Rows(0).Cells(2).Selected = True
+        ' Making the cell current raises CellEnter, which fills txtMaleName and the chosen id
+        ' before any click. Rows(0) requires at least one candidate.
+        dtgMale.CurrentCell = dtgMale.Rows(0).Cells(2)
         dtgMale.Select()
     End Sub
 

@@ -296,7 +296,7 @@ Public Class frmPgishotList
     Private Sub PgishotListClick()
 
         dtgPgishot.MultiSelect = False
-        dtgPgishot.Rows(0).Cells(1).Selected = True
+        dtgPgishot.CurrentCell = dtgPgishot.Rows(0).Cells(1)
         dtgPgishot.Select()
 
     End Sub

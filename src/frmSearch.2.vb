@@ -582,6 +582,7 @@ Partial Public Class frmSearch
     End Sub
     Private Sub btnSichot_Click(sender As Object, e As System.EventArgs) Handles btnSichot.Click
         frmSichot.ShowDialog()
+        SichotManuyMone()
     End Sub
     Private Sub btnSichot_MouseLeave(sender As Object, e As System.EventArgs) Handles btnSichot.MouseLeave
 
@@ -596,6 +597,7 @@ Partial Public Class frmSearch
     Private Sub btnPgishot_Click(sender As Object, e As System.EventArgs) Handles btnPgishot.Click
         PgishotTypeIndicator = 2
         frmPgishotList.ShowDialog()
+        PgishotManuyMone()
     End Sub
     Private Sub btnPgishot_MouseLeave(sender As Object, e As System.EventArgs) Handles btnPgishot.MouseLeave
 

@@ -42,7 +42,9 @@ Public Class frmSichot
             .Columns(0).Visible = False
             .Columns(1).Visible = False
             .Columns(2).HeaderText = "תאריך"
+            .Columns(2).DefaultCellStyle.Format = "dd/MM/yyyy"
             .Columns(3).HeaderText = "שעה"
+            .Columns(3).DefaultCellStyle.Format = "HH:mm"
             .Columns(4).HeaderText = "שיחה"
         End With
     End Sub

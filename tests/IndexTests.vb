@@ -6,13 +6,13 @@ Public Class IndexTests
 
     Private Sub InIndex(check As Action(Of frmIndex))
         Dim main = Start()
-        OnModal = Sub(m) check(CType(m, frmIndex))
+        Expect(Of frmIndex)(check)
         Run(Sub() main.btnIndex.PerformClick())
     End Sub
 
     Private Sub InNewCard(check As Action(Of frmManuy))
         Dim main = Start()
-        OnModal = Sub(m) check(CType(m, frmManuy))
+        Expect(Of frmManuy)(check)
         Run(Sub() main.btnKartisNew.PerformClick())
     End Sub
 
@@ -100,8 +100,7 @@ Public Class IndexTests
                 s.dtgGender.CurrentCell = s.dtgGender.Rows(1).Cells(1)
                 s.dtgManuyList.CurrentCell = s.dtgManuyList.Rows(0).Cells(2)
             End Sub)
-        OnModal = Sub(m)
-                      Dim w = CType(m, frmMevukash)
+        Expect(Of frmMevukash)(Sub(w)
                       Assert.Equal("25", w.lstMegil.Text)
                       Assert.Equal("40", w.lstAdGil.Text)
                       Assert.Equal(3, CInt(w.dtgDat.CurrentRow.Cells(0).Value))
@@ -111,7 +110,7 @@ Public Class IndexTests
                       w.lstAdGil.Text = "50"
                       w.dtgGuf.CurrentCell = w.dtgGuf.Rows(2).Cells(1)
                       w.btnUpdate.PerformClick()
-                  End Sub
+                  End Sub)
         Run(Sub() s.btnSaveSearchManuy.PerformClick())
         Assert.Contains("עדכון פרטי המנוי בוצע בהצלחה", TakeSaid())
         Dim r = Query("SELECT * FROM tblManuy WHERE Fname = 'אבי'").Rows(0)
@@ -119,7 +118,7 @@ Public Class IndexTests
         Assert.Equal(3L, r("DatIdW")) : Assert.Equal(3L, r("GufIdW")) : Assert.Equal(1L, r("SafaIdW"))
         Assert.Equal("רק מהמרכז", r("RemarkW"))
         Exec("UPDATE tblManuy SET GufIdW = 2 WHERE Fname = 'אבי'")
-        OnModal = Sub(m) Assert.Equal("30", CType(m, frmMevukash).lstMegil.Text)
+        Expect(Of frmMevukash)(Sub(m) Assert.Equal("30", m.lstMegil.Text))
         Run(Sub() s.btnSaveSearchManuy.PerformClick())
         Run(Sub()
                 s.btnMevukash.PerformClick()

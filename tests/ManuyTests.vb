@@ -7,7 +7,7 @@ Public Class ManuyTests
     ''' <summary>Starts the program and runs the check inside the new card that "הוסף מנוי חדש" opens.</summary>
     Private Sub InNewCard(check As Action(Of frmManuy))
         Dim main = Start()
-        OnModal = Sub(m) check(CType(m, frmManuy))
+        Expect(Of frmManuy)(check)
         Run(Sub() main.btnKartisNew.PerformClick())
     End Sub
 
@@ -20,7 +20,7 @@ Public Class ManuyTests
                 s.chkZihuy.Checked = zihuy
                 s.dtgManuyList.CurrentCell = s.dtgManuyList.Rows(manuyRow).Cells(2)
             End Sub)
-        OnModal = Sub(m) check(CType(m, frmManuy))
+        Expect(Of frmManuy)(check)
         Run(Sub()
                 s.btnManuyShow.PerformClick()
                 s.chkZihuy.Checked = True
@@ -31,7 +31,7 @@ Public Class ManuyTests
     ''' <summary>Chooses a picture with its button, answering the file dialog with the given file.</summary>
     Private Sub ChoosePic(card As frmManuy, button As Button, file As String)
         Dim ofd = CType(GetType(frmManuy).GetField("Ofd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(card), OpenFileDialog)
-        OnModal = Sub(d) ofd.FileName = file
+        ExpectAny(Sub(d) ofd.FileName = file)
         button.PerformClick()
     End Sub
 
@@ -168,7 +168,7 @@ Public Class ManuyTests
         InNewCard(Sub(c)
                       c.dtgGender.CurrentCell = c.dtgGender.Rows(1).Cells(1)
                       Dim big As Image = Nothing
-                      OnModal = Sub(m) big = CType(m, frmPicSingle).picMain.Image
+                      Expect(Of frmPicSingle)(Sub(m) big = m.picMain.Image)
                       Click(c.pic3)
                       Assert.Same(c.pic3.Image, big)
                   End Sub)

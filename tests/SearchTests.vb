@@ -73,8 +73,8 @@ Public Class SearchTests
         FreshDb()
         Dim avi = AddManuy("אבי", "לוי", 2, 30, picMain:="male.jpg")
         Dim batya = AddManuy("בתיה", "כץ", 3, 25)
-        Exec($"INSERT INTO tblSichot (ManuyId, Sdate, Stime, Sicha) VALUES ({batya}, '2026-01-01 00:00:00', '10:00', 'שיחה');" &
-             $"INSERT INTO tblPgishot (Pdate, Ptime, MaleManuyId, FemaleManuyId, Butza) VALUES ('2026-01-01 00:00:00', '10:00', {avi}, {batya}, 0);")
+        Exec($"INSERT INTO tblSichot (ManuyId, Sdate, Stime, Sicha) VALUES ({batya}, '2026-01-01 00:00:00', '2026-01-01 10:00:00', 'שיחה');" &
+             $"INSERT INTO tblPgishot (Pdate, Ptime, MaleManuyId, FemaleManuyId, Butza) VALUES ('2026-01-01 00:00:00', '2026-01-01 10:00:00', {avi}, {batya}, 0);")
         OpenSearch()
         Choose(Function() f.dtgManuyList, 1)
         Run(Sub()
@@ -100,11 +100,11 @@ Public Class SearchTests
         AddManuy("אבי", "לוי", 2, 30)
         OpenSearch()
         Dim card As String = Nothing
-        OnModal = Sub(m) card = m.Text
+        Expect(Of frmManuy)(Sub(m) card = m.Text)
         Run(Sub() f.btnManuyShow.PerformClick())
         Assert.Equal("כרטיס מנוי של אבי לוי", card)
         Dim big As Image = Nothing
-        OnModal = Sub(m) big = CType(m, frmPicSingle).picMain.Image
+        Expect(Of frmPicSingle)(Sub(m) big = m.picMain.Image)
         Run(Sub() Click(f.picMain))
         Assert.NotNull(big)
         Run(Sub() f.Close())
@@ -124,7 +124,7 @@ Public Class SearchTests
         Answers.Enqueue(DialogResult.No)
         Run(Sub() f.btnManuyDelete.PerformClick())
         Assert.Contains("ביטול מחיקה", TakeSaid())
-        Exec($"INSERT INTO tblPgishot (Pdate, Ptime, MaleManuyId, FemaleManuyId, Butza) VALUES ('2026-01-01 00:00:00', '10:00', {avi}, {batya}, 0)")
+        Exec($"INSERT INTO tblPgishot (Pdate, Ptime, MaleManuyId, FemaleManuyId, Butza) VALUES ('2026-01-01 00:00:00', '2026-01-01 10:00:00', {avi}, {batya}, 0)")
         Run(Sub() f.btnManuyDelete.PerformClick())
         Assert.Contains("מנוי זה מופיע ברשימת הפגישות", TakeSaid())
         Choose(Function() f.dtgManuyList, 1)

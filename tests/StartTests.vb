@@ -7,7 +7,7 @@ Public Class StartTests
     <Fact>
     Public Sub StartShowsTheMainWindowOnItsDataAndLogsTheSession()
         FreshDb("UPDATE tblBus SET Shem = 'משרד שידוכים', Ktovet = 'הרצל 1', Eir = 'אשדוד', Tel = '08-5550000', Email = 'office@example.com';" &
-                "INSERT INTO tblTizkoret (TDate, TTime, Butza, Tizkoret) VALUES ('2026-01-01 00:00:00', '10:00', 0, 'להתקשר');")
+                "INSERT INTO tblTizkoret (TDate, TTime, Butza, Tizkoret) VALUES ('2026-01-01 00:00:00', '2026-01-01 10:00:00', 0, 'להתקשר');")
         Dim f As frmMainRenterel = Nothing
         Run(Sub()
                 f = New frmMainRenterel
@@ -25,15 +25,15 @@ Public Class StartTests
             End Sub)
         Assert.Equal(7L, Scalar("SELECT COUNT(*) FROM tblKotarot"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM tblEntries"))
-        Exec("UPDATE tblEntries SET SgiraTime = '00:00'")
+        Exec("UPDATE tblEntries SET SgiraTime = '2000-01-01 00:00:00'")
         Run(Sub() f.Close())
         Assert.StartsWith("יציאה", TakeSaid())
-        Assert.Equal(Format(Now, "HH:mm"), Scalar("SELECT SgiraTime FROM tblEntries"))
+        Assert.Equal(Format(Now, "HH:mm"), Format(Scalar("SELECT SgiraTime FROM tblEntries"), "HH:mm"))
     End Sub
 
     <Fact>
     Public Sub StartWithAnEntryDatedLaterThanTodayRefusesAndLogsNothing()
-        FreshDb("INSERT INTO tblEntries (KDate, KTime, SgiraTime) VALUES ('" & Format(Today.AddDays(3), "yyyy-MM-dd") & " 00:00:00', '10:00', '10:00');")
+        FreshDb("INSERT INTO tblEntries (KDate, KTime, SgiraTime) VALUES ('" & Format(Today.AddDays(3), "yyyy-MM-dd") & " 00:00:00', '2000-01-01 10:00:00', '2000-01-01 10:00:00');")
         Run(Sub()
                 Try
                     Call New frmMainRenterel().Show()

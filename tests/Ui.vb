@@ -4,13 +4,14 @@ Imports Renterel
 
 ''' <summary>
 ''' Runs the program's forms on one UI thread, as the program does, and answers their modal windows:
-''' each message box is recorded (caption, then text) and answered from Answers (OK when empty); any
-''' other modal window is handed to OnModal (or recorded when none is set) and then closed.
+''' each message box is recorded (caption, then text) and answered from Answers (OK when empty); the
+''' modal window that a test expects is handed to its check, any other is recorded; then it is closed.
 ''' </summary>
 Public Module Ui
     Public ReadOnly Said As New List(Of String)
     Public ReadOnly Answers As New Queue(Of DialogResult)
-    Public OnModal As Action(Of Form)
+    Private OnModal As Action(Of Form)
+    Private ModalType As Type
     Private host As Form
     Private busy As Boolean
     Private failure As Exception
@@ -35,6 +36,7 @@ Public Module Ui
         host.Invoke(action)
         If OnModal IsNot Nothing Then failure = If(failure, New Exception("no modal window opened"))
         OnModal = Nothing
+        ModalType = Nothing
         Dim failed = failure
         failure = Nothing
         If failed IsNot Nothing Then Throw New Exception("Modal window: " & failed.Message, failed)
@@ -45,21 +47,23 @@ Public Module Ui
     Private Sub Tick(sender As Object, e As EventArgs)
         If busy Then Return
         busy = True
-        Dim modal As Form = Nothing
+        Dim modal As Form = Nothing, boxes = False
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse Not f.Modal OrElse handling.Contains(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Said.Add(f.Text & ": " & CStr(text?.GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
-            Else
+                boxes = True
+            ElseIf ModalType Is Nothing OrElse ModalType Is f.GetType() Then
                 modal = f
             End If
         Next
         busy = False
-        If modal Is Nothing Then Return
+        If modal Is Nothing OrElse boxes Then Return
         Dim handler = OnModal
         OnModal = Nothing
+        ModalType = Nothing
         handling.Add(modal)
         ' The handler runs outside this Tick, so that the timer answers the windows that it opens in turn.
         host.BeginInvoke(Sub()
@@ -73,9 +77,25 @@ Public Module Ui
                          End Sub)
     End Sub
 
+    ''' <summary>The next modal window of type T is handed to the check, then closed.</summary>
+    Public Sub Expect(Of T As Form)(check As Action(Of T))
+        OnModal = Sub(f) check(CType(f, T))
+        ModalType = GetType(T)
+    End Sub
+
+    ''' <summary>The next modal window of any type (such as a file dialog) is handed to the check, then closed.</summary>
+    Public Sub ExpectAny(check As Action(Of Form))
+        OnModal = check
+    End Sub
+
     ''' <summary>Clicks a control as the mouse does (for those that have no PerformClick).</summary>
     Public Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Raises a control's event as the user's mouse or keyboard does, through its On... method.</summary>
+    Public Sub Raise(c As Control, onMethod As String, args As EventArgs)
+        GetType(Control).GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {args})
     End Sub
 
     ''' <summary>The captions and texts said so far, joined, and cleared.</summary>
@@ -92,7 +112,6 @@ Public Module Ui
         Exec(IO.File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "Renterel.sql") & extraSql)
         Said.Clear()
         Answers.Clear()
-        OnModal = Nothing
     End Sub
 
     ''' <summary>Starts the program as its user does: the main window opens (and stays open behind the test).</summary>
