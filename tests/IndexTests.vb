@@ -75,7 +75,7 @@ Public Class IndexTests
                       Assert.Equal("שפה", c.dtgSafa.Columns(1).HeaderText)
                       Assert.Equal("לימודים", c.dtgHaskala.Columns(1).HeaderText)
                   End Sub)
-        Dim s As New frmSearch
+        Dim s = SearchWindow()
         Run(Sub() s.Show())
         Run(Sub()
                 Assert.Equal("שפה", s.dtgSafa.Columns(1).HeaderText)
@@ -94,7 +94,7 @@ Public Class IndexTests
         AddManuy("דינה", "רון", 3, 45, datId:=2)
         AddManuy("הדס", "גל", 3, 25, datId:=3)
         Start()
-        Dim s As New frmSearch
+        Dim s = SearchWindow()
         Run(Sub()
                 s.Show()
                 s.dtgGender.CurrentCell = s.dtgGender.Rows(1).Cells(1)

@@ -14,7 +14,7 @@ Public Class ManuyTests
     ''' <summary>Starts the program, chooses the subscriber in the search window and runs the check inside the card.</summary>
     Private Sub InExistingCard(manuyRow As Integer, check As Action(Of frmManuy), Optional zihuy As Boolean = True)
         Start()
-        Dim s As New frmSearch
+        Dim s = SearchWindow()
         Run(Sub()
                 s.Show()
                 s.chkZihuy.Checked = zihuy

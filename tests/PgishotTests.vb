@@ -37,7 +37,7 @@ Public Class PgishotTests
                       Assert.Equal("עדיין לא התקיימה", l.cmbSikum.Text)
                   End Sub)
         Run(Sub() main.btnPgishot.PerformClick())
-        Dim s As New frmSearch
+        Dim s = SearchWindow()
         Run(Sub()
                 s.Show()
                 s.dtgManuyList.CurrentCell = s.dtgManuyList.Rows(3).Cells(2)
@@ -89,7 +89,7 @@ Public Class PgishotTests
         Dim avi = AddManuy("אבי", "לוי", 2, 30), batya = AddManuy("בתיה", "כץ", 3, 25)
         AddPgisha(avi, "אבי לוי", batya, "בתיה כץ", "2026-01-01", "הרצל 1")
         Start()
-        Dim s As New frmSearch
+        Dim s = SearchWindow()
         Run(Sub()
                 s.Show()
                 s.dtgManuyList.CurrentCell = s.dtgManuyList.Rows(0).Cells(2)

@@ -9,7 +9,7 @@ Public Class SearchTests
     Private Sub OpenSearch()
         Start()
         Run(Sub()
-                f = New frmSearch
+                f = SearchWindow()
                 f.Show()
             End Sub)
     End Sub

@@ -125,6 +125,13 @@ Public Module Ui
         Return main
     End Function
 
+    ''' <summary>The search window that the main window's "שידוכים" opens (the program's own instance of it).</summary>
+    Public Function SearchWindow() As frmSearch
+        Dim s As frmSearch = Nothing
+        Run(Sub() s = Renterel.My.MyProject.Forms.frmSearch)
+        Return s
+    End Function
+
     Public Sub Exec(sql As String)
         Using c As New SqliteConnection("Data Source=" & AppDomain.CurrentDomain.BaseDirectory & "Renterel.mdb")
             c.Open()
