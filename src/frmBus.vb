@@ -22,6 +22,7 @@ Public Class frmBus
     Dim da As New OleDbDataAdapter
     Dim sql As String
     Dim Logo As String
+    Dim Ofd As New OpenFileDialog
 
     Public Sub New()
         Me.Controls.AddRange({txtShem, txtKtovet, txtEir, txtMikud, txtTel, txtFax, txtEmail, picLogo, btnLogo, btnSave})
@@ -55,10 +56,12 @@ Public Class frmBus
     End Sub
 
     Private Sub btnLogo_Click(sender As Object, e As EventArgs) Handles btnLogo.Click
-        Dim ofd As New OpenFileDialog With {.Filter = "תמונות|*.jpg;*.jpeg;*.png;*.bmp;*.gif"}
-        If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Logo = IO.Path.GetFileName(ofd.FileName)
-        IO.File.Copy(ofd.FileName, App_Path() & "Pics/" & Logo, True)
+        Ofd.Title = "בחר לוגו"
+        Ofd.Filter = "jpeg(*.jpg)|*.jpg|bmp(*.bmp)|*.bmp|gif(*.gif)|*.gif|png(*.png)|*.png"
+        Ofd.ShowDialog()
+        If String.IsNullOrEmpty(Ofd.FileName) Then Exit Sub
+        Logo = IO.Path.GetFileName(Ofd.FileName)
+        IO.File.Copy(Ofd.FileName, App_Path() & "Pics/" & Logo, True)
         picLogo.Load(App_Path() & "Pics/" & Logo)
     End Sub
 
