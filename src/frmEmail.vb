@@ -9,10 +9,17 @@ Public Class frmEmail
     Dim con As New OleDbConnection
     Private Sub frmEmail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         con.ConnectionString = DbProvider & DbSource
+        ' The search window sets the subject before it opens this form, and EmailIndicator 1 with
+        ' the subscriber's address in ManuyEmailForSend.
+        Dim NoseMeHamazmin As String = txtSubject.Text
         ' Clear the designer placeholder texts first, so the saved login loaded next is not wiped
         ' out afterwards.
         Call NakeSadot()
         Call BdokEimSismaShmura()
+        If EmailIndicator = 1 Then
+            txtTo.Text = ManuyEmailForSend
+            txtSubject.Text = NoseMeHamazmin
+        End If
     End Sub
 
 
@@ -102,7 +109,7 @@ Public Class frmEmail
         Cursor.Current = Cursors.WaitCursor
 
         Dim message As New MailMessage()
-        Dim smtp As New SmtpClient("smtp.gmail.com")
+        Dim smtp As New SmtpClient(My.Settings.SmtpHost)
         ' The sender box holds only the part before the @. The domain is added here, matching the
         ' label next to the box.
         Dim fromAddress As String = txtSenderEmail.Text & "@gmail.com"

@@ -3,6 +3,8 @@
 # Prints xunit's summary and a closing line 'N passed, N failed'.
 set -uo pipefail
 cd "$(dirname "$0")"
+# The e-mail tests send through the SMTP stand-in: its certificate first, trusted by Mono here.
+bash ../stubs/SmtpStandIn/make-cert.sh || exit 1
 dotnet build Renterel.Tests.vbproj -nologo -v q || exit 1
 cd bin/Debug
 export LANG=he_IL.UTF-8
