@@ -101,16 +101,16 @@ Public Class IndexTests
                 s.dtgManuyList.CurrentCell = s.dtgManuyList.Rows(0).Cells(2)
             End Sub)
         Expect(Of frmMevukash)(Sub(w)
-                      Assert.Equal("25", w.lstMegil.Text)
-                      Assert.Equal("40", w.lstAdGil.Text)
-                      Assert.Equal(3, CInt(w.dtgDat.CurrentRow.Cells(0).Value))
-                      Assert.Equal("רק מהמרכז", w.txtRemarkW.Text)
-                      w.lstMegil.Text = "30"
-                      Assert.Equal(35, w.lstAdGil.Items.Count)
-                      w.lstAdGil.Text = "50"
-                      w.dtgGuf.CurrentCell = w.dtgGuf.Rows(2).Cells(1)
-                      w.btnUpdate.PerformClick()
-                  End Sub)
+                                   Assert.Equal("25", w.lstMegil.Text)
+                                   Assert.Equal("40", w.lstAdGil.Text)
+                                   Assert.Equal(3, CInt(w.dtgDat.CurrentRow.Cells(0).Value))
+                                   Assert.Equal("רק מהמרכז", w.txtRemarkW.Text)
+                                   w.lstMegil.Text = "30"
+                                   Assert.Equal(35, w.lstAdGil.Items.Count)
+                                   w.lstAdGil.Text = "50"
+                                   w.dtgGuf.CurrentCell = w.dtgGuf.Rows(2).Cells(1)
+                                   w.btnUpdate.PerformClick()
+                               End Sub)
         Run(Sub() s.btnSaveSearchManuy.PerformClick())
         Assert.Contains("עדכון פרטי המנוי בוצע בהצלחה", TakeSaid())
         Dim r = Query("SELECT * FROM tblManuy WHERE Fname = 'אבי'").Rows(0)

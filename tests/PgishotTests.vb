@@ -25,17 +25,17 @@ Public Class PgishotTests
         AddPgisha(gadi, "גדי פרץ", dina, "דינה רון", "2026-03-01", "יפו 5")
         Dim main = Start()
         Expect(Of frmPgishotList)(Sub(l)
-                      Assert.Equal("01/03/2026,01/01/2026", Column(l.dtgPgishot, 1))
-                      Assert.Equal("20:30", l.dtgPgishot.Rows(0).Cells(2).Value)
-                      Assert.NotNull(l.dtgPgishot.Rows(0).Cells(3).Value)
-                      l.dtgPgishot.CurrentCell = l.dtgPgishot.Rows(1).Cells(1)
-                      Assert.Equal("אבי לוי", l.txtMaleName.Text)
-                      Assert.Equal("בתיה כץ", l.txtFemaleName.Text)
-                      Assert.Equal("הרצל 1", l.txtAddress.Text)
-                      Assert.Equal("חיפה", l.cmbCity.Text)
-                      Assert.Equal("20:30", l.txtPTime.Text)
-                      Assert.Equal("עדיין לא התקיימה", l.cmbSikum.Text)
-                  End Sub)
+                                      Assert.Equal("01/03/2026,01/01/2026", Column(l.dtgPgishot, 1))
+                                      Assert.Equal("20:30", l.dtgPgishot.Rows(0).Cells(2).Value)
+                                      Assert.NotNull(l.dtgPgishot.Rows(0).Cells(3).Value)
+                                      l.dtgPgishot.CurrentCell = l.dtgPgishot.Rows(1).Cells(1)
+                                      Assert.Equal("אבי לוי", l.txtMaleName.Text)
+                                      Assert.Equal("בתיה כץ", l.txtFemaleName.Text)
+                                      Assert.Equal("הרצל 1", l.txtAddress.Text)
+                                      Assert.Equal("חיפה", l.cmbCity.Text)
+                                      Assert.Equal("20:30", l.txtPTime.Text)
+                                      Assert.Equal("עדיין לא התקיימה", l.cmbSikum.Text)
+                                  End Sub)
         Run(Sub() main.btnPgishot.PerformClick())
         Dim s = SearchWindow()
         Run(Sub()
@@ -55,30 +55,30 @@ Public Class PgishotTests
         AddManuy("אבי", "לוי", 2, 30) : AddManuy("גדי", "פרץ", 2, 40) : AddManuy("בתיה", "כץ", 3, 25)
         Dim main = Start()
         Expect(Of frmPgishot)(Sub(p)
-                      Assert.Equal("אבי לוי", p.txtMaleName.Text)
-                      p.dtgMale.CurrentCell = p.dtgMale.Rows(1).Cells(2)
-                      For Each wrong In {"25:00", "19:61"}
-                          p.txtPTime.Text = wrong
-                          Raise(p.txtPTime, "OnLostFocus", EventArgs.Empty)
-                          Assert.Contains("שגיאת שעה", TakeSaid())
-                      Next
-                      p.txtPTime.Text = "19:45"
-                      p.txtAddress.Text = "הרצל 1"
-                      p.txtPlaceName.Text = "מסעדה"
-                      p.btnSave.PerformClick()
-                  End Sub)
-        Answers.Enqueue(DialogResult.OK)
+                                  Assert.Equal("אבי לוי", p.txtMaleName.Text)
+                                  p.dtgMale.CurrentCell = p.dtgMale.Rows(1).Cells(2)
+                                  For Each wrong In {"25:00", "19:61"}
+                                      p.txtPTime.Text = wrong
+                                      Raise(p.txtPTime, "OnLostFocus", EventArgs.Empty)
+                                      Assert.Contains("שגיאת שעה", TakeSaid())
+                                  Next
+                                  p.txtPTime.Text = "19:45"
+                                  p.txtAddress.Text = "הרצל 1"
+                                  p.txtPlaceName.Text = "מסעדה"
+                                  p.btnSave.PerformClick()
+                              End Sub)
         Run(Sub() main.btnPgishot.PerformClick())
+        Assert.Contains("אין פגישות קיימות", TakeSaid())
         Dim r = Query("SELECT * FROM tblPgishot").Rows(0)
         Assert.Equal("גדי פרץ", r("MaleFullName")) : Assert.Equal(2L, r("MaleManuyId")) : Assert.Equal(40L, r("MaleGil"))
         Assert.Equal("בתיה כץ", r("FemaleFullName")) : Assert.Equal(3L, r("FemaleManuyId"))
         Assert.Equal(Today, r("Pdate")) : Assert.Equal("19:45", Format(r("Ptime"), "HH:mm"))
         Assert.Equal(False, r("Butza")) : Assert.Equal("עדיין לא התקיימה", r("Sikum")) : Assert.Equal("אשדוד", r("City"))
         Expect(Of frmPgishotList)(Sub(l)
-                      Expect(Of frmPgishot)(Sub(p) p.btnSave.PerformClick())
-                      l.btnPgishaNew.PerformClick()
-                      Assert.Equal(2, l.dtgPgishot.Rows.Count)
-                  End Sub)
+                                      Expect(Of frmPgishot)(Sub(p) p.btnSave.PerformClick())
+                                      l.btnPgishaNew.PerformClick()
+                                      Assert.Equal(2, l.dtgPgishot.Rows.Count)
+                                  End Sub)
         Run(Sub() main.btnPgishot.PerformClick())
         Assert.Equal("אבי לוי", Scalar("SELECT MaleFullName FROM tblPgishot WHERE PgishaId = 2"))
     End Sub
@@ -96,22 +96,22 @@ Public Class PgishotTests
                 Assert.Equal("1 פגישות של אבי לוי", s.btnPgishot.Text)
             End Sub)
         Expect(Of frmPgishotList)(Sub(l)
-                      l.dtgPgishot.CurrentCell = l.dtgPgishot.Rows(0).Cells(4)
-                      Assert.Equal("הרצל 1", l.txtAddress.Text)
-                      l.txtAddress.Text = "יפו 5"
-                      l.chkButza.Checked = True
-                      l.cmbSikum.Text = l.cmbSikum.Items(1)
-                      l.btnUpdate.PerformClick()
-                      Answers.Enqueue(DialogResult.No)
-                      l.btnPgishaDelete.PerformClick()
-                      Assert.Contains("ביטול מחיקה", TakeSaid())
-                      Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM tblPgishot"))
-                      Dim r = Query("SELECT * FROM tblPgishot").Rows(0)
-                      Assert.Equal("יפו 5", r("Address")) : Assert.Equal(True, r("Butza")) : Assert.Equal(l.cmbSikum.Items(1), r("Sikum"))
-                      Assert.Equal("הערה", r("Remark"))
-                      Answers.Enqueue(DialogResult.Yes)
-                      l.btnPgishaDelete.PerformClick()
-                  End Sub)
+                                      l.dtgPgishot.CurrentCell = l.dtgPgishot.Rows(0).Cells(4)
+                                      Assert.Equal("הרצל 1", l.txtAddress.Text)
+                                      l.txtAddress.Text = "יפו 5"
+                                      l.chkButza.Checked = True
+                                      l.cmbSikum.Text = l.cmbSikum.Items(1)
+                                      l.btnUpdate.PerformClick()
+                                      Answers.Enqueue(DialogResult.No)
+                                      l.btnPgishaDelete.PerformClick()
+                                      Assert.Contains("ביטול מחיקה", TakeSaid())
+                                      Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM tblPgishot"))
+                                      Dim r = Query("SELECT * FROM tblPgishot").Rows(0)
+                                      Assert.Equal("יפו 5", r("Address")) : Assert.Equal(True, r("Butza")) : Assert.Equal(l.cmbSikum.Items(1), r("Sikum"))
+                                      Assert.Equal("הערה", r("Remark"))
+                                      Answers.Enqueue(DialogResult.Yes)
+                                      l.btnPgishaDelete.PerformClick()
+                                  End Sub)
         Run(Sub() s.btnPgishot.PerformClick())
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM tblPgishot"))
         Run(Sub()
@@ -125,29 +125,29 @@ Public Class PgishotTests
         FreshDb()
         Dim main = Start()
         Expect(Of frmTizkorot)(Sub(t)
-                      t.txtTTime.Text = "09:00"
-                      t.txtTizkoret.Text = "להתקשר לבתיה"
-                      t.btnSaveTizkoret.PerformClick()
-                      t.txtTTime.Text = "10:00"
-                      t.txtTizkoret.Text = "לקבוע פגישה"
-                      Raise(t.txtTizkoret, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-                      t.txtTTime.Text = "11:00"
-                      t.txtTizkoret.Text = "לשלוח אי-מייל"
-                      t.btnSaveTizkoret.PerformClick()
-                      Assert.Equal("לשלוח אי-מייל,לקבוע פגישה,להתקשר לבתיה", String.Join(",", t.dtgTizkoret.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(4).Value)))
-                      Tick(t.dtgTizkoret, 2, True)
-                      Tick(t.dtgTizkoret, 1, True)
-                      t.optButza.Checked = True
-                      Assert.Equal(2, t.dtgTizkoret.Rows.Count)
-                      Tick(t.dtgTizkoret, 0, False)
-                      t.optLoButza.Checked = True
-                      Assert.Equal(2, t.dtgTizkoret.Rows.Count)
-                      t.optHakol.Checked = True
-                      Assert.Equal(3, t.dtgTizkoret.Rows.Count)
-                      t.txtSearch.Text = "פגישה"
-                      Assert.Equal(1, t.dtgTizkoret.Rows.Count)
-                      Assert.Equal("לקבוע פגישה", t.dtgTizkoret.Rows(0).Cells(4).Value)
-                  End Sub)
+                                   t.txtTTime.Text = "09:00"
+                                   t.txtTizkoret.Text = "להתקשר לבתיה"
+                                   t.btnSaveTizkoret.PerformClick()
+                                   t.txtTTime.Text = "10:00"
+                                   t.txtTizkoret.Text = "לקבוע פגישה"
+                                   Raise(t.txtTizkoret, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                   t.txtTTime.Text = "11:00"
+                                   t.txtTizkoret.Text = "לשלוח אי-מייל"
+                                   t.btnSaveTizkoret.PerformClick()
+                                   Assert.Equal("לשלוח אי-מייל,לקבוע פגישה,להתקשר לבתיה", String.Join(",", t.dtgTizkoret.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(4).Value)))
+                                   Tick(t.dtgTizkoret, 2, True)
+                                   Tick(t.dtgTizkoret, 1, True)
+                                   t.optButza.Checked = True
+                                   Assert.Equal(2, t.dtgTizkoret.Rows.Count)
+                                   Tick(t.dtgTizkoret, 0, False)
+                                   t.optLoButza.Checked = True
+                                   Assert.Equal(2, t.dtgTizkoret.Rows.Count)
+                                   t.optHakol.Checked = True
+                                   Assert.Equal(3, t.dtgTizkoret.Rows.Count)
+                                   t.txtSearch.Text = "פגישה"
+                                   Assert.Equal(1, t.dtgTizkoret.Rows.Count)
+                                   Assert.Equal("לקבוע פגישה", t.dtgTizkoret.Rows(0).Cells(4).Value)
+                               End Sub)
         Run(Sub() main.btnTizkorot.PerformClick())
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM tblTizkoret WHERE Butza = 1"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM tblTizkoret WHERE Butza = 1 AND Tizkoret = 'להתקשר לבתיה'"))
