@@ -55,6 +55,7 @@ Public Class PgishotTests
         AddManuy("אבי", "לוי", 2, 30) : AddManuy("גדי", "פרץ", 2, 40) : AddManuy("בתיה", "כץ", 3, 25)
         Dim main = Start()
         Expect(Of frmPgishot)(Sub(p)
+                                  Assert.Contains("אין פגישות קיימות", TakeSaid())
                                   Assert.Equal("אבי לוי", p.txtMaleName.Text)
                                   p.dtgMale.CurrentCell = p.dtgMale.Rows(1).Cells(2)
                                   For Each wrong In {"25:00", "19:61"}
@@ -68,7 +69,6 @@ Public Class PgishotTests
                                   p.btnSave.PerformClick()
                               End Sub)
         Run(Sub() main.btnPgishot.PerformClick())
-        Assert.Contains("אין פגישות קיימות", TakeSaid())
         Dim r = Query("SELECT * FROM tblPgishot").Rows(0)
         Assert.Equal("גדי פרץ", r("MaleFullName")) : Assert.Equal(2L, r("MaleManuyId")) : Assert.Equal(40L, r("MaleGil"))
         Assert.Equal("בתיה כץ", r("FemaleFullName")) : Assert.Equal(3L, r("FemaleManuyId"))
