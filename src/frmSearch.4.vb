@@ -7,6 +7,8 @@ Partial Public Class frmSearch
 
     Private Sub frmSearch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         con.ConnectionString = DbProvider & DbSource
+        ' The closing notice shows only while the window closes; it opens again without it.
+        lblClosing.Visible = False
         HatzegYomDate()
         HagadarotTefasim()
         KamutTizkorotLoButzuo()

@@ -32,17 +32,21 @@ Public Class SearchTests
     Public Sub OpeningShowsTheMenuCriteriaAndList()
         FreshDb()
         AddManuy("דני", "כהן", 2, 30)
-        OpenSearch()
-        Run(Sub()
-                Assert.Equal(Format(Today, "dd/MM/yyyy"), f.lblDate.Text)
-                Assert.Equal(47, f.lstMegil.Items.Count)
-                Assert.Equal(3, f.dtgGender.Rows.Count)
-                Assert.Equal("שפת אם", f.dtgSafa.Columns(1).HeaderText)
-                Assert.Equal("מצב משפחתי", f.dtgMishpachti.Columns(1).HeaderText)
-                Assert.Equal("דני כהן", f.lblShemManuy.Text)
-                Assert.Equal("", TakeSaid())
-                f.Close()
-            End Sub)
+        Dim main = Start()
+        For Each opening In {1, 2}
+            Expect(Of frmSearch)(Sub(w)
+                                     Assert.Equal(Format(Today, "dd/MM/yyyy"), w.lblDate.Text)
+                                     Assert.Equal("משימות לביצוע", w.btnTizkorot.Text)
+                                     Assert.Equal(47, w.lstMegil.Items.Count)
+                                     Assert.Equal(3, w.dtgGender.Rows.Count)
+                                     Assert.Equal("שפת אם", w.dtgSafa.Columns(1).HeaderText)
+                                     Assert.Equal("מצב משפחתי", w.dtgMishpachti.Columns(1).HeaderText)
+                                     Assert.Equal("דני כהן", w.lblShemManuy.Text)
+                                     Assert.False(w.lblClosing.Visible)
+                                 End Sub)
+            Run(Sub() main.btnSearch.PerformClick())
+        Next
+        Assert.Equal("", TakeSaid())
     End Sub
 
     <Fact>
