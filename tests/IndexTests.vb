@@ -10,12 +10,6 @@ Public Class IndexTests
         Run(Sub() main.btnIndex.PerformClick())
     End Sub
 
-    Private Sub InNewCard(check As Action(Of frmManuy))
-        Dim main = Start()
-        Expect(Of frmManuy)(check)
-        Run(Sub() main.btnKartisNew.PerformClick())
-    End Sub
-
     Private Function Column(grid As DataGridView) As String
         Return String.Join(",", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
     End Function

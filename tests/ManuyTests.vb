@@ -4,13 +4,6 @@ Imports Renterel
 <Collection("UI")>
 Public Class ManuyTests
 
-    ''' <summary>Starts the program and runs the check inside the new card that "הוסף מנוי חדש" opens.</summary>
-    Private Sub InNewCard(check As Action(Of frmManuy))
-        Dim main = Start()
-        Expect(Of frmManuy)(check)
-        Run(Sub() main.btnKartisNew.PerformClick())
-    End Sub
-
     ''' <summary>Starts the program, chooses the subscriber in the search window and runs the check inside the card.</summary>
     Private Sub InExistingCard(manuyRow As Integer, check As Action(Of frmManuy), Optional zihuy As Boolean = True)
         Start()

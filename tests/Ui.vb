@@ -13,7 +13,6 @@ Public Module Ui
     Private OnModal As Action(Of Form)
     Private ModalType As Type
     Private host As Form
-    Private busy As Boolean
     Private failure As Exception
 
     Public Sub Run(action As Action)
@@ -45,8 +44,6 @@ Public Module Ui
     Private ReadOnly handling As New HashSet(Of Form)
 
     Private Sub Tick(sender As Object, e As EventArgs)
-        If busy Then Return
-        busy = True
         Dim modal As Form = Nothing, boxes = False
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse Not f.Modal OrElse handling.Contains(f) Then Continue For
@@ -59,7 +56,6 @@ Public Module Ui
                 modal = f
             End If
         Next
-        busy = False
         If modal Is Nothing OrElse boxes Then Return
         Dim handler = OnModal
         OnModal = Nothing
@@ -124,6 +120,13 @@ Public Module Ui
         TakeSaid()
         Return main
     End Function
+
+    ''' <summary>Starts the program and runs the check inside the new card that "הוסף מנוי חדש" opens.</summary>
+    Public Sub InNewCard(check As Action(Of frmManuy))
+        Dim main = Start()
+        Expect(Of frmManuy)(check)
+        Run(Sub() main.btnKartisNew.PerformClick())
+    End Sub
 
     ''' <summary>The search window that the main window's "שידוכים" opens (the program's own instance of it).</summary>
     Public Function SearchWindow() As frmSearch
