@@ -103,13 +103,32 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public ReadOnly Property SelectCommand As OleDbCommand
+        Friend Builder As SqliteCommandBuilder
 
         Public Function Fill(dataSet As DataSet, srcTable As String) As Integer
-            Return Inner.Fill(dataSet, srcTable)
+            Return Finalized(Function() Inner.Fill(dataSet, srcTable))
         End Function
 
         Public Function Update(dataSet As DataSet, srcTable As String) As Integer
-            Return Inner.Update(dataSet, srcTable)
+            Return Finalized(Function() Inner.Update(dataSet, srcTable))
+        End Function
+
+        ''' <summary>
+        ''' Runs the work on an open connection and finalizes its SQLite statements before the connection
+        ''' closes. A statement left to the garbage collector keeps a closed connection alive, and finalizing it
+        ''' on the finalizer thread while this thread uses SQLite crashes the process.
+        ''' </summary>
+        Private Function Finalized(work As Func(Of Integer)) As Integer
+            Dim cnn = Inner.SelectCommand.Connection
+            Dim opened = cnn.State = ConnectionState.Closed
+            If opened Then cnn.Open()
+            Try
+                Return work()
+            Finally
+                Inner.SelectCommand.Connection = cnn ' setting the connection again finalizes the command's statements
+                Builder?.RefreshSchema() ' disposes the commands that the builder made
+                If opened Then cnn.Close()
+            End Try
         End Function
     End Class
 
@@ -118,6 +137,7 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(adapter As OleDbDataAdapter)
             inner = New SqliteCommandBuilder(adapter.Inner)
+            adapter.Builder = inner
         End Sub
     End Class
 

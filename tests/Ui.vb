@@ -13,6 +13,7 @@ Public Module Ui
     Private OnModal As Action(Of Form)
     Private ModalType As Type
     Private host As Form
+    Private uiThread As Thread
     Private failure As Exception
 
     Public Sub Run(action As Action)
@@ -31,6 +32,7 @@ Public Module Ui
             t.IsBackground = True
             t.Start()
             ready.WaitOne()
+            uiThread = t
         End If
         host.Invoke(action)
         If OnModal IsNot Nothing Then failure = If(failure, New Exception("no modal window opened"))
@@ -41,12 +43,30 @@ Public Module Ui
         If failed IsNot Nothing Then Throw New Exception("Modal window: " & failed.Message, failed)
     End Sub
 
+    ''' <summary>
+    ''' Disposes the windows that were shown and ends the UI thread's message loop, so that the runner's exit
+    ''' neither aborts the thread in the middle of a paint nor leaves an owned window to a finalizer, which lays out
+    ''' its owner with fonts that may be finalized already.
+    ''' </summary>
+    Public Sub [Stop]()
+        If host Is Nothing Then Return
+        host.Invoke(Sub()
+                        For Each f In shown.Concat(Application.OpenForms.Cast(Of Form)).ToList()
+                            If Not f.IsDisposed Then f.Dispose()
+                        Next
+                        Application.ExitThread()
+                    End Sub)
+        uiThread.Join()
+    End Sub
+
     Private ReadOnly handling As New HashSet(Of Form)
+    Private ReadOnly shown As New HashSet(Of Form)
 
     Private Sub Tick(sender As Object, e As EventArgs)
         Dim modal As Form = Nothing, boxes = False
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse Not f.Modal OrElse handling.Contains(f) Then Continue For
+            shown.Add(f)
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Said.Add(f.Text & ": " & CStr(text?.GetValue(f)))
@@ -156,3 +176,17 @@ Public Module Ui
         Return Query(sql).Rows(0)(0)
     End Function
 End Module
+
+''' <summary>The tests share the one UI thread; it ends when they are done.</summary>
+<CollectionDefinition("UI")>
+Public Class UiCollection
+    Implements ICollectionFixture(Of UiThreadEnd)
+End Class
+
+Public Class UiThreadEnd
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Stop()
+    End Sub
+End Class
