@@ -432,6 +432,7 @@ Partial Class frmMainRenterel
         '
         Me.tlpMain.BackColor = System.Drawing.Color.Transparent
         Me.tlpMain.ColumnCount = 3
+        Me.tlpMain.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tlpMain.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.tlpMain.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.tlpMain.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
