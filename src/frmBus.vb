@@ -58,10 +58,11 @@ Public Class frmBus
     Private Sub btnLogo_Click(sender As Object, e As EventArgs) Handles btnLogo.Click
         Ofd.Title = "בחר לוגו"
         Ofd.Filter = "jpeg(*.jpg)|*.jpg|bmp(*.bmp)|*.bmp|gif(*.gif)|*.gif|png(*.png)|*.png"
-        Ofd.ShowDialog()
-        If String.IsNullOrEmpty(Ofd.FileName) Then Exit Sub
+        If Ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
         Logo = IO.Path.GetFileName(Ofd.FileName)
-        IO.File.Copy(Ofd.FileName, App_Path() & "Pics/" & Logo, True)
+        ' A logo already in Pics is not copied onto itself.
+        Dim fDir As String = New IO.FileInfo(Ofd.FileName).DirectoryName
+        If fDir <> App_Path() & "Pics" Then IO.File.Copy(Ofd.FileName, App_Path() & "Pics/" & Logo, True)
         picLogo.Load(App_Path() & "Pics/" & Logo)
     End Sub
 

@@ -177,6 +177,11 @@ Public Class frmPgishotList
 
 
         Next
+        ' The grid made its first row current before its cells were filled: entering it anew loads its details.
+        If MaxRows > 0 Then
+            dtgPgishot.CurrentCell = Nothing
+            dtgPgishot.CurrentCell = dtgPgishot.Rows(0).Cells(1)
+        End If
         Cursor = Cursors.Default
     End Sub
 
@@ -358,8 +363,7 @@ Public Class frmPgishotList
             daDE.Fill(dsDE, "MechakPgisha")
             MsgBox("המחיקה בוצעה בהצלחה", vbInformation, "מחיקה")
             ' If this removes the last meeting, the reload shows the no-meetings message and opens
-            ' frmPgishot. The edit fields keep the deleted meeting's values until another cell is
-            ' entered.
+            ' frmPgishot.
             LoadPgishotList()
             Peilut = Peilut & "מחק פגישה קיימת" & Now() & vbNewLine
         End If

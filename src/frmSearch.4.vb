@@ -9,6 +9,7 @@ Partial Public Class frmSearch
         con.ConnectionString = DbProvider & DbSource
         ' The closing notice shows only while the window closes; it opens again without it.
         lblClosing.Visible = False
+        chkZihuy.Checked = ManuyZihuy
         HatzegYomDate()
         HagadarotTefasim()
         KamutTizkorotLoButzuo()
@@ -155,9 +156,9 @@ Partial Public Class frmSearch
     End Sub
 
     ''' <summary>
-    ''' The subscribers of the chosen gender ("לא משנה" takes every gender), aged Megil to AdGil, that meet
-    ''' the criteria pieces that the grids' CellEnter handlers build. Columns: 0 age, 1 ManuyId, 2 first
-    ''' name, 3 last name. The first subscriber becomes the current row.
+    ''' The subscribers of the chosen gender, aged Megil to AdGil, that meet the criteria pieces that the
+    ''' grids' CellEnter handlers build. Columns: 0 age, 1 ManuyId, 2 first name, 3 last name (shown only
+    ''' with the identifying details). The first subscriber becomes the current row.
     ''' </summary>
     Private Sub LoadManuy()
         If KnisaRishonaLeSearch = 1 Then Exit Sub
@@ -167,12 +168,11 @@ Partial Public Class frmSearch
             & "WHERE tblManuy.MishpachtiId = tblMishpachti.MishpachtiId AND tblManuy.MotzaId = tblMotza.MotzaId " _
             & "AND tblManuy.SafaId = tblSafa.SafaId AND tblManuy.DatId = tblDat.DatId " _
             & "AND tblManuy.HaskalaId = tblHaskala.HaskalaId AND tblManuy.GufId = tblGuf.GufId " _
-            & "AND (tblManuy.GenderId = ? OR ? = 1) AND (tblManuy.Gil BETWEEN ? AND ?) " _
+            & "AND tblManuy.GenderId = ? AND (tblManuy.Gil BETWEEN ? AND ?) " _
             & "AND " & MishpachtiNameChoose & "AND " & MotzaNameChoose & "AND " & SafaNameChoose _
             & "AND " & DatNameChoose & "AND " & HaskalaNameChoose & "AND " & GufNameChoose _
             & "ORDER BY tblManuy.Fname"
         daMN = New OleDb.OleDbDataAdapter(sqlMN, con)
-        daMN.SelectCommand.Parameters.AddWithValue("@GenderId", GenderIdChoose)
         daMN.SelectCommand.Parameters.AddWithValue("@GenderId", GenderIdChoose)
         daMN.SelectCommand.Parameters.AddWithValue("@Megil", Megil)
         daMN.SelectCommand.Parameters.AddWithValue("@AdGil", AdGil)
@@ -183,6 +183,7 @@ Partial Public Class frmSearch
             .Columns(1).Visible = False
             .Columns(2).HeaderText = "שם פרטי"
             .Columns(3).HeaderText = "שם משפחה"
+            .Columns(3).Visible = ManuyZihuy
             If .Rows.Count > 0 Then
                 .CurrentCell = Nothing
                 .CurrentCell = .Rows(0).Cells(2)

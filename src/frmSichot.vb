@@ -7,7 +7,7 @@ Public Class frmSichot
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents dtgSichot As New DataGridView With {.Dock = DockStyle.Top, .Height = 300, .ReadOnly = True, .AllowUserToAddRows = False, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
-    Friend WithEvents txtSdate As New TextBox With {.Location = New Point(20, 320), .Width = 100}
+    Friend WithEvents txtSdate As New DateTimePicker With {.Location = New Point(20, 320), .Width = 100, .Format = DateTimePickerFormat.Custom, .CustomFormat = "dd/MM/yyyy"}
     Friend WithEvents txtStime As New TextBox With {.Location = New Point(130, 320), .Width = 60}
     Friend WithEvents txtSicha As New TextBox With {.Location = New Point(20, 350), .Size = New Size(500, 80), .Multiline = True}
     Friend WithEvents btnSave As New Button With {.Text = "הוסף שיחה", .Location = New Point(20, 440), .Size = New Size(150, 35)}
@@ -50,7 +50,7 @@ Public Class frmSichot
     End Sub
 
     Private Sub NakeTofes()
-        txtSdate.Text = Format(Today.Date, "dd/MM/yyyy")
+        txtSdate.Value = Today.Date
         txtStime.Text = Format(Now, "HH:mm")
         txtSicha.Text = ""
     End Sub

@@ -12,12 +12,13 @@ Public Class EmailTests
             Return True
         End Function)
 
-    ''' <summary>Starts the program, chooses the subscriber in the search window and runs the check in the e-mail form.</summary>
-    Private Function InEmail(manuyRow As Integer, check As Action(Of frmEmail)) As frmSearch
+    ''' <summary>Chooses the first subscriber of a gender (row 0 גבר, 1 אשה) in the search window and runs the check in the e-mail form.</summary>
+    Private Function InEmail(genderRow As Integer, check As Action(Of frmEmail)) As frmSearch
         Dim s = SearchWindow()
         Run(Sub()
                 If Not s.Visible Then s.Show()
-                s.dtgManuyList.CurrentCell = s.dtgManuyList.Rows(manuyRow).Cells(2)
+                s.dtgGender.CurrentCell = s.dtgGender.Rows(genderRow).Cells(1)
+                s.dtgManuyList.CurrentCell = s.dtgManuyList.Rows(0).Cells(2)
             End Sub)
         Expect(Of frmEmail)(check)
         Run(Sub() s.btnEmail.PerformClick())

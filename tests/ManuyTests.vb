@@ -48,15 +48,15 @@ Public Class ManuyTests
     Public Sub NewCardFillsItsListsShowsTheGenderPictureAndTheAge()
         FreshDb()
         InNewCard(Sub(c)
-                      Assert.Equal(3, c.dtgGender.Rows.Count)
+                      Assert.Equal(2, c.dtgGender.Rows.Count)
                       Assert.Equal(3, c.dtgMishpachti.Rows.Count)
                       Assert.Equal(3, c.dtgEyes.Rows.Count)
                       Assert.Equal(4, c.cmbCity.Items.Count)
                       Assert.Equal("אשדוד", c.cmbCity.Text)
-                      c.dtgGender.CurrentCell = c.dtgGender.Rows(1).Cells(1)
+                      c.dtgGender.CurrentCell = c.dtgGender.Rows(0).Cells(1)
                       Assert.Equal(MalePic, c.picMain.ImageLocation)
                       Assert.Equal(MalePic, c.pic10.ImageLocation)
-                      c.dtgGender.CurrentCell = c.dtgGender.Rows(2).Cells(1)
+                      c.dtgGender.CurrentCell = c.dtgGender.Rows(1).Cells(1)
                       Assert.Equal(FemalePic, c.pic5.ImageLocation)
                       c.txtBdate.Text = "01/01/1990"
                       Assert.Equal(CStr(Today.Year - 1990), c.txtGil.Text)
@@ -74,14 +74,14 @@ Public Class ManuyTests
                       c.txtFname.Text = "אבי" : c.txtLname.Text = "לוי"
                       c.btnSave.PerformClick()
                       Assert.Contains("לא צוין תאריך לידה", TakeSaid())
-                      c.dtgGender.CurrentCell = c.dtgGender.Rows(1).Cells(1)
+                      c.dtgGender.CurrentCell = c.dtgGender.Rows(0).Cells(1)
                       c.dtgDat.CurrentCell = c.dtgDat.Rows(2).Cells(1)
                       c.txtBdate.Text = "01/01/1990"
                       ChoosePic(c, c.btnPicMain, one)
                       c.btnSave.PerformClick()
                       Assert.Contains("שמירת מנוי חדש בוצעה בהצלחה", TakeSaid())
                       c.txtFname.Text = "בתיה" : c.txtLname.Text = "כץ"
-                      c.dtgGender.CurrentCell = c.dtgGender.Rows(2).Cells(1)
+                      c.dtgGender.CurrentCell = c.dtgGender.Rows(1).Cells(1)
                       c.txtBdate.Text = "01/01/1995"
                       ChoosePic(c, c.btnPicMain, one)
                       ChoosePic(c, c.btnPic10, two)
@@ -159,7 +159,7 @@ Public Class ManuyTests
     Public Sub ClickingAPictureShowsItLarge()
         FreshDb()
         InNewCard(Sub(c)
-                      c.dtgGender.CurrentCell = c.dtgGender.Rows(1).Cells(1)
+                      c.dtgGender.CurrentCell = c.dtgGender.Rows(0).Cells(1)
                       Dim big As Image = Nothing
                       Expect(Of frmPicSingle)(Sub(m) big = m.picMain.Image)
                       Click(c.pic3)

@@ -1,6 +1,6 @@
 ''' <summary>Subscribers laid straight into the database for the tests that need some.</summary>
 Public Module Manuyim
-    ''' <summary>Adds a subscriber; the ids are those of the lookup lists (1 is "לא משנה").</summary>
+    ''' <summary>Adds a subscriber; the ids are those of the lookup lists (1 is "לא משנה"; gender 2 is גבר, 3 אשה).</summary>
     Public Function AddManuy(fname As String, lname As String, genderId As Integer, gil As Integer,
                              Optional mishpachtiId As Integer = 2, Optional datId As Integer = 2,
                              Optional picMain As String = Nothing, Optional email As String = "") As Integer

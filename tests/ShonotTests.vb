@@ -4,13 +4,30 @@ Imports Renterel
 <Collection("UI")>
 Public Class ShonotTests
 
+    Private Function Png(name As String, size As Size) As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        Using b As New Bitmap(size.Width, size.Height)
+            b.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        Return file
+    End Function
+
+    ''' <summary>Presses "בחר לוגו" and types the file into its file dialog and presses Open, or cancels where the file is Nothing.</summary>
+    Private Sub ChooseLogo(b As frmBus, file As String)
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim ofd = GetType(frmBus).GetField("Ofd", flags).GetValue(b)
+        ExpectAny(Sub(d)
+                      If file Is Nothing Then Return
+                      CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(ofd), ComboBox).Text = file
+                      CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(ofd), Button).PerformClick()
+                  End Sub)
+        b.btnLogo.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub BusinessDetailsAreStoredAndShownOnTheMainWindow()
         FreshDb()
-        Dim logo = IO.Path.Combine(IO.Path.GetTempPath(), "logo-office.png")
-        Using b As New Bitmap(120, 60)
-            b.Save(logo, Imaging.ImageFormat.Png)
-        End Using
+        Dim logo = Png("logo-office.png", New Size(120, 60))
         Dim main = Start()
         For Each shem In {"משרד שידוכים", "זוג מושלם"}
             Expect(Of frmBus)(Sub(b)
@@ -19,9 +36,7 @@ Public Class ShonotTests
                                   b.txtEir.Text = "אשדוד"
                                   b.txtTel.Text = "08-5550000"
                                   b.txtEmail.Text = "office@example.com"
-                                  Dim ofd = CType(GetType(frmBus).GetField("Ofd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b), OpenFileDialog)
-                                  ExpectAny(Sub(d) ofd.FileName = logo)
-                                  b.btnLogo.PerformClick()
+                                  ChooseLogo(b, logo)
                                   b.btnSave.PerformClick()
                               End Sub)
             Run(Sub() main.btnEsek.PerformClick())
@@ -29,7 +44,19 @@ Public Class ShonotTests
         Next
         Dim r = Query("SELECT * FROM tblBus").Rows(0)
         Assert.Equal("זוג מושלם", r("Shem")) : Assert.Equal("logo-office.png", r("Logo"))
-        Assert.True(IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & "Pics/logo-office.png"))
+        Dim stored = AppDomain.CurrentDomain.BaseDirectory & "Pics/logo-office.png"
+        Assert.True(IO.File.Exists(stored))
+        ' A logo chosen and left unsaved, then a cancelled choice, then the stored logo chosen from Pics itself.
+        Expect(Of frmBus)(Sub(b) ChooseLogo(b, Png("logo-other.png", New Size(30, 30))))
+        Run(Sub() main.btnEsek.PerformClick())
+        For Each chosen In {Nothing, stored}
+            Expect(Of frmBus)(Sub(b)
+                                  ChooseLogo(b, chosen)
+                                  b.btnSave.PerformClick()
+                              End Sub)
+            Run(Sub() main.btnEsek.PerformClick())
+            Assert.Equal("logo-office.png", Scalar("SELECT Logo FROM tblBus"))
+        Next
         main = Start()
         Run(Sub()
                 Assert.Equal("זוג מושלם", main.lblShem.Text)

@@ -35,7 +35,7 @@ CREATE TABLE tblPgishot (PgishaId INTEGER PRIMARY KEY AUTOINCREMENT, Pdate DATET
 CREATE TABLE tblSichot (SichaId INTEGER PRIMARY KEY AUTOINCREMENT, ManuyId INTEGER, Sdate DATETIME, Stime DATETIME,
   Sicha TEXT);
 
-INSERT INTO tblGender (GenderId, Gender) VALUES (1, 'לא משנה'), (2, 'גבר'), (3, 'אשה');
+INSERT INTO tblGender (GenderId, Gender) VALUES (2, 'גבר'), (3, 'אשה');
 INSERT INTO tblMishpachti (Mishpachti) VALUES ('לא משנה'), ('רווק/ה'), ('גרוש/ה'), ('אלמן/ה');
 INSERT INTO tblMotza (Motza) VALUES ('לא משנה'), ('אשכנזי'), ('ספרדי'), ('תימני');
 INSERT INTO tblSafa (Safa) VALUES ('לא משנה'), ('עברית'), ('אנגלית'), ('רוסית');
