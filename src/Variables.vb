@@ -91,4 +91,18 @@ Module Variables
         NoPic = App_Path() & "Pics/NoPic.jpg"
     End Sub
 
+    ''' <summary>
+    ''' A copy of the picture at Nativ for a list's row, so that its file is not held open. A missing
+    ''' or unreadable picture gives the placeholder Chalufa instead.
+    ''' </summary>
+    Public Function TmunaLeReshima(ByVal Nativ As String, ByVal Chalufa As String) As Image
+        Try
+            Using Tmuna As Image = Image.FromFile(Nativ)
+                Return New Bitmap(Tmuna)
+            End Using
+        Catch ex As Exception
+            Return Image.FromFile(Chalufa)
+        End Try
+    End Function
+
 End Module

@@ -47,7 +47,7 @@ Partial Class frmDochPrint
         ReportDataSource1.Name = "dsReport_dtData"
         ReportDataSource1.Value = Me.dtDataBindingSource
         Me.rpvShaot.LocalReport.DataSources.Add(ReportDataSource1)
-        Me.rpvShaot.LocalReport.ReportEmbeddedResource = "ShaotAvoda.rptShaot.rdlc"
+        Me.rpvShaot.LocalReport.ReportEmbeddedResource = "Renterel.rptShaot.rdlc"
         Me.rpvShaot.Location = New System.Drawing.Point(12, 12)
         Me.rpvShaot.Name = "rpvShaot"
         Me.rpvShaot.Size = New System.Drawing.Size(192, 116)

@@ -114,27 +114,28 @@ Public Class frmEmail
         ' label next to the box.
         Dim fromAddress As String = txtSenderEmail.Text & "@gmail.com"
 
-        ' Recipients are separated by commas. Each piece is added to To exactly as typed.
-        Dim toAdress() As String = txtTo.Text.Split(",")
-
-        message.Subject = txtSubject.Text
-
-        For i As Byte = 0 To toAdress.Length - 1
-            message.To.Add(toAdress(i))
-        Next
-
-        message.From = New System.Net.Mail.MailAddress(fromAddress, fromAddress, System.Text.Encoding.UTF8)
-        message.Body = txtMessage.Text
-
-
-        ' An empty path means no attachment.
-        If String.IsNullOrEmpty(txtAttach.Text) Then
-        Else
-            Dim Attachments As New System.Net.Mail.Attachment(txtAttach.Text)
-            message.Attachments.Add(Attachments)
-        End If
-
+        ' A malformed recipient or a missing attachment throws here, and the Catch below shows it.
         Try
+            ' Recipients are separated by commas. Each piece is added to To exactly as typed.
+            Dim toAdress() As String = txtTo.Text.Split(",")
+
+            message.Subject = txtSubject.Text
+
+            For i As Byte = 0 To toAdress.Length - 1
+                message.To.Add(toAdress(i))
+            Next
+
+            message.From = New System.Net.Mail.MailAddress(fromAddress, fromAddress, System.Text.Encoding.UTF8)
+            message.Body = txtMessage.Text
+
+
+            ' An empty path means no attachment.
+            If String.IsNullOrEmpty(txtAttach.Text) Then
+            Else
+                Dim Attachments As New System.Net.Mail.Attachment(txtAttach.Text)
+                message.Attachments.Add(Attachments)
+            End If
+
             smtp.EnableSsl = True
 
             smtp.Credentials = New System.Net.NetworkCredential( _
@@ -162,6 +163,9 @@ Public Class frmEmail
         Catch ex As Exception
             Cursor.Current = Cursors.Default
             MsgBox(ex.ToString)
+        Finally
+            ' Disposing the message closes the attached file too.
+            message.Dispose()
         End Try
 
 
@@ -308,6 +312,8 @@ Public Class frmEmail
         MerkazHodaa &= "ונשתמע בקרוב" & vbCrLf
         MerkazHodaa &= vbCrLf
         MerkazHodaa &= ""
+        ' The closing names the business's address, where the filled details are sent back.
+        HodatSyum = UserEmail & vbCrLf
 
         txtMessage.Text = MerkazHodaa & HodatSyum
     End Sub

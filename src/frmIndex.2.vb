@@ -274,43 +274,46 @@ Partial Public Class frmIndex
         ' The connection is opened by hand, and Fill and Update leave an open connection open.
         ' Every early exit below must close it again.
         con.Open()
+        Try
+            ' This sets NatunKaful from txtDat, so it must be read right after the call, before
+            ' another duplicate check overwrites it.
+            BdokKfilutDat() 'בדיקת כפילות דת
 
-        ' This sets NatunKaful from txtDat, so it must be read right after the call, before
-        ' another duplicate check overwrites it.
-        BdokKfilutDat() 'בדיקת כפילות דת
+            If NatunKaful = 1 Then
 
-        If NatunKaful = 1 Then
+                MsgBox("זיקה לדת זה כבר קיים, נסה שם אחר", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+                con.Close()
+                txtDat.Focus()
+                Exit Sub
 
-            MsgBox("זיקה לדת זה כבר קיים, נסה שם אחר", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+            End If
+
+            ' Clear empties every table in dsDT, including the grid's "DatList", so the grid stays
+            ' blank until LoadDat runs below.
+            dsDT.Clear()
+            sqlDT = "SELECT DatId,Dat FROM tblDat"
+            daDT = New OleDbDataAdapter(sqlDT, con)
+            daDT.Fill(dsDT, "DatChadash")
+            ' Created after Fill and before Update, so daDT gets an INSERT built from its SELECT. Only
+            ' the adapter reference matters; cmd itself is never read.
+            Dim cmd = New OleDbCommandBuilder(daDT)
+            Dim r As DataRow
+            ' Only Dat is set on the new row; DatId is left unset in it.
+            r = dsDT.Tables("DatChadash").NewRow
+            r("Dat") = txtDat.Text
+            dsDT.Tables("DatChadash").Rows.Add(r)
+            daDT.Update(dsDT, "DatChadash")
+
             con.Close()
-            txtDat.Focus()
-            Exit Sub
-
-        End If
-
-        ' Clear empties every table in dsDT, including the grid's "DatList", so the grid stays
-        ' blank until LoadDat runs below.
-        dsDT.Clear()
-        sqlDT = "SELECT DatId,Dat FROM tblDat"
-        daDT = New OleDbDataAdapter(sqlDT, con)
-        daDT.Fill(dsDT, "DatChadash")
-        ' Created after Fill and before Update, so daDT gets an INSERT built from its SELECT. Only
-        ' the adapter reference matters; cmd itself is never read.
-        Dim cmd = New OleDbCommandBuilder(daDT)
-        Dim r As DataRow
-        ' Only Dat is set on the new row; DatId is left unset in it.
-        r = dsDT.Tables("DatChadash").NewRow
-        r("Dat") = txtDat.Text
-        dsDT.Tables("DatChadash").Rows.Add(r)
-        daDT.Update(dsDT, "DatChadash")
-
-        con.Close()
-        ' This is set only after Update returns, so a failed insert never marks a change.
-        YeshShinuy = 1 ' שינינו ולכן כדאי להריץ את העלאת הנתונים
-        ' The reload comes after Close because LoadDat's Fill opens and closes the connection on
-        ' its own.
-        LoadDat()
-        MsgBox("הוספת זיקה לדת חדשה בוצעה בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
+            ' This is set only after Update returns, so a failed insert never marks a change.
+            YeshShinuy = 1 ' שינינו ולכן כדאי להריץ את העלאת הנתונים
+            ' The reload comes after Close because LoadDat's Fill opens and closes the connection on
+            ' its own.
+            LoadDat()
+            MsgBox("הוספת זיקה לדת חדשה בוצעה בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
+        Finally
+            con.Close()
+        End Try
 
 
     End Sub
@@ -501,26 +504,29 @@ Partial Public Class frmIndex
         End If
 
         con.Open()
+        Try
+            ' The id is joined into the text, as in the delete, so the grid selection must have set
+            ' DatIdChoose first.
+            sqlDT = "SELECT DatId,Dat FROM tblDat WHERE DatId = " & DatIdChoose
+            daDT = New OleDbDataAdapter(sqlDT, con)
 
-        ' The id is joined into the text, as in the delete, so the grid selection must have set
-        ' DatIdChoose first.
-        sqlDT = "SELECT DatId,Dat FROM tblDat WHERE DatId = " & DatIdChoose
-        daDT = New OleDbDataAdapter(sqlDT, con)
+            ' dsDT is not cleared here, so Rows(0) relies on the previous LoadDat having emptied the
+            ' dataset. The selected DatId must still exist, or Rows(0) throws.
+            daDT.Fill(dsDT, "DatIdkun")
+            ' The builder must exist before Update so the adapter gets an UPDATE generated from the
+            ' SELECT. That SELECT must keep DatId, the key the generated WHERE clause uses.
+            Dim cmd = New OleDbCommandBuilder(daDT)
 
-        ' dsDT is not cleared here, so Rows(0) relies on the previous LoadDat having emptied the
-        ' dataset. The selected DatId must still exist, or Rows(0) throws.
-        daDT.Fill(dsDT, "DatIdkun")
-        ' The builder must exist before Update so the adapter gets an UPDATE generated from the
-        ' SELECT. That SELECT must keep DatId, the key the generated WHERE clause uses.
-        Dim cmd = New OleDbCommandBuilder(daDT)
+            dsDT.Tables("DatIdkun").Rows(0).Item("Dat") = txtDat.Text
+            daDT.Update(dsDT, "DatIdkun")
 
-        dsDT.Tables("DatIdkun").Rows(0).Item("Dat") = txtDat.Text
-        daDT.Update(dsDT, "DatIdkun")
-
-        con.Close()
-        YeshShinuy = 1 ' שינינו ולכן כדאי להריץ את העלאת הנתונים
-        LoadDat()
-        MsgBox("פרטי זיקה לדת עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            con.Close()
+            YeshShinuy = 1 ' שינינו ולכן כדאי להריץ את העלאת הנתונים
+            LoadDat()
+            MsgBox("פרטי זיקה לדת עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+        Finally
+            con.Close()
+        End Try
 
 
     End Sub
@@ -542,60 +548,63 @@ Partial Public Class frmIndex
         End If
 
         con.Open()
+        Try
+            ds.Clear()
+            ' Deleting is blocked while any tblManuy row still points at this DatId. A single match is
+            ' enough.
+            sql = "SELECT DatId FROM tblManuy WHERE DatId = " & DatIdChoose
+            da = New OleDbDataAdapter(sql, con)
+            da.Fill(ds, "DatCheck")
+            MaxRows = ds.Tables("DatCheck").Rows.Count
+            If MaxRows > 0 Then
+                MsgBox("מאפיין זה נמצא בשימוש ולא ניתן למחוק אותו", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+                con.Close()
+                txtDat.Focus()
+                Exit Sub
+            End If
 
-        ds.Clear()
-        ' Deleting is blocked while any tblManuy row still points at this DatId. A single match is
-        ' enough.
-        sql = "SELECT DatId FROM tblManuy WHERE DatId = " & DatIdChoose
-        da = New OleDbDataAdapter(sql, con)
-        da.Fill(ds, "DatCheck")
-        MaxRows = ds.Tables("DatCheck").Rows.Count
-        If MaxRows > 0 Then
-            MsgBox("מאפיין זה נמצא בשימוש ולא ניתן למחוק אותו", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+            Dim msg As String
+            msg = ""
+            msg = msg & vbNewLine
+            msg = msg & "פעולה זו תבצע מחיקה של" & vbNewLine
+            msg = msg & "זיקה לדת: " & DatNameChoose & vbNewLine
+            msg = msg & vbNewLine
+            msg = msg & "האם לבצע פעולה זו" & vbNewLine
+            msg = msg & vbNewLine
+
+            Dim retMsg As Long
+            retMsg = MsgBox(msg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+
+            ' The delete runs only on an explicit Yes. Any other answer closes the connection and
+            ' leaves.
+            If retMsg = vbYes Then
+
+                dsDT.Clear()
+                ' DatIdChoose is joined straight into the SQL text, so it must be the id read from the
+                ' grid's hidden column.
+                sqlDT = "DELETE FROM tblDat WHERE DatId = " & DatIdChoose
+                daDT = New OleDbDataAdapter(sqlDT, con)
+                ' The DELETE runs through Fill, which executes the command text; it returns no rows,
+                ' so "MechakDat" stays empty and exists only so Fill has a target table.
+                daDT.Fill(dsDT, "MechakDat")
+
+            Else
+
+                con.Close()
+                MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
+                Exit Sub
+
+            End If
+
+            ' This is reached only after the Yes branch, so the success message always follows a real
+            ' delete.
             con.Close()
-            txtDat.Focus()
-            Exit Sub
-        End If
-
-        Dim msg As String
-        msg = ""
-        msg = msg & vbNewLine
-        msg = msg & "פעולה זו תבצע מחיקה של" & vbNewLine
-        msg = msg & "זיקה לדת: " & DatNameChoose & vbNewLine
-        msg = msg & vbNewLine
-        msg = msg & "האם לבצע פעולה זו" & vbNewLine
-        msg = msg & vbNewLine
-
-        Dim retMsg As Long
-        retMsg = MsgBox(msg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
-
-        ' The delete runs only on an explicit Yes. Any other answer closes the connection and
-        ' leaves.
-        If retMsg = vbYes Then
-
-            dsDT.Clear()
-            ' DatIdChoose is joined straight into the SQL text, so it must be the id read from the
-            ' grid's hidden column.
-            sqlDT = "DELETE FROM tblDat WHERE DatId = " & DatIdChoose
-            daDT = New OleDbDataAdapter(sqlDT, con)
-            ' The DELETE runs through Fill, which executes the command text; it returns no rows,
-            ' so "MechakDat" stays empty and exists only so Fill has a target table.
-            daDT.Fill(dsDT, "MechakDat")
-
-        Else
-
+            MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
+            YeshShinuy = 1 'שינינו ולכן כדאי להריץ את העלאת הנתונים
+            LoadDat()
+        Finally
             con.Close()
-            MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
-            Exit Sub
-
-        End If
-
-        ' This is reached only after the Yes branch, so the success message always follows a real
-        ' delete.
-        con.Close()
-        MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
-        YeshShinuy = 1 'שינינו ולכן כדאי להריץ את העלאת הנתונים
-        LoadDat()
+        End Try
     End Sub
 #End Region
 
@@ -638,35 +647,38 @@ Partial Public Class frmIndex
 
         ' Opened by hand, so the duplicate exit below must close it, as the success path does.
         con.Open()
+        Try
+            BdokKfilutMotza() 'בדיקת כפילות מוצא
 
-        BdokKfilutMotza() 'בדיקת כפילות מוצא
+            If NatunKaful = 1 Then
 
-        If NatunKaful = 1 Then
+                MsgBox("מוצא זה כבר קיים, נסה שם אחר", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+                con.Close()
+                txtMotza.Focus()
+                Exit Sub
 
-            MsgBox("מוצא זה כבר קיים, נסה שם אחר", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+            End If
+
+            ' This clears "MotzaList" too, so the grid is empty until LoadMotza reloads it.
+            dsMT.Clear()
+            sqlMT = "SELECT MotzaId,Motza FROM tblMotza"
+            daMT = New OleDbDataAdapter(sqlMT, con)
+            daMT.Fill(dsMT, "MotzaChadash")
+            ' This must come before Update so daMT has an INSERT; only Motza is set on the new row.
+            Dim cmd = New OleDbCommandBuilder(daMT)
+            Dim r As DataRow
+            r = dsMT.Tables("MotzaChadash").NewRow
+            r("Motza") = txtMotza.Text
+            dsMT.Tables("MotzaChadash").Rows.Add(r)
+            daMT.Update(dsMT, "MotzaChadash")
+
             con.Close()
-            txtMotza.Focus()
-            Exit Sub
-
-        End If
-
-        ' This clears "MotzaList" too, so the grid is empty until LoadMotza reloads it.
-        dsMT.Clear()
-        sqlMT = "SELECT MotzaId,Motza FROM tblMotza"
-        daMT = New OleDbDataAdapter(sqlMT, con)
-        daMT.Fill(dsMT, "MotzaChadash")
-        ' This must come before Update so daMT has an INSERT; only Motza is set on the new row.
-        Dim cmd = New OleDbCommandBuilder(daMT)
-        Dim r As DataRow
-        r = dsMT.Tables("MotzaChadash").NewRow
-        r("Motza") = txtMotza.Text
-        dsMT.Tables("MotzaChadash").Rows.Add(r)
-        daMT.Update(dsMT, "MotzaChadash")
-
-        con.Close()
-        YeshShinuy = 1 ' שינינו ולכן כדאי להריץ את העלאת הנתונים
-        LoadMotza()
-        MsgBox("הוספת מוצא חדש בוצעה בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
+            YeshShinuy = 1 ' שינינו ולכן כדאי להריץ את העלאת הנתונים
+            LoadMotza()
+            MsgBox("הוספת מוצא חדש בוצעה בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
+        Finally
+            con.Close()
+        End Try
 
 
     End Sub

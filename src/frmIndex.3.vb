@@ -20,26 +20,30 @@ Partial Public Class frmIndex
             txtMotza.Focus()
         Else
             con.Open()
-            sqlMT = "SELECT MotzaId,Motza FROM tblMotza WHERE MotzaId = ?"
-            daMT = New OleDbDataAdapter(sqlMT, con)
-            ' OLE DB binds "?" placeholders by position, not by name. The parameter name is only a
-            ' label, so the order of AddWithValue calls must match the order of the placeholders.
-            daMT.SelectCommand.Parameters.AddWithValue("@MotzaId", MotzaIdChoose)
-            daMT.Fill(dsMT, "MotzaIdkun")
-            ' The builder writes the UPDATE from this SELECT. It needs the key column in the
-            ' select list, and it must exist before Update is called.
-            Dim CmdMT = New OleDbCommandBuilder(daMT)
-            ' This assumes the id matched a row. MotzaIdChoose keeps its default of 0 until a row
-            ' has been chosen, and Rows(0) has nothing to read if no row comes back.
-            dsMT.Tables("MotzaIdkun").Rows(0).Item("Motza") = txtMotza.Text
-            daMT.Update(dsMT, "MotzaIdkun")
-            con.Close()
-            ' Set only after the change is saved and the connection is closed. The cancel and
-            ' refusal paths never set it.
-            YeshShinuy = 1 'on
-            ' The list is reloaded after the save so the grid shows the new name.
-            LoadMotza()
-            MsgBox("פרטי מוצא עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            Try
+                sqlMT = "SELECT MotzaId,Motza FROM tblMotza WHERE MotzaId = ?"
+                daMT = New OleDbDataAdapter(sqlMT, con)
+                ' OLE DB binds "?" placeholders by position, not by name. The parameter name is only a
+                ' label, so the order of AddWithValue calls must match the order of the placeholders.
+                daMT.SelectCommand.Parameters.AddWithValue("@MotzaId", MotzaIdChoose)
+                daMT.Fill(dsMT, "MotzaIdkun")
+                ' The builder writes the UPDATE from this SELECT. It needs the key column in the
+                ' select list, and it must exist before Update is called.
+                Dim CmdMT = New OleDbCommandBuilder(daMT)
+                ' This assumes the id matched a row. MotzaIdChoose keeps its default of 0 until a row
+                ' has been chosen, and Rows(0) has nothing to read if no row comes back.
+                dsMT.Tables("MotzaIdkun").Rows(0).Item("Motza") = txtMotza.Text
+                daMT.Update(dsMT, "MotzaIdkun")
+                con.Close()
+                ' Set only after the change is saved and the connection is closed. The cancel and
+                ' refusal paths never set it.
+                YeshShinuy = 1 'on
+                ' The list is reloaded after the save so the grid shows the new name.
+                LoadMotza()
+                MsgBox("פרטי מוצא עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
 
@@ -52,56 +56,60 @@ Partial Public Class frmIndex
         Else
             ' מבצע בדיקה שהמאפיין אינו בשימוש לפני המחיקה
             con.Open()
-            ' Clears every table in ds so an earlier in-use check cannot add to this count.
-            ds.Clear()
-            sql = "SELECT MotzaId FROM tblManuy WHERE MotzaId = ?"
-            da = New OleDbDataAdapter(sql, con)
-            da.SelectCommand.Parameters.AddWithValue("@MotzaId", MotzaIdChoose)
-            da.Fill(ds, "MotzaCheck")
-            ' Any client row in tblManuy that uses this id blocks the delete. ds.Clear above
-            ' empties earlier check tables, so this count covers this query only.
-            MaxRows = ds.Tables("MotzaCheck").Rows.Count    'Make sure the row in the table is more then zero
-            If MaxRows > 0 Then
-                MsgBox("מאפיין זה נמצא בשימוש ולא ניתן למחוק אותו", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
-                con.Close()
-                txtMotza.Focus()
-            Else
-                Dim Tashuva As String
-                ' Holds the MsgBox result as a number so it can be compared with vbYes.
-                Dim Mechak As Long
-                Tashuva = ""
-                Tashuva = Tashuva & vbCrLf
-                Tashuva = Tashuva & "פעולה זו תבצע מחיקה של" & vbCrLf
-                ' The confirmation shows the name taken from the grid, not the typed text, so it
-                ' names the record the id points to.
-                Tashuva = Tashuva & "מוצא: " & MotzaNameChoose & vbCrLf
-                Tashuva = Tashuva & vbCrLf
-                Tashuva = Tashuva & "האם לבצע פעולה זו" & vbCrLf
-                Tashuva = Tashuva & vbCrLf
-                ' Any answer except Yes cancels the delete.
-                Mechak = MsgBox(Tashuva, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
-                If Mechak = vbYes Then
-                    dsMT.Clear()
-                    sqlMT = "DELETE FROM tblMotza WHERE MotzaId = ?"
-                    daMT = New OleDbDataAdapter(sqlMT, con)
-                    daMT.SelectCommand.Parameters.AddWithValue("@MotzaId", MotzaIdChoose)
-                    ' Fill runs the DELETE through the adapter's select command. No rows come
-                    ' back, so the table only names the call, and the record is gone once Fill
-                    ' returns.
-                    daMT.Fill(dsMT, "MechakMotza")
-                Else
-                    ' The connection is closed before the message so it is not held open while the
-                    ' user reads it.
+            Try
+                ' Clears every table in ds so an earlier in-use check cannot add to this count.
+                ds.Clear()
+                sql = "SELECT MotzaId FROM tblManuy WHERE MotzaId = ?"
+                da = New OleDbDataAdapter(sql, con)
+                da.SelectCommand.Parameters.AddWithValue("@MotzaId", MotzaIdChoose)
+                da.Fill(ds, "MotzaCheck")
+                ' Any client row in tblManuy that uses this id blocks the delete. ds.Clear above
+                ' empties earlier check tables, so this count covers this query only.
+                MaxRows = ds.Tables("MotzaCheck").Rows.Count    'Make sure the row in the table is more then zero
+                If MaxRows > 0 Then
+                    MsgBox("מאפיין זה נמצא בשימוש ולא ניתן למחוק אותו", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
                     con.Close()
-                    MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
-                    Exit Sub
-                End If
+                    txtMotza.Focus()
+                Else
+                    Dim Tashuva As String
+                    ' Holds the MsgBox result as a number so it can be compared with vbYes.
+                    Dim Mechak As Long
+                    Tashuva = ""
+                    Tashuva = Tashuva & vbCrLf
+                    Tashuva = Tashuva & "פעולה זו תבצע מחיקה של" & vbCrLf
+                    ' The confirmation shows the name taken from the grid, not the typed text, so it
+                    ' names the record the id points to.
+                    Tashuva = Tashuva & "מוצא: " & MotzaNameChoose & vbCrLf
+                    Tashuva = Tashuva & vbCrLf
+                    Tashuva = Tashuva & "האם לבצע פעולה זו" & vbCrLf
+                    Tashuva = Tashuva & vbCrLf
+                    ' Any answer except Yes cancels the delete.
+                    Mechak = MsgBox(Tashuva, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+                    If Mechak = vbYes Then
+                        dsMT.Clear()
+                        sqlMT = "DELETE FROM tblMotza WHERE MotzaId = ?"
+                        daMT = New OleDbDataAdapter(sqlMT, con)
+                        daMT.SelectCommand.Parameters.AddWithValue("@MotzaId", MotzaIdChoose)
+                        ' Fill runs the DELETE through the adapter's select command. No rows come
+                        ' back, so the table only names the call, and the record is gone once Fill
+                        ' returns.
+                        daMT.Fill(dsMT, "MechakMotza")
+                    Else
+                        ' The connection is closed before the message so it is not held open while the
+                        ' user reads it.
+                        con.Close()
+                        MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
+                        Exit Sub
+                    End If
+                    con.Close()
+                    ' Reached only after Yes, because the cancel path leaves with Exit Sub.
+                    MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
+                    YeshShinuy = 1 'on
+                    LoadMotza()
+                End If ' end if bdikat mazcherim bshimush
+            Finally
                 con.Close()
-                ' Reached only after Yes, because the cancel path leaves with Exit Sub.
-                MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
-                YeshShinuy = 1 'on
-                LoadMotza()
-            End If ' end if bdikat mazcherim bshimush
+            End Try
         End If ' end if mchikat myofyan
     End Sub
 
@@ -130,34 +138,38 @@ Partial Public Class frmIndex
         Else
             'בדיקה האם השפה קיימת   
             con.Open()
-            ' The duplicate check runs while the connection is open. Its result is read only
-            ' through NatunKaful, where 1 means the name already exists.
-            BdokKfilutSafa()
-            If NatunKaful = 1 Then
-                MsgBox("שפה זו כבר קיימת, נסה שם אחר", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "כפילות")
-                ' Each path closes the connection before it leaves, because the next button click
-                ' opens it again.
+            Try
+                ' The duplicate check runs while the connection is open. Its result is read only
+                ' through NatunKaful, where 1 means the name already exists.
+                BdokKfilutSafa()
+                If NatunKaful = 1 Then
+                    MsgBox("שפה זו כבר קיימת, נסה שם אחר", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+                    ' Each path closes the connection before it leaves, because the next button click
+                    ' opens it again.
+                    con.Close()
+                    txtSafa.Focus()
+                Else
+                    ' The data set is emptied so the new table starts with fresh rows only.
+                    dsSF.Clear()
+                    ' The whole table is loaded so the builder has both columns for the INSERT. Only
+                    ' the new row is sent on Update, because the loaded rows are unchanged.
+                    sqlSF = "SELECT SafaId,Safa FROM tblSafa"
+                    daSF = New OleDbDataAdapter(sqlSF, con)
+                    daSF.Fill(dsSF, "SafaChadash")
+                    Dim cmd = New OleDbCommandBuilder(daSF)
+                    Dim nyaSF = dsSF.Tables("SafaChadash").NewRow
+                    ' Only the name is set. SafaId is left for the table to supply.
+                    nyaSF.Item("Safa") = txtSafa.Text
+                    dsSF.Tables("SafaChadash").Rows.Add(nyaSF)
+                    daSF.Update(dsSF, "SafaChadash")
+                    con.Close()
+                    YeshShinuy = 1 'on
+                    LoadSafa()
+                    MsgBox("הוספת שפה חדשה בוצעה בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
+                End If
+            Finally
                 con.Close()
-                txtSafa.Focus()
-            Else
-                ' The data set is emptied so the new table starts with fresh rows only.
-                dsSF.Clear()
-                ' The whole table is loaded so the builder has both columns for the INSERT. Only
-                ' the new row is sent on Update, because the loaded rows are unchanged.
-                sqlSF = "SELECT SafaId,Safa FROM tblSafa"
-                daSF = New OleDbDataAdapter(sqlSF, con)
-                daSF.Fill(dsSF, "SafaChadash")
-                Dim cmd = New OleDbCommandBuilder(daSF)
-                Dim nyaSF = dsSF.Tables("SafaChadash").NewRow
-                ' Only the name is set. SafaId is left for the table to supply.
-                nyaSF.Item("Safa") = txtSafa.Text
-                dsSF.Tables("SafaChadash").Rows.Add(nyaSF)
-                daSF.Update(dsSF, "SafaChadash")
-                con.Close()
-                YeshShinuy = 1 'on
-                LoadSafa()
-                MsgBox("הוספת שפה חדשה בוצעה בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
-            End If
+            End Try
         End If
     End Sub
 
@@ -169,20 +181,24 @@ Partial Public Class frmIndex
             txtSafa.Focus()
         Else
             con.Open()
-            sqlSF = "SELECT SafaId,Safa FROM tblSafa WHERE SafaId = ?"
-            daSF = New OleDbDataAdapter(sqlSF, con)
-            daSF.SelectCommand.Parameters.AddWithValue("@SafaId", SafaIdChoose)
-            ' The parameter must be added before Fill runs, or the placeholder has no value.
-            daSF.Fill(dsSF, "SafaIdkun")
-            Dim CmdSF = New OleDbCommandBuilder(daSF)
-            ' Assumes SafaIdChoose matched a row in tblSafa. It keeps its default of 0 until a
-            ' grid cell has been entered.
-            dsSF.Tables("SafaIdkun").Rows(0).Item("Safa") = txtSafa.Text
-            daSF.Update(dsSF, "SafaIdkun")
-            con.Close()
-            YeshShinuy = 1 'on
-            LoadSafa()
-            MsgBox("פרטי שפה עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            Try
+                sqlSF = "SELECT SafaId,Safa FROM tblSafa WHERE SafaId = ?"
+                daSF = New OleDbDataAdapter(sqlSF, con)
+                daSF.SelectCommand.Parameters.AddWithValue("@SafaId", SafaIdChoose)
+                ' The parameter must be added before Fill runs, or the placeholder has no value.
+                daSF.Fill(dsSF, "SafaIdkun")
+                Dim CmdSF = New OleDbCommandBuilder(daSF)
+                ' Assumes SafaIdChoose matched a row in tblSafa. It keeps its default of 0 until a
+                ' grid cell has been entered.
+                dsSF.Tables("SafaIdkun").Rows(0).Item("Safa") = txtSafa.Text
+                daSF.Update(dsSF, "SafaIdkun")
+                con.Close()
+                YeshShinuy = 1 'on
+                LoadSafa()
+                MsgBox("פרטי שפה עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
 
@@ -195,46 +211,50 @@ Partial Public Class frmIndex
         Else
             ' מבצע בדיקה שהמאפיין אינו בשימוש לפני המחיקה
             con.Open()
-            ds.Clear()
-            ' The same in-use rule as for origin: a language still used by a client in tblManuy
-            ' cannot be deleted.
-            sql = "SELECT SafaId FROM tblManuy WHERE SafaId = ?"
-            da = New OleDbDataAdapter(sql, con)
-            da.SelectCommand.Parameters.AddWithValue("@SafaId", SafaIdChoose)
-            da.Fill(ds, "SafaCheck")
-            MaxRows = ds.Tables("SafaCheck").Rows.Count    'Make sure the row in the table is more then zero
-            If MaxRows > 0 Then
-                MsgBox("מאפיין זה נמצא בשימוש ולא ניתן למחוק אותו", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
-                con.Close()
-                txtSafa.Focus()
-            Else
-                Dim Tashuva As String
-                Dim Mechak As Long
-                Tashuva = ""
-                Tashuva = Tashuva & vbCrLf
-                Tashuva = Tashuva & "פעולה זו תבצע מחיקה של" & vbCrLf
-                Tashuva = Tashuva & "שפה: " & SafaNameChoose & vbCrLf
-                Tashuva = Tashuva & vbCrLf
-                Tashuva = Tashuva & "האם לבצע פעולה זו" & vbCrLf
-                Tashuva = Tashuva & vbCrLf
-                Mechak = MsgBox(Tashuva, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
-                If Mechak = vbYes Then
-                    dsSF.Clear()
-                    sqlSF = "DELETE FROM tblSafa WHERE SafaId = ?"
-                    daSF = New OleDbDataAdapter(sqlSF, con)
-                    daSF.SelectCommand.Parameters.AddWithValue("@SafaId", SafaIdChoose)
-                    ' As with origin, Fill executes the DELETE and returns no rows.
-                    daSF.Fill(dsSF, "MechakSafa")
-                Else
+            Try
+                ds.Clear()
+                ' The same in-use rule as for origin: a language still used by a client in tblManuy
+                ' cannot be deleted.
+                sql = "SELECT SafaId FROM tblManuy WHERE SafaId = ?"
+                da = New OleDbDataAdapter(sql, con)
+                da.SelectCommand.Parameters.AddWithValue("@SafaId", SafaIdChoose)
+                da.Fill(ds, "SafaCheck")
+                MaxRows = ds.Tables("SafaCheck").Rows.Count    'Make sure the row in the table is more then zero
+                If MaxRows > 0 Then
+                    MsgBox("מאפיין זה נמצא בשימוש ולא ניתן למחוק אותו", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
                     con.Close()
-                    MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
-                    Exit Sub
-                End If
+                    txtSafa.Focus()
+                Else
+                    Dim Tashuva As String
+                    Dim Mechak As Long
+                    Tashuva = ""
+                    Tashuva = Tashuva & vbCrLf
+                    Tashuva = Tashuva & "פעולה זו תבצע מחיקה של" & vbCrLf
+                    Tashuva = Tashuva & "שפה: " & SafaNameChoose & vbCrLf
+                    Tashuva = Tashuva & vbCrLf
+                    Tashuva = Tashuva & "האם לבצע פעולה זו" & vbCrLf
+                    Tashuva = Tashuva & vbCrLf
+                    Mechak = MsgBox(Tashuva, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+                    If Mechak = vbYes Then
+                        dsSF.Clear()
+                        sqlSF = "DELETE FROM tblSafa WHERE SafaId = ?"
+                        daSF = New OleDbDataAdapter(sqlSF, con)
+                        daSF.SelectCommand.Parameters.AddWithValue("@SafaId", SafaIdChoose)
+                        ' As with origin, Fill executes the DELETE and returns no rows.
+                        daSF.Fill(dsSF, "MechakSafa")
+                    Else
+                        con.Close()
+                        MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
+                        Exit Sub
+                    End If
+                    con.Close()
+                    MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
+                    YeshShinuy = 1 'on
+                    LoadSafa()
+                End If ' end if bdikat mazcherim bshimush
+            Finally
                 con.Close()
-                MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
-                YeshShinuy = 1 'on
-                LoadSafa()
-            End If ' end if bdikat mazcherim bshimush
+            End Try
         End If ' end if mchikat myofyan
     End Sub
 
@@ -266,28 +286,32 @@ Partial Public Class frmIndex
         Else
             'בדיקה האם ההשכלה קיימת   
             con.Open()
-            ' Reads the result through NatunKaful, so the check must run before the flag is
-            ' tested.
-            BdokKfilutHaskala()
-            If NatunKaful = 1 Then
-                MsgBox("השכלה זו כבר קיימת, נסה שם אחר", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+            Try
+                ' Reads the result through NatunKaful, so the check must run before the flag is
+                ' tested.
+                BdokKfilutHaskala()
+                If NatunKaful = 1 Then
+                    MsgBox("השכלה זו כבר קיימת, נסה שם אחר", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+                    con.Close()
+                    txtHaskala.Focus()
+                Else
+                    dsHS.Clear()
+                    sqlHS = "SELECT HaskalaId,Haskala FROM tblHaskala"
+                    daHS = New OleDbDataAdapter(sqlHS, con)
+                    daHS.Fill(dsHS, "HaskalaChadash")
+                    Dim cmd = New OleDbCommandBuilder(daHS)
+                    Dim nyaHS = dsHS.Tables("HaskalaChadash").NewRow
+                    nyaHS.Item("Haskala") = txtHaskala.Text
+                    dsHS.Tables("HaskalaChadash").Rows.Add(nyaHS)
+                    daHS.Update(dsHS, "HaskalaChadash")
+                    con.Close()
+                    YeshShinuy = 1 'on
+                    LoadHaskala()
+                    MsgBox("הוספת השכלה חדשה בוצעה בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
+                End If
+            Finally
                 con.Close()
-                txtHaskala.Focus()
-            Else
-                dsHS.Clear()
-                sqlHS = "SELECT HaskalaId,Haskala FROM tblHaskala"
-                daHS = New OleDbDataAdapter(sqlHS, con)
-                daHS.Fill(dsHS, "HaskalaChadash")
-                Dim cmd = New OleDbCommandBuilder(daHS)
-                Dim nyaHS = dsHS.Tables("HaskalaChadash").NewRow
-                nyaHS.Item("Haskala") = txtHaskala.Text
-                dsHS.Tables("HaskalaChadash").Rows.Add(nyaHS)
-                daHS.Update(dsHS, "HaskalaChadash")
-                con.Close()
-                YeshShinuy = 1 'on
-                LoadHaskala()
-                MsgBox("הוספת השכלה חדשה בוצעה בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
-            End If
+            End Try
         End If
     End Sub
 
@@ -299,19 +323,23 @@ Partial Public Class frmIndex
             txtHaskala.Focus()
         Else
             con.Open()
-            sqlHS = "SELECT HaskalaId,Haskala FROM tblHaskala WHERE HaskalaId = ?"
-            daHS = New OleDbDataAdapter(sqlHS, con)
-            daHS.SelectCommand.Parameters.AddWithValue("@HaskalaId", HaskalaIdChoose)
-            daHS.Fill(dsHS, "HaskalaIdkun")
-            Dim CmdHS = New OleDbCommandBuilder(daHS)
-            ' Assumes HaskalaIdChoose matched a row. It stays 0 until a cell in the education grid
-            ' has been entered.
-            dsHS.Tables("HaskalaIdkun").Rows(0).Item("Haskala") = txtHaskala.Text
-            daHS.Update(dsHS, "HaskalaIdkun")
-            con.Close()
-            YeshShinuy = 1 'on
-            LoadHaskala()
-            MsgBox("פרטי השכלה עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            Try
+                sqlHS = "SELECT HaskalaId,Haskala FROM tblHaskala WHERE HaskalaId = ?"
+                daHS = New OleDbDataAdapter(sqlHS, con)
+                daHS.SelectCommand.Parameters.AddWithValue("@HaskalaId", HaskalaIdChoose)
+                daHS.Fill(dsHS, "HaskalaIdkun")
+                Dim CmdHS = New OleDbCommandBuilder(daHS)
+                ' Assumes HaskalaIdChoose matched a row. It stays 0 until a cell in the education grid
+                ' has been entered.
+                dsHS.Tables("HaskalaIdkun").Rows(0).Item("Haskala") = txtHaskala.Text
+                daHS.Update(dsHS, "HaskalaIdkun")
+                con.Close()
+                YeshShinuy = 1 'on
+                LoadHaskala()
+                MsgBox("פרטי השכלה עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
 
@@ -324,45 +352,49 @@ Partial Public Class frmIndex
         Else
             ' מבצע בדיקה שהמאפיין אינו בשימוש לפני המחיקה
             con.Open()
-            ds.Clear()
-            ' An education value still used by a client cannot be deleted.
-            sql = "SELECT HaskalaId FROM tblManuy WHERE HaskalaId = ?"
-            da = New OleDbDataAdapter(sql, con)
-            da.SelectCommand.Parameters.AddWithValue("@HaskalaId", HaskalaIdChoose)
-            da.Fill(ds, "HaskalaCheck")
-            MaxRows = ds.Tables("HaskalaCheck").Rows.Count    'Make sure the row in the table is more then zero
-            If MaxRows > 0 Then
-                MsgBox("מאפיין זה נמצא בשימוש ולא ניתן למחוק אותו", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
-                con.Close()
-                txtHaskala.Focus()
-            Else
-                Dim Tashuva As String
-                Dim Mechak As Long
-                Tashuva = ""
-                Tashuva = Tashuva & vbCrLf
-                Tashuva = Tashuva & "פעולה זו תבצע מחיקה של" & vbCrLf
-                Tashuva = Tashuva & "השכלה: " & HaskalaNameChoose & vbCrLf
-                Tashuva = Tashuva & vbCrLf
-                Tashuva = Tashuva & "האם לבצע פעולה זו" & vbCrLf
-                Tashuva = Tashuva & vbCrLf
-                Mechak = MsgBox(Tashuva, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
-                If Mechak = vbYes Then
-                    dsHS.Clear()
-                    sqlHS = "DELETE FROM tblHaskala WHERE HaskalaId = ?"
-                    daHS = New OleDbDataAdapter(sqlHS, con)
-                    daHS.SelectCommand.Parameters.AddWithValue("@HaskalaId", HaskalaIdChoose)
-                    ' Fill runs the DELETE. The table name only labels the call.
-                    daHS.Fill(dsHS, "MechakHaskala")
-                Else
+            Try
+                ds.Clear()
+                ' An education value still used by a client cannot be deleted.
+                sql = "SELECT HaskalaId FROM tblManuy WHERE HaskalaId = ?"
+                da = New OleDbDataAdapter(sql, con)
+                da.SelectCommand.Parameters.AddWithValue("@HaskalaId", HaskalaIdChoose)
+                da.Fill(ds, "HaskalaCheck")
+                MaxRows = ds.Tables("HaskalaCheck").Rows.Count    'Make sure the row in the table is more then zero
+                If MaxRows > 0 Then
+                    MsgBox("מאפיין זה נמצא בשימוש ולא ניתן למחוק אותו", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
                     con.Close()
-                    MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
-                    Exit Sub
-                End If
+                    txtHaskala.Focus()
+                Else
+                    Dim Tashuva As String
+                    Dim Mechak As Long
+                    Tashuva = ""
+                    Tashuva = Tashuva & vbCrLf
+                    Tashuva = Tashuva & "פעולה זו תבצע מחיקה של" & vbCrLf
+                    Tashuva = Tashuva & "השכלה: " & HaskalaNameChoose & vbCrLf
+                    Tashuva = Tashuva & vbCrLf
+                    Tashuva = Tashuva & "האם לבצע פעולה זו" & vbCrLf
+                    Tashuva = Tashuva & vbCrLf
+                    Mechak = MsgBox(Tashuva, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+                    If Mechak = vbYes Then
+                        dsHS.Clear()
+                        sqlHS = "DELETE FROM tblHaskala WHERE HaskalaId = ?"
+                        daHS = New OleDbDataAdapter(sqlHS, con)
+                        daHS.SelectCommand.Parameters.AddWithValue("@HaskalaId", HaskalaIdChoose)
+                        ' Fill runs the DELETE. The table name only labels the call.
+                        daHS.Fill(dsHS, "MechakHaskala")
+                    Else
+                        con.Close()
+                        MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
+                        Exit Sub
+                    End If
+                    con.Close()
+                    MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
+                    YeshShinuy = 1 'on
+                    LoadHaskala()
+                End If ' end if bdikat mazcherim bshimush
+            Finally
                 con.Close()
-                MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
-                YeshShinuy = 1 'on
-                LoadHaskala()
-            End If ' end if bdikat mazcherim bshimush
+            End Try
         End If ' end if mchikat myofyan
 
     End Sub
@@ -391,29 +423,33 @@ Partial Public Class frmIndex
         Else
             'בדיקה האם מבנה הגוף קיימת   
             con.Open()
-            ' The duplicate flag is tested right after the check, while the connection is still
-            ' open.
-            BdokKfilutGuf()
-            If NatunKaful = 1 Then
-                MsgBox("מבנה גוף זה כבר קיים, נסה שם אחר", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+            Try
+                ' The duplicate flag is tested right after the check, while the connection is still
+                ' open.
+                BdokKfilutGuf()
+                If NatunKaful = 1 Then
+                    MsgBox("מבנה גוף זה כבר קיים, נסה שם אחר", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+                    con.Close()
+                    txtGuf.Focus()
+                Else
+                    dsGF.Clear()
+                    sqlGF = "SELECT GufId,Guf FROM tblGuf"
+                    daGF = New OleDbDataAdapter(sqlGF, con)
+                    daGF.Fill(dsGF, "GufChadash")
+                    Dim cmd = New OleDbCommandBuilder(daGF)
+                    Dim nyaGF = dsGF.Tables("GufChadash").NewRow
+                    ' Only the name is set. GufId is left for the table to supply.
+                    nyaGF.Item("Guf") = txtGuf.Text
+                    dsGF.Tables("GufChadash").Rows.Add(nyaGF)
+                    daGF.Update(dsGF, "GufChadash")
+                    con.Close()
+                    YeshShinuy = 1 'on
+                    LoadGuf()
+                    MsgBox("הוספת מבנה גוף חדש בוצעה בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
+                End If
+            Finally
                 con.Close()
-                txtGuf.Focus()
-            Else
-                dsGF.Clear()
-                sqlGF = "SELECT GufId,Guf FROM tblGuf"
-                daGF = New OleDbDataAdapter(sqlGF, con)
-                daGF.Fill(dsGF, "GufChadash")
-                Dim cmd = New OleDbCommandBuilder(daGF)
-                Dim nyaGF = dsGF.Tables("GufChadash").NewRow
-                ' Only the name is set. GufId is left for the table to supply.
-                nyaGF.Item("Guf") = txtGuf.Text
-                dsGF.Tables("GufChadash").Rows.Add(nyaGF)
-                daGF.Update(dsGF, "GufChadash")
-                con.Close()
-                YeshShinuy = 1 'on
-                LoadGuf()
-                MsgBox("הוספת מבנה גוף חדש בוצעה בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRtlReading, "שמירת חדש")
-            End If
+            End Try
         End If
     End Sub
 
@@ -425,19 +461,23 @@ Partial Public Class frmIndex
             txtGuf.Focus()
         Else
             con.Open()
-            sqlGF = "SELECT GufId,Guf FROM tblGuf WHERE GufId = ?"
-            daGF = New OleDbDataAdapter(sqlGF, con)
-            daGF.SelectCommand.Parameters.AddWithValue("@GufId", GufIdChoose)
-            daGF.Fill(dsGF, "GufIdkun")
-            Dim CmdGF = New OleDbCommandBuilder(daGF)
-            ' Assumes GufIdChoose matched a row. It stays 0 until a cell in the body-build grid
-            ' has been entered.
-            dsGF.Tables("GufIdkun").Rows(0).Item("Guf") = txtGuf.Text
-            daGF.Update(dsGF, "GufIdkun")
-            con.Close()
-            YeshShinuy = 1 'on
-            LoadGuf()
-            MsgBox("פרטי מבנה גוף עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            Try
+                sqlGF = "SELECT GufId,Guf FROM tblGuf WHERE GufId = ?"
+                daGF = New OleDbDataAdapter(sqlGF, con)
+                daGF.SelectCommand.Parameters.AddWithValue("@GufId", GufIdChoose)
+                daGF.Fill(dsGF, "GufIdkun")
+                Dim CmdGF = New OleDbCommandBuilder(daGF)
+                ' Assumes GufIdChoose matched a row. It stays 0 until a cell in the body-build grid
+                ' has been entered.
+                dsGF.Tables("GufIdkun").Rows(0).Item("Guf") = txtGuf.Text
+                daGF.Update(dsGF, "GufIdkun")
+                con.Close()
+                YeshShinuy = 1 'on
+                LoadGuf()
+                MsgBox("פרטי מבנה גוף עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
 End Class

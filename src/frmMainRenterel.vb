@@ -2,8 +2,9 @@ Imports System.Data.OleDb
 
 Public Class frmMainRenterel
     Private Sub frmMainRenterel_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing 'סיום הפעלת התוכנה
-        ' The close time is written before the farewell message.
-        AdkenZmanSgiratTochna()
+        ' The close time is written before the farewell message. A start refused for its date added
+        ' no row of its own, so the last row, an earlier session's, keeps its close time.
+        If ShgiatZmanIndicator = 0 Then AdkenZmanSgiratTochna()
         Dim BaRishon As String = ""
         BaRishon &= "תודה שהשתמשתם בתוכנה זוג - תוכנה לשידוכים" & vbNewLine
         BaRishon &= "אנא ספרו גם לאחרים" & vbNewLine
@@ -178,9 +179,15 @@ Public Class frmMainRenterel
             ' TzorKotarotTable opens the connection itself, and opening an already open connection
             ' throws, so it is closed first.
             con.Close()
-            ' Any read failure, not only a missing table, leads here. TzorKotarotTable has no Try,
-            ' so its exceptions propagate out of this method.
-            TzorKotarotTable()
+            ' Any read failure, not only a missing table, leads here. Where the table is there
+            ' already (fewer than seven headings, or a failed read), CREATE TABLE fails: the
+            ' labels then keep the headings read so far and their own texts.
+            Try
+                TzorKotarotTable()
+            Catch exTable As Exception
+                con.Close()
+                Exit Sub
+            End Try
             HaaleKotarot()
         End Try
         con.Close()
@@ -250,6 +257,8 @@ Public Class frmMainRenterel
         Dim response As System.Net.HttpWebResponse = request.GetResponse()
         Dim SR As New IO.StreamReader(response.GetResponseStream)
         Dim WritedVersion As String = SR.ReadToEnd()
+        SR.Close()
+        response.Close()
         Dim CurrentVersion As String = Application.ProductVersion
 
         lblCurrentVersion.Text = CurrentVersion
@@ -320,8 +329,7 @@ Public Class frmMainRenterel
     End Sub
 
     Private Sub AdkenZmanSgiratTochna()
-        ' The connection can already be open here: KnisotLaTochna calls Me.Close during its date
-        ' check before its own con.Close, and that raises FormClosing.
+        ' The connection can already be open here, as when the window closes while a method holds it.
         If con.State = ConnectionState.Closed Then con.Open()
         ds.Clear()
         sql = "SELECT * FROM tblEntries"
@@ -360,9 +368,11 @@ Public Class frmMainRenterel
             Dim TodayDay As String
             TodayDay = Format(DateToday.Date, "dd/MM/yyyy")
             ' Stops the start when today is earlier than the last logged entry date. Exit Sub
-            ' skips the insert below, so a backward date is never written to tblEntries.
-            If Date.Compare(TodayDay, LastKnisaDate) < 0 Then
+            ' skips the insert below, so a backward date is never written to tblEntries. The dates
+            ' are compared as dates, whatever the culture's day and month order.
+            If Date.Compare(DateToday, LastKnisaDate) < 0 Then
                 ShgiatZmanIndicator = 1
+                con.Close()
                 MsgBox("תאריך מערכת ההפעלה שלך שגוי. נא בדוק ושנה לתאריך הנוכחי" & vbNewLine & "התוכנה תיסגר בשלב זה עד לביצוע שינוי התאריך", vbCritical + vbMsgBoxRight, "שגיאת תאריך נוכחי")
                 Me.Close()
                 Exit Sub
@@ -371,9 +381,8 @@ Public Class frmMainRenterel
 
         Dim cmdbldr As OleDbCommandBuilder = New OleDbCommandBuilder(da)
         Dim selectedRow As DataRow = ds.Tables("Knisot").NewRow
-        ' Column 1 holds the date as dd/MM/yyyy text. CDate reads it back under the current
-        ' culture.
-        selectedRow.Item(1) = Format(Date.Today.Date, "dd/MM/yyyy")
+        ' Column 1 holds the date itself, so CDate reads it back under any culture.
+        selectedRow.Item(1) = Date.Today.Date
         selectedRow(2) = Format(Now, "HH:mm")
         ' The close time starts equal to the start time. AdkenZmanSgiratTochna overwrites it when
         ' the form closes.

@@ -89,8 +89,8 @@ Partial Public Class frmManuy
 
 
         NativManuyMain = ds.Tables("Manuy").Rows(0).Item("picMain")
-        ' Only picMain gets a fallback: if its stored path fails to load, a message names the path
-        ' and the gender default is shown in its place.
+        ' If the stored path fails to load, a message names the path and the gender default is
+        ' shown in its place. pic1 to pic10 below get the same fallback from HaaleTmuna.
         Try
             picMain.Load(NativManuyMain)
         Catch ex As Exception
@@ -108,51 +108,68 @@ Partial Public Class frmManuy
         End Try
         picMain.SizeMode = PictureBoxSizeMode.Zoom
 
-        ' pic1 to pic10 have no fallback, so a stored path that cannot be loaded raises and stops
-        ' the method; chkPaeil is then left unset.
         NativManuy1 = ds.Tables("Manuy").Rows(0).Item("pic1")
-        pic1.Load(NativManuy1)
+        NativManuy1 = HaaleTmuna(pic1, NativManuy1)
         pic1.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy2 = ds.Tables("Manuy").Rows(0).Item("pic2")
-        pic2.Load(NativManuy2)
+        NativManuy2 = HaaleTmuna(pic2, NativManuy2)
         pic2.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy3 = ds.Tables("Manuy").Rows(0).Item("pic3")
-        pic3.Load(NativManuy3)
+        NativManuy3 = HaaleTmuna(pic3, NativManuy3)
         pic3.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy4 = ds.Tables("Manuy").Rows(0).Item("pic4")
-        pic4.Load(NativManuy4)
+        NativManuy4 = HaaleTmuna(pic4, NativManuy4)
         pic4.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy5 = ds.Tables("Manuy").Rows(0).Item("pic5")
-        pic5.Load(NativManuy5)
+        NativManuy5 = HaaleTmuna(pic5, NativManuy5)
         pic5.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy6 = ds.Tables("Manuy").Rows(0).Item("pic6")
-        pic6.Load(NativManuy6)
+        NativManuy6 = HaaleTmuna(pic6, NativManuy6)
         pic6.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy7 = ds.Tables("Manuy").Rows(0).Item("pic7")
-        pic7.Load(NativManuy7)
+        NativManuy7 = HaaleTmuna(pic7, NativManuy7)
         pic7.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy8 = ds.Tables("Manuy").Rows(0).Item("pic8")
-        pic8.Load(NativManuy8)
+        NativManuy8 = HaaleTmuna(pic8, NativManuy8)
         pic8.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy9 = ds.Tables("Manuy").Rows(0).Item("pic9")
-        pic9.Load(NativManuy9)
+        NativManuy9 = HaaleTmuna(pic9, NativManuy9)
         pic9.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy10 = ds.Tables("Manuy").Rows(0).Item("pic10")
-        pic10.Load(NativManuy10)
+        NativManuy10 = HaaleTmuna(pic10, NativManuy10)
         pic10.SizeMode = PictureBoxSizeMode.Zoom
 
         chkPaeil.Checked = ds.Tables("Manuy").Rows(0).Item("Paeil")
 
     End Sub
+
+    ''' <summary>
+    ''' Shows a stored picture, as picMain does: a path that cannot be loaded is named in a message
+    ''' and the gender default is shown, and returned to be kept, in its place.
+    ''' </summary>
+    Private Function HaaleTmuna(ByVal pic As PictureBox, ByVal Nativ As String) As String
+        Try
+            pic.Load(Nativ)
+        Catch ex As Exception
+            MsgBox("לא ניתן לאתר את התמונה:" & vbNewLine & Nativ, vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "תמונה לא נמצאה")
+            If GenderIdShow = 2 Then
+                Nativ = MalePic
+            Else
+                Nativ = FemalePic
+            End If
+            pic.Load(Nativ)
+        End Try
+        Return Nativ
+    End Function
 
     ''' <summary>
     ''' Finds the grid row whose hidden ID column (Cells(0)) equals HairColorIdShow and selects its

@@ -81,9 +81,8 @@ Partial Public Class frmManuy
 
     'UPDATE THE HEBREW DATE BASED ON LOAZI DATE
     Private Sub txtBdate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBdate.ValueChanged
-        ' The picker text is parsed with the current culture. The age below uses DateDiff by
-        ' years, which counts year boundaries: born 31 Dec 2000 and checked on 1 Jan 2024, it
-        ' gives 24.
+        ' The picker text is parsed with the current culture. The age below is in whole years: a
+        ' birthday still to come this year takes off the year that DateDiff counts for it.
         Dim LoaziDate As Date = txtBdate.Text
         Yom = DatePart(DateInterval.Day, LoaziDate)
         Chodesh = DatePart(DateInterval.Month, LoaziDate)
@@ -94,6 +93,7 @@ Partial Public Class frmManuy
 
         'CALCULATE GIL
         txtGil.Text = DateDiff(DateInterval.Year, LoaziDate, Now)
+        If LoaziDate.AddYears(Val(txtGil.Text)) > Now Then txtGil.Text = Val(txtGil.Text) - 1
 
     End Sub
 
@@ -306,112 +306,117 @@ Partial Public Class frmManuy
             Exit Sub
         Else
             Me.Cursor = Cursors.WaitCursor
-            ' If any step below throws, the method skips con.Close and the cursor reset.
+            ' If any step below throws, Finally still closes the connection and resets the cursor.
             con.Open()
-            'זיהוי המנוי הנוכחי על פי ID
-            ds.Clear()
-            ' ManuyId must stay in the column list. OleDbCommandBuilder needs a key column in the
-            ' result to build the UPDATE.
-            sql = "SELECT ManuyId, HDate, Fname, Lname, Address, City, Ezor, Tel, Email, Gova, Bdate, HebrewBdate, Gil, GenderId, MishpachtiId, Yeladim, YeladimNum, YeladimGarimEim, Meashen, Army, YeladimPratim, Kalkali, Eisuk, MotzaId, SafaId, DatId, HaskalaId, EyesId, HairTypeId, HairColorId, GufId, EifoGar, LaavorMakom, RishayonNehiga, Barie, BariePerut, Offi, Hobbies, AboutYou, picMain, pic1, pic2, pic3, pic4, pic5, pic6, pic7, pic8, pic9, pic10, Paeil FROM tblManuy WHERE (((ManuyId)=?))"
-            da = New OleDbDataAdapter(sql, con)
-            ' OleDb binds "?" by position, and the name "@ManuyId" is ignored.
-            da.SelectCommand.Parameters.AddWithValue("@ManuyId", Variables.ManuyIdChoose)
-            da.Fill(ds, "IdkunManuy")
-            ' Must be created on this adapter before Update. It builds the UPDATE from the SELECT
-            ' above.
-            Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
-            ' Throws if no row matches Variables.ManuyIdChoose.
-            Dim dr As DataRow = ds.Tables("IdkunManuy").Rows(0)
+            Try
+                'זיהוי המנוי הנוכחי על פי ID
+                ds.Clear()
+                ' ManuyId must stay in the column list. OleDbCommandBuilder needs a key column in the
+                ' result to build the UPDATE.
+                sql = "SELECT ManuyId, HDate, Fname, Lname, Address, City, Ezor, Tel, Email, Gova, Bdate, HebrewBdate, Gil, GenderId, MishpachtiId, Yeladim, YeladimNum, YeladimGarimEim, Meashen, Army, YeladimPratim, Kalkali, Eisuk, MotzaId, SafaId, DatId, HaskalaId, EyesId, HairTypeId, HairColorId, GufId, EifoGar, LaavorMakom, RishayonNehiga, Barie, BariePerut, Offi, Hobbies, AboutYou, picMain, pic1, pic2, pic3, pic4, pic5, pic6, pic7, pic8, pic9, pic10, Paeil FROM tblManuy WHERE (((ManuyId)=?))"
+                da = New OleDbDataAdapter(sql, con)
+                ' OleDb binds "?" by position, and the name "@ManuyId" is ignored.
+                da.SelectCommand.Parameters.AddWithValue("@ManuyId", Variables.ManuyIdChoose)
+                da.Fill(ds, "IdkunManuy")
+                ' Must be created on this adapter before Update. It builds the UPDATE from the SELECT
+                ' above.
+                Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
+                ' Throws if no row matches Variables.ManuyIdChoose.
+                Dim dr As DataRow = ds.Tables("IdkunManuy").Rows(0)
 
-            'עדכון פרטי המנוי
-            dr.Item("HDate") = txtHDate.Text
-            dr.Item("Fname") = txtFname.Text
-            dr.Item("Lname") = txtLname.Text
-            dr.Item("Gova") = cmbGova.Text
-            ' Date and number texts are converted to each column's type when assigned. Text that
-            ' can't be converted throws here.
-            dr.Item("Bdate") = txtBdate.Text
-            dr.Item("HebrewBdate") = txtHebrewBdate.Text
-            dr.Item("Gil") = txtGil.Text
-            dr.Item("GenderId") = GenderIdChoose
-            dr.Item("MishpachtiId") = MishpachtiIdChoose
-            ' CheckState is stored as its enum value: 0 unchecked, 1 checked, 2 indeterminate.
-            dr.Item("Yeladim") = chkYeladim.CheckState
-            dr.Item("YeladimNum") = cmbYeladimNum.Text
-            dr.Item("YeladimGarimEim") = cmbYeladimGarimEim.Text
-            dr.Item("Meashen") = chkMeashen.CheckState
-            dr.Item("Army") = chkArmy.CheckState
-            dr.Item("YeladimPratim") = txtYeladimPratim.Text
-            dr.Item("Kalkali") = cmbKalkali.Text
-            dr.Item("Eisuk") = txtEisuk.Text
-            dr.Item("MotzaId") = MotzaIdChoose
-            dr.Item("SafaId") = SafaIdChoose
-            dr.Item("DatId") = DatIdChoose
-            dr.Item("HaskalaId") = HaskalaIdChoose
-            dr.Item("GufId") = GufIdChoose
-            dr.Item("EyesId") = EyesIdChoose
-            dr.Item("HairTypeId") = HairTypeIdChoose
-            dr.Item("HairColorId") = HairColorIdChoose
-            dr.Item("EifoGar") = cmbEifoGar.Text
-            dr.Item("LaavorMakom") = chkLaavorMakom.CheckState
-            dr.Item("RishayonNehiga") = chkRishayonNehiga.CheckState
-            dr.Item("Barie") = chkBarie.CheckState
-            dr.Item("BariePerut") = txtBariePerut.Text
-            dr.Item("HDate") = txtHDate.Text
+                'עדכון פרטי המנוי
+                dr.Item("HDate") = txtHDate.Text
+                dr.Item("Fname") = txtFname.Text
+                dr.Item("Lname") = txtLname.Text
+                dr.Item("Gova") = cmbGova.Text
+                ' Date and number texts are converted to each column's type when assigned. Text that
+                ' can't be converted throws here.
+                dr.Item("Bdate") = txtBdate.Text
+                dr.Item("HebrewBdate") = txtHebrewBdate.Text
+                dr.Item("Gil") = txtGil.Text
+                dr.Item("GenderId") = GenderIdChoose
+                dr.Item("MishpachtiId") = MishpachtiIdChoose
+                ' CheckState is stored as its enum value: 0 unchecked, 1 checked, 2 indeterminate.
+                dr.Item("Yeladim") = chkYeladim.CheckState
+                dr.Item("YeladimNum") = cmbYeladimNum.Text
+                dr.Item("YeladimGarimEim") = cmbYeladimGarimEim.Text
+                dr.Item("Meashen") = chkMeashen.CheckState
+                dr.Item("Army") = chkArmy.CheckState
+                dr.Item("YeladimPratim") = txtYeladimPratim.Text
+                dr.Item("Kalkali") = cmbKalkali.Text
+                dr.Item("Eisuk") = txtEisuk.Text
+                dr.Item("MotzaId") = MotzaIdChoose
+                dr.Item("SafaId") = SafaIdChoose
+                dr.Item("DatId") = DatIdChoose
+                dr.Item("HaskalaId") = HaskalaIdChoose
+                dr.Item("GufId") = GufIdChoose
+                dr.Item("EyesId") = EyesIdChoose
+                dr.Item("HairTypeId") = HairTypeIdChoose
+                dr.Item("HairColorId") = HairColorIdChoose
+                dr.Item("EifoGar") = cmbEifoGar.Text
+                dr.Item("LaavorMakom") = chkLaavorMakom.CheckState
+                dr.Item("RishayonNehiga") = chkRishayonNehiga.CheckState
+                dr.Item("Barie") = chkBarie.CheckState
+                dr.Item("BariePerut") = txtBariePerut.Text
+                dr.Item("HDate") = txtHDate.Text
 
-            dr.Item("Offi") = txtOffi.Text
-            dr.Item("Hobbies") = txtHobbies.Text
-            dr.Item("AboutYou") = txtAboutYou.Text
+                dr.Item("Offi") = txtOffi.Text
+                dr.Item("Hobbies") = txtHobbies.Text
+                dr.Item("AboutYou") = txtAboutYou.Text
 
-            'EDIT POTRAIT PIC, AND SAVE
-            CopyMainPic()
-            ' Each CopyPic call runs before its column is assigned, because the NativManuy field
-            ' it sets is the value saved.
-            dr.Item("picMain") = NativManuyMain
-            CopyPic1()
-            dr.Item("pic1") = NativManuy1
-            CopyPic2()
-            dr.Item("pic2") = NativManuy2
-            CopyPic3()
-            dr.Item("pic3") = NativManuy3
-            CopyPic4()
-            dr.Item("pic4") = NativManuy4
-            CopyPic5()
-            dr.Item("pic5") = NativManuy5
-            CopyPic6()
-            dr.Item("pic6") = NativManuy6
-            CopyPic7()
-            dr.Item("pic7") = NativManuy7
-            CopyPic8()
-            dr.Item("pic8") = NativManuy8
-            CopyPic9()
-            dr.Item("pic9") = NativManuy9
-            CopyPic10()
-            dr.Item("pic10") = NativManuy10
-            dr.Item("Paeil") = chkPaeil.CheckState
+                'EDIT POTRAIT PIC, AND SAVE
+                CopyMainPic()
+                ' Each CopyPic call runs before its column is assigned, because the NativManuy field
+                ' it sets is the value saved.
+                dr.Item("picMain") = NativManuyMain
+                CopyPic1()
+                dr.Item("pic1") = NativManuy1
+                CopyPic2()
+                dr.Item("pic2") = NativManuy2
+                CopyPic3()
+                dr.Item("pic3") = NativManuy3
+                CopyPic4()
+                dr.Item("pic4") = NativManuy4
+                CopyPic5()
+                dr.Item("pic5") = NativManuy5
+                CopyPic6()
+                dr.Item("pic6") = NativManuy6
+                CopyPic7()
+                dr.Item("pic7") = NativManuy7
+                CopyPic8()
+                dr.Item("pic8") = NativManuy8
+                CopyPic9()
+                dr.Item("pic9") = NativManuy9
+                CopyPic10()
+                dr.Item("pic10") = NativManuy10
+                dr.Item("Paeil") = chkPaeil.CheckState
 
-            dr.Item("Address") = txtAddress.Text
-            dr.Item("City") = cmbCity.Text
-            dr.Item("Ezor") = cmbEzor.Text
-            dr.Item("Tel") = txtTel.Text
-            dr.Item("Email") = txtEmail.Text
-            ' Only the local reference is dropped. The row stays modified in the table, and Update
-            ' still sends it.
-            dr = Nothing
-            ' Only modified rows are sent. If the stored row changed after Fill, the builder's
-            ' generated UPDATE matches no row and DBConcurrencyException is raised.
-            da.Update(ds, "IdkunManuy")
+                dr.Item("Address") = txtAddress.Text
+                dr.Item("City") = cmbCity.Text
+                dr.Item("Ezor") = cmbEzor.Text
+                dr.Item("Tel") = txtTel.Text
+                dr.Item("Email") = txtEmail.Text
+                ' Only the local reference is dropped. The row stays modified in the table, and Update
+                ' still sends it.
+                dr = Nothing
+                ' Only modified rows are sent. If the stored row changed after Fill, the builder's
+                ' generated UPDATE matches no row and DBConcurrencyException is raised.
+                da.Update(ds, "IdkunManuy")
 
-            'close connection and exit
-            con.Close()
-            Me.Cursor = Cursors.Default
-            MsgBox("עדכון פרטי המנוי בוצע בהצלחה", MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.Information, "עדכון")
-            ' Close does not end this method, so the log line below still runs after the form
-            ' closes.
-            Me.Close()
+                'close connection and exit
+                con.Close()
+                Me.Cursor = Cursors.Default
+                MsgBox("עדכון פרטי המנוי בוצע בהצלחה", MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.Information, "עדכון")
+                ' Close does not end this method, so the log line below still runs after the form
+                ' closes.
+                Me.Close()
 
-            'Peilut
-            Variables.Peilut = Variables.Peilut + "עדכן פרטי מנוי קיים" + Now + vbNewLine
+                'Peilut
+                Variables.Peilut = Variables.Peilut + "עדכן פרטי מנוי קיים" + Now + vbNewLine
+            Finally
+                con.Close()
+                Me.Cursor = Cursors.Default
+            End Try
         End If
     End Sub
 

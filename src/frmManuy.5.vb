@@ -25,101 +25,106 @@ Partial Public Class frmManuy
 
         Cursor = Cursors.WaitCursor
         con.Open()
-        ' ds is shared across saves, so it is emptied before it is refilled.
-        ds.Clear()
-        ' The command builder derives the INSERT from this column list, so every column set on r
-        ' below must be named here. With no WHERE clause, the whole table is loaded before one row
-        ' is added.
-        sql = "SELECT HDate,Fname,Lname,Gova,Bdate,HebrewBdate,Gil, GenderId,MishpachtiId,Yeladim,YeladimNum,YeladimGarimEim,Meashen, Army,YeladimPratim,Kalkali,Eisuk,MotzaId,SafaId,DatId,HaskalaId,EyesId,HairTypeId,HairColorId, GufId,EifoGar,LaavorMakom,RishayonNehiga,Barie,BariePerut,Offi,Hobbies,AboutYou, picMain,pic1,pic2,pic3,pic4,pic5,pic6,pic7,pic8,pic9,pic10,Paeil, Address,City,Ezor,Tel,Email,MegilW,AdGilW,MishpachtiIdW,MotzaIdW,SafaIdW,DatIdW,HaskalaIdW,GufIdW,RemarkW FROM tblManuy"
-        da = New OleDb.OleDbDataAdapter(sql, con)
-        da.Fill(ds, "SaveManuy")
-        Dim bu As OleDb.OleDbCommandBuilder
-        ' The builder must be attached to da before Update, which uses the INSERT it generates.
-        bu = New OleDb.OleDbCommandBuilder(da)
-        Dim r As DataRow
-        r = ds.Tables("SaveManuy").NewRow
-        r("HDate") = txtHDate.Text
-        r("Fname") = txtFname.Text
-        r("Lname") = txtLname.Text
-        r("Gova") = cmbGova.Text
-        r("Bdate") = txtBdate.Text
-        r("HebrewBdate") = txtHebrewBdate.Text
-        r("Gil") = txtGil.Text
-        r("GenderId") = GenderIdChoose
-        r("MishpachtiId") = MishpachtiIdChoose
-        ' CheckState is stored as its enum number: 0 for unchecked, 1 for checked, 2 for
-        ' indeterminate.
-        r("Yeladim") = chkYeladim.CheckState
-        r("YeladimNum") = cmbYeladimNum.Text
-        r("YeladimGarimEim") = cmbYeladimGarimEim.Text
-        r("Meashen") = chkMeashen.CheckState
-        r("Army") = chkArmy.CheckState
-        r("YeladimPratim") = txtYeladimPratim.Text
-        r("Kalkali") = cmbKalkali.Text
-        r("Eisuk") = txtEisuk.Text
-        r("MotzaId") = MotzaIdChoose
-        r("SafaId") = SafaIdChoose
-        r("DatId") = DatIdChoose
-        r("HaskalaId") = HaskalaIdChoose
-        r("GufId") = GufIdChoose
-        r("EyesId") = EyesIdChoose
-        r("HairTypeId") = HairTypeIdChoose
-        r("HairColorId") = HairColorIdChoose
-        r("EifoGar") = cmbEifoGar.Text
-        r("LaavorMakom") = chkLaavorMakom.CheckState
-        r("RishayonNehiga") = chkRishayonNehiga.CheckState
-        r("Barie") = chkBarie.CheckState
-        r("BariePerut") = txtBariePerut.Text
-        r("HDate") = txtHDate.Text
-        r("Offi") = txtOffi.Text
-        r("Hobbies") = txtHobbies.Text
-        r("AboutYou") = txtAboutYou.Text
+        Try
+            ' ds is shared across saves, so it is emptied before it is refilled.
+            ds.Clear()
+            ' The command builder derives the INSERT from this column list, so every column set on r
+            ' below must be named here. With no WHERE clause, the whole table is loaded before one row
+            ' is added.
+            sql = "SELECT HDate,Fname,Lname,Gova,Bdate,HebrewBdate,Gil, GenderId,MishpachtiId,Yeladim,YeladimNum,YeladimGarimEim,Meashen, Army,YeladimPratim,Kalkali,Eisuk,MotzaId,SafaId,DatId,HaskalaId,EyesId,HairTypeId,HairColorId, GufId,EifoGar,LaavorMakom,RishayonNehiga,Barie,BariePerut,Offi,Hobbies,AboutYou, picMain,pic1,pic2,pic3,pic4,pic5,pic6,pic7,pic8,pic9,pic10,Paeil, Address,City,Ezor,Tel,Email,MegilW,AdGilW,MishpachtiIdW,MotzaIdW,SafaIdW,DatIdW,HaskalaIdW,GufIdW,RemarkW FROM tblManuy"
+            da = New OleDb.OleDbDataAdapter(sql, con)
+            da.Fill(ds, "SaveManuy")
+            Dim bu As OleDb.OleDbCommandBuilder
+            ' The builder must be attached to da before Update, which uses the INSERT it generates.
+            bu = New OleDb.OleDbCommandBuilder(da)
+            Dim r As DataRow
+            r = ds.Tables("SaveManuy").NewRow
+            r("HDate") = txtHDate.Text
+            r("Fname") = txtFname.Text
+            r("Lname") = txtLname.Text
+            r("Gova") = cmbGova.Text
+            r("Bdate") = txtBdate.Text
+            r("HebrewBdate") = txtHebrewBdate.Text
+            r("Gil") = txtGil.Text
+            r("GenderId") = GenderIdChoose
+            r("MishpachtiId") = MishpachtiIdChoose
+            ' CheckState is stored as its enum number: 0 for unchecked, 1 for checked, 2 for
+            ' indeterminate.
+            r("Yeladim") = chkYeladim.CheckState
+            r("YeladimNum") = cmbYeladimNum.Text
+            r("YeladimGarimEim") = cmbYeladimGarimEim.Text
+            r("Meashen") = chkMeashen.CheckState
+            r("Army") = chkArmy.CheckState
+            r("YeladimPratim") = txtYeladimPratim.Text
+            r("Kalkali") = cmbKalkali.Text
+            r("Eisuk") = txtEisuk.Text
+            r("MotzaId") = MotzaIdChoose
+            r("SafaId") = SafaIdChoose
+            r("DatId") = DatIdChoose
+            r("HaskalaId") = HaskalaIdChoose
+            r("GufId") = GufIdChoose
+            r("EyesId") = EyesIdChoose
+            r("HairTypeId") = HairTypeIdChoose
+            r("HairColorId") = HairColorIdChoose
+            r("EifoGar") = cmbEifoGar.Text
+            r("LaavorMakom") = chkLaavorMakom.CheckState
+            r("RishayonNehiga") = chkRishayonNehiga.CheckState
+            r("Barie") = chkBarie.CheckState
+            r("BariePerut") = txtBariePerut.Text
+            r("HDate") = txtHDate.Text
+            r("Offi") = txtOffi.Text
+            r("Hobbies") = txtHobbies.Text
+            r("AboutYou") = txtAboutYou.Text
 
-        picLoad.Visible = True
-        ' Each copy routine runs before its column is set, because in case 1 it replaces the
-        ' ShemTmuna variable with the path of the resized copy.
-        CopyMainPic() : r("picMain") = ShemTmunaMain
-        CopyPic1() : r("pic1") = ShemTmuna1
-        CopyPic2() : r("pic2") = ShemTmuna2
-        CopyPic3() : r("pic3") = ShemTmuna3
-        CopyPic4() : r("pic4") = ShemTmuna4
-        CopyPic5() : r("pic5") = ShemTmuna5
-        CopyPic6() : r("pic6") = ShemTmuna6
-        CopyPic7() : r("pic7") = ShemTmuna7
-        CopyPic8() : r("pic8") = ShemTmuna8
-        CopyPic9() : r("pic9") = ShemTmuna9
-        CopyPic10() : r("pic10") = ShemTmuna10
-        picLoad.Visible = False
+            picLoad.Visible = True
+            ' Each copy routine runs before its column is set, because in case 1 it replaces the
+            ' ShemTmuna variable with the path of the resized copy.
+            CopyMainPic() : r("picMain") = ShemTmunaMain
+            CopyPic1() : r("pic1") = ShemTmuna1
+            CopyPic2() : r("pic2") = ShemTmuna2
+            CopyPic3() : r("pic3") = ShemTmuna3
+            CopyPic4() : r("pic4") = ShemTmuna4
+            CopyPic5() : r("pic5") = ShemTmuna5
+            CopyPic6() : r("pic6") = ShemTmuna6
+            CopyPic7() : r("pic7") = ShemTmuna7
+            CopyPic8() : r("pic8") = ShemTmuna8
+            CopyPic9() : r("pic9") = ShemTmuna9
+            CopyPic10() : r("pic10") = ShemTmuna10
+            picLoad.Visible = False
 
 
-        r("Paeil") = chkPaeil.CheckState
-        r("Address") = txtAddress.Text
-        r("City") = cmbCity.Text
-        r("Ezor") = cmbEzor.Text
-        r("Tel") = txtTel.Text
-        r("Email") = txtEmail.Text
-        ' Every new member starts with fixed search defaults: age 18 to 64, id 1 for each
-        ' preference, and a fixed remark.
-        r("MegilW") = 18
-        r("AdGilW") = 64
-        r("MishpachtiIdW") = 1
-        r("MotzaIdW") = 1
-        r("SafaIdW") = 1
-        r("DatIdW") = 1
-        r("HaskalaIdW") = 1
-        r("GufIdW") = 1
-        r("RemarkW") = "ללא הערות"
+            r("Paeil") = chkPaeil.CheckState
+            r("Address") = txtAddress.Text
+            r("City") = cmbCity.Text
+            r("Ezor") = cmbEzor.Text
+            r("Tel") = txtTel.Text
+            r("Email") = txtEmail.Text
+            ' Every new member starts with fixed search defaults: age 18 to 64, id 1 for each
+            ' preference, and a fixed remark.
+            r("MegilW") = 18
+            r("AdGilW") = 64
+            r("MishpachtiIdW") = 1
+            r("MotzaIdW") = 1
+            r("SafaIdW") = 1
+            r("DatIdW") = 1
+            r("HaskalaIdW") = 1
+            r("GufIdW") = 1
+            r("RemarkW") = "ללא הערות"
 
-        ' The row reaches the table only here, since NewRow leaves it detached. Update then sends
-        ' it to the database.
-        ds.Tables("SaveManuy").Rows.Add(r)
-        da.Update(ds, "SaveManuy")
-        con.Close()
-        Cursor = Cursors.Default
-        MsgBox("שמירת מנוי חדש בוצעה בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, "שמירה")
-        NakeTofes()
-        ' Appends an entry with the current time to the Peilut text.
-        Peilut = Peilut & "שמר מנוי חדש" & Now & vbNewLine
+            ' The row reaches the table only here, since NewRow leaves it detached. Update then sends
+            ' it to the database.
+            ds.Tables("SaveManuy").Rows.Add(r)
+            da.Update(ds, "SaveManuy")
+            con.Close()
+            Cursor = Cursors.Default
+            MsgBox("שמירת מנוי חדש בוצעה בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, "שמירה")
+            NakeTofes()
+            ' Appends an entry with the current time to the Peilut text.
+            Peilut = Peilut & "שמר מנוי חדש" & Now & vbNewLine
+        Finally
+            con.Close()
+            Cursor = Cursors.Default
+        End Try
 
     End Sub
 
@@ -143,16 +148,15 @@ Partial Public Class frmManuy
                 ' ratio. A 1200 by 800 photo is cut to a third of its width but half of its
                 ' height.
                 ShemPic = New Bitmap(picLoad.Image, picSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
-                ShaaNow = Format(Now, "hh-mm-ss")
-                ' The last three characters of the source path become the extension, so "face.png"
-                ' gives "png". The file is always written with the JPEG encoder, whatever
-                ' extension it gets.
-                KovetzExtension = Mid(ShemTmunaMain, Len(ShemTmunaMain) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                ' The file is always written with the JPEG encoder, so its name ends "jpg" whatever
+                ' the source's extension.
+                KovetzExtension = "jpg"
                 ' The name is "pic", then OdShem, then the year, month and day without zero
-                ' padding, then a 12-hour "hh-mm-ss" time, then the source extension. For example,
-                ' month 3, day 7 and 2:05:09 in the afternoon give "pic" & OdShem & year & "37" &
-                ' "02-05-09.png".
+                ' padding, then a 24-hour "HH-mm-ss" time, then "jpg". For example, month 3, day 7
+                ' and 2:05:09 in the afternoon give "pic" & OdShem & year & "37" & "14-05-09.jpg".
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -172,9 +176,10 @@ Partial Public Class frmManuy
                 picLoad.Image = System.Drawing.Image.FromFile(NativManuyMain)
                 Dim picSize As New Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, picSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuyMain, Len(NativManuyMain) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -200,9 +205,10 @@ Partial Public Class frmManuy
                 picLoad.Image = System.Drawing.Image.FromFile(ShemTmuna1)
                 Dim picSize As New Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, picSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(ShemTmuna1, Len(ShemTmuna1) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -219,9 +225,10 @@ Partial Public Class frmManuy
                 picLoad.Image = System.Drawing.Image.FromFile(NativManuy1)
                 Dim picSize As New Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, picSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuy1, Len(NativManuy1) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -241,9 +248,10 @@ Partial Public Class frmManuy
                 picLoad.Image = System.Drawing.Image.FromFile(ShemTmuna2)
                 Dim picSize As New Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, picSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(ShemTmuna2, Len(ShemTmuna2) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -260,9 +268,10 @@ Partial Public Class frmManuy
                 picLoad.Image = System.Drawing.Image.FromFile(NativManuy2)
                 Dim picSize As New Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, picSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuy2, Len(NativManuy2) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -282,9 +291,10 @@ Partial Public Class frmManuy
                 picLoad.Image = System.Drawing.Image.FromFile(ShemTmuna3)
                 Dim picSize As New Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, picSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(ShemTmuna3, Len(ShemTmuna3) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -301,9 +311,10 @@ Partial Public Class frmManuy
                 picLoad.Image = System.Drawing.Image.FromFile(NativManuy3)
                 Dim picSize As New Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, picSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuy3, Len(NativManuy3) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)

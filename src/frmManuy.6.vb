@@ -37,15 +37,15 @@ Partial Public Class frmManuy
                 ' This Bitmap constructor stretches the image to exactly 400 by 400, so a photo
                 ' that isn't square loses its aspect ratio.
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                ' Takes the last three characters of the path as the extension, so "C:\a\face.png"
-                ' gives "png". The bytes are always written as JPEG, so this extension only
-                ' mirrors the source name.
-                KovetzExtension = Mid(ShemTmuna4, Len(ShemTmuna4) - 2, 3)
-                ' Month and day are not zero-padded, and hh is the 12-hour hour with no AM/PM. So
+                ShaaNow = Format(Now, "HH-mm-ss")
+                ' The bytes are always written as JPEG, so the name ends "jpg" whatever the source's
+                ' extension.
+                KovetzExtension = "jpg"
+                ' Month and day are not zero-padded, and HH is the 24-hour hour. So
                 ' the name is only as distinct as these digits and the time to the second: month 1
                 ' day 12 and month 11 day 2 both give "112".
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
@@ -82,11 +82,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(NativManuy4)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuy4, Len(NativManuy4) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
@@ -121,11 +122,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(ShemTmuna5)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(ShemTmuna5, Len(ShemTmuna5) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
@@ -154,11 +156,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(NativManuy5)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuy5, Len(NativManuy5) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
@@ -193,11 +196,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(ShemTmuna6)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(ShemTmuna6, Len(ShemTmuna6) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
@@ -226,11 +230,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(NativManuy6)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuy6, Len(NativManuy6) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
@@ -265,11 +270,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(ShemTmuna7)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(ShemTmuna7, Len(ShemTmuna7) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
@@ -298,11 +304,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(NativManuy7)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuy7, Len(NativManuy7) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
@@ -337,11 +344,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(ShemTmuna8)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(ShemTmuna8, Len(ShemTmuna8) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
@@ -370,11 +378,12 @@ Partial Public Class frmManuy
                 picLoad.Image = Image.FromFile(NativManuy8)
                 Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
+                picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
 
                 ' Copy the pic to a new place for the new renuy
-                ShaaNow = Format(Now, "hh-mm-ss")
-                KovetzExtension = Mid(NativManuy8, Len(NativManuy8) - 2, 3)
+                ShaaNow = Format(Now, "HH-mm-ss")
+                KovetzExtension = "jpg"
                 ShemKovetzChadash = "pic" & OdShem & DatePart("yyyy", Now) & DatePart("m", Now) & _
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash

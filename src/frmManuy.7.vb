@@ -32,16 +32,14 @@ Partial Public Class frmManuy
                 ' proportions, so an 800 by 400 photo is squeezed to half its width.
                 Dim size As New Drawing.Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, size)
+                picLoad.Image.Dispose()
                 Me.picLoad.Image = ShemPic
 
-                ' Format "hh" is the 12-hour clock with no AM or PM marker. At 10:05:09 this gives
-                ' "10-05-09".
-                ShaaNow = Format(Now(), "hh-mm-ss")
+                ' Format "HH" is the 24-hour clock. At 22:05:09 this gives "22-05-09".
+                ShaaNow = Format(Now(), "HH-mm-ss")
 
-                ' Takes the last three characters of the path as the extension, so "photo.jpg"
-                ' gives "jpg" and a name ending ".jpeg" would give "peg". Every type in the dialog
-                ' filter has a three-letter extension.
-                KovetzExtension = Mid(ShemTmuna9, Len(ShemTmuna9) - 2, 3)
+                ' The copy is JPEG data whatever the source's type, so its name ends "jpg".
+                KovetzExtension = "jpg"
 
 
                 ' The parts are joined with no separators, and month and day are not zero-padded.
@@ -59,8 +57,7 @@ Partial Public Class frmManuy
                 DestinationFile = App_Path() & "Pics/" & _
                                          ShemKovetzChadash
 
-                ' The data is always written as JPEG, while the file name keeps the source
-                ' extension. A source ending "png" gives JPEG data under a ".png" name.
+                ' The data is always written as JPEG, as the name's "jpg" says.
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' From here on, later code sees the Pics copy. Case 1 has no Pics check, so
@@ -91,11 +88,12 @@ Partial Public Class frmManuy
 
                 Dim size As New Drawing.Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, size)
+                picLoad.Image.Dispose()
                 Me.picLoad.Image = ShemPic
 
-                ShaaNow = Format(Now(), "hh-mm-ss")
+                ShaaNow = Format(Now(), "HH-mm-ss")
 
-                KovetzExtension = Mid(NativManuy9, Len(NativManuy9) - 2, 3)
+                KovetzExtension = "jpg"
 
 
                 ShemKovetzChadash = "pic" & _
@@ -144,11 +142,12 @@ Partial Public Class frmManuy
 
                 Dim size As New Drawing.Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, size)
+                picLoad.Image.Dispose()
                 Me.picLoad.Image = ShemPic
 
-                ShaaNow = Format(Now(), "hh-mm-ss")
+                ShaaNow = Format(Now(), "HH-mm-ss")
 
-                KovetzExtension = Mid(ShemTmuna10, Len(ShemTmuna10) - 2, 3)
+                KovetzExtension = "jpg"
 
 
                 ShemKovetzChadash = "pic" & _
@@ -188,11 +187,12 @@ Partial Public Class frmManuy
 
                 Dim size As New Drawing.Size(400, 400)
                 ShemPic = New Bitmap(picLoad.Image, size)
+                picLoad.Image.Dispose()
                 Me.picLoad.Image = ShemPic
 
-                ShaaNow = Format(Now(), "hh-mm-ss")
+                ShaaNow = Format(Now(), "HH-mm-ss")
 
-                KovetzExtension = Mid(NativManuy10, Len(NativManuy10) - 2, 3)
+                KovetzExtension = "jpg"
 
 
                 ShemKovetzChadash = "pic" & _

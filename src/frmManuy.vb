@@ -196,7 +196,7 @@ Partial Public Class frmManuy
 
     '----------------
 
-    Public Declare Function apiCopyFile Lib "kernel32" Alias "CopyFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String, ByVal bFailIfExists As Long) As Long
+    Public Declare Function apiCopyFile Lib "kernel32" Alias "CopyFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String, ByVal bFailIfExists As Integer) As Integer
     ''' <summary>
     ''' One dialog instance serves every picture button, so properties set on it, such as a filter
     ''' or starting folder, carry over from one pick to the next.

@@ -27,70 +27,73 @@ Partial Public Class frmManuy
 
     Private Sub frmManuy_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' The connection stays open through every list load and the record display below, and is
-        ' closed only at the end.
+        ' closed only at the end, or by Finally when one of them throws.
         con.ConnectionString = Variables.DbProvider & Variables.DbSource
         con.Open()
+        Try
+            LoadGender()
+            LoadGova()
+            LoadMishpachti()
+            LoadMotza()
+            LoadSafa()
+            LoadDat()
+            LoadHaskala()
+            LoadGuf()
+            LoadEyes()
+            LoadHairColor()
+            LoadHairType()
+            LoadCity()
 
-        LoadGender()
-        LoadGova()
-        LoadMishpachti()
-        LoadMotza()
-        LoadSafa()
-        LoadDat()
-        LoadHaskala()
-        LoadGuf()
-        LoadEyes()
-        LoadHairColor()
-        LoadHairType()
-        LoadCity()
+            ' NakeTofes runs after all lookup lists are filled.
+            NakeTofes()
 
-        ' NakeTofes runs after all lookup lists are filled.
-        NakeTofes()
+            ' For any ManuyIndicator other than 1 or 2, neither case runs and both buttons keep their
+            ' designer visibility.
+            Select Case Variables.ManuyIndicator
+                Case 1
+                    'add maneuy  male
+                    btnUpdate.Visible = False
+                    ' A new record always starts with chkPaeil checked, and the user cannot change it
+                    ' because the box is hidden.
+                    chkPaeil.CheckState = CheckState.Checked
+                    chkPaeil.Visible = False
 
-        ' For any ManuyIndicator other than 1 or 2, neither case runs and both buttons keep their
-        ' designer visibility.
-        Select Case Variables.ManuyIndicator
-            Case 1
-                'add maneuy  male
-                btnUpdate.Visible = False
-                ' A new record always starts with chkPaeil checked, and the user cannot change it
-                ' because the box is hidden.
-                chkPaeil.CheckState = CheckState.Checked
-                chkPaeil.Visible = False
+                    ' Matzav 1 and 2 get no save button, so they cannot add a record.
+                    If Variables.Matzav = 1 Or Variables.Matzav = 2 Then 'rav
+                        btnSave.Visible = False
+                    Else
+                        btnSave.Visible = True
+                    End If
 
-                ' Matzav 1 and 2 get no save button, so they cannot add a record.
-                If Variables.Matzav = 1 Or Variables.Matzav = 2 Then 'rav
+                Case 2
+                    'it is update maneuy
                     btnSave.Visible = False
-                Else
-                    btnSave.Visible = True
-                End If
 
-            Case 2
-                'it is update maneuy
-                btnSave.Visible = False
+                    If Variables.Matzav = 1 Or Variables.Matzav = 2 Then
+                        btnUpdate.Visible = False
+                    Else
+                        btnUpdate.Visible = True
+                    End If
 
-                If Variables.Matzav = 1 Or Variables.Matzav = 2 Then
-                    btnUpdate.Visible = False
-                Else
-                    btnUpdate.Visible = True
-                End If
+                    HatzegManuyMaleWithUpdate()
 
-                HatzegManuyMaleWithUpdate()
+                    ' This runs last in the update case, so it hides the update button even where
+                    ' Matzav allowed it.
+                    If Variables.ManuyZihuy = False Then
+                        txtLname.Visible = False
+                        txtAddress.Visible = False
+                        txtTel.Visible = False
+                        txtEmail.Visible = False
+                        btnUpdate.Visible = False
+                    End If
 
-                ' This runs last in the update case, so it hides the update button even where
-                ' Matzav allowed it.
-                If Variables.ManuyZihuy = False Then
-                    txtLname.Visible = False
-                    txtAddress.Visible = False
-                    txtTel.Visible = False
-                    txtEmail.Visible = False
-                    btnUpdate.Visible = False
-                End If
-
-        End Select
+            End Select
 
 
-        con.Close()
+            con.Close()
+        Finally
+            con.Close()
+        End Try
 
     End Sub
 End Class

@@ -73,32 +73,36 @@ Public Class frmMevukash
         con.ConnectionString = DbProvider & DbSource
         '--------------------------------------------------------------------------------------------------
         con.Open()
-        LoadGilaim()
-        LoadMishpachti()
-        LoadMotza()
-        MotzaClick()
-        MishpachtiClick()
-        LoadSafa()
-        SafaClick()
-        LoadDat()
-        DatClick()
-        LoadHaskala()
-        HaskalaClick()
-        LoadGuf()
-        GufClick()
-        ' This runs after every grid is filled and its ...Click sub has turned off MultiSelect.
-        ' The stored choice selected here then replaces the row-0 selection. When no row matches
-        ' the stored id, the first row stays selected.
-        LoadManuyMevukash()
-        con.Close()
+        Try
+            LoadGilaim()
+            LoadMishpachti()
+            LoadMotza()
+            MotzaClick()
+            MishpachtiClick()
+            LoadSafa()
+            SafaClick()
+            LoadDat()
+            DatClick()
+            LoadHaskala()
+            HaskalaClick()
+            LoadGuf()
+            GufClick()
+            ' This runs after every grid is filled and its ...Click sub has turned off MultiSelect.
+            ' The stored choice selected here then replaces the row-0 selection. When no row matches
+            ' the stored id, the first row stays selected.
+            LoadManuyMevukash()
+            con.Close()
 
-        ' For Matzav 1 or 2 the button is hidden, so the screen only shows the stored search and
-        ' cannot save it.
-        If Matzav = 1 Or Matzav = 2 Then
-            btnUpdate.Visible = False
-        Else
-            btnUpdate.Visible = True
-        End If
+            ' For Matzav 1 or 2 the button is hidden, so the screen only shows the stored search and
+            ' cannot save it.
+            If Matzav = 1 Or Matzav = 2 Then
+                btnUpdate.Visible = False
+            Else
+                btnUpdate.Visible = True
+            End If
+        Finally
+            con.Close()
+        End Try
     End Sub
     Private Sub LoadManuyMevukash()
         ds.Clear()
@@ -115,7 +119,7 @@ Public Class frmMevukash
         ' If the stored upper age is below the stored lower age, it is not among the items and
         ' cannot be selected.
         lstAdGil.Text = ds.Tables("ManuyMevukash").Rows(0)("AdGilW")
-        txtRemarkW.Text = ds.Tables("ManuyMevukash").Rows(0)("RemarkW")
+        txtRemarkW.Text = ds.Tables("ManuyMevukash").Rows(0)("RemarkW").ToString
         '-----------------------------------------------------------------------------------------------------------------------------------------
         Dim c As Integer = 0
         ' This compares the hidden id column with the stored id and stops at the first match. The
@@ -179,7 +183,7 @@ Public Class frmMevukash
             c += 1
         Next
         '--------------------------------------------------------------------------------------------------
-        txtRemarkW.Text = ds.Tables("ManuyMevukash").Rows(0)("RemarkW")
+        txtRemarkW.Text = ds.Tables("ManuyMevukash").Rows(0)("RemarkW").ToString
 
     End Sub
 

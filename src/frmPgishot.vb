@@ -104,9 +104,8 @@ Public Class frmPgishot
         For incDecFE = 0 To MaxRowsFE - 1
             dtgFemale.Rows.Add()
             path = dsFE.Tables("FemaleList").Rows(incDecFE)("picMain")
-            ' Image.FromFile throws on a missing or unreadable file, stopping the load, and keeps
-            ' the file open while the image lives.
-            img = Drawing.Image.FromFile(path)
+            ' A missing or unreadable picture shows the placeholder, and no file is held open.
+            img = TmunaLeReshima(path, FemalePic)
             dgvImgCol.Image = img
             With dtgFemale.Rows(incDecFE)
                 .Height = 50
@@ -182,7 +181,7 @@ Public Class frmPgishot
         For incDecMA = 0 To MaxRowsMA - 1
             dtgMale.Rows.Add()
             path = dsMA.Tables("MaleList").Rows(incDecMA)("picMain")
-            img = Drawing.Image.FromFile(path)
+            img = TmunaLeReshima(path, MalePic)
             dgvImgCol.Image = img
             With dtgMale.Rows(incDecMA)
                 .Height = 50
@@ -246,54 +245,57 @@ Public Class frmPgishot
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
         ' Load leaves the connection closed, so it is reopened here.
         If con.State = ConnectionState.Closed Then con.Open()
+        Try
+            ' The table is filled only to give NewRow its schema; the single added row is what Update
+            ' sends.
+            ds.Clear()
+            sql = "SELECT Pdate,Ptime, MaleManuyId,MalePicMain,MaleFullName,MaleGil, FemaleManuyId,FemalePicMain,FemaleFullName,FemaleGil, Address,City,PlaceName,Remark,Butza,Sikum,MaleRemark,FemaleRemark FROM tblPgishot"
 
-        ' The table is filled only to give NewRow its schema; the single added row is what Update
-        ' sends.
-        ds.Clear()
-        sql = "SELECT Pdate,Ptime, MaleManuyId,MalePicMain,MaleFullName,MaleGil, FemaleManuyId,FemalePicMain,FemaleFullName,FemaleGil, Address,City,PlaceName,Remark,Butza,Sikum,MaleRemark,FemaleRemark FROM tblPgishot"
+            da = New OleDbDataAdapter(sql, con)
+            da.Fill(ds, "PgisgaSave")
+            ' The builder derives the INSERT from the SELECT above, so the row fields set below must
+            ' match that column list.
+            Dim cmdbl As New OleDbCommandBuilder(da)
 
-        da = New OleDbDataAdapter(sql, con)
-        da.Fill(ds, "PgisgaSave")
-        ' The builder derives the INSERT from the SELECT above, so the row fields set below must
-        ' match that column list.
-        Dim cmdbl As New OleDbCommandBuilder(da)
+            Dim rowCursor, rowCursorFE As Integer
+            rowCursor = dtgMale.CurrentRow.Index
+            rowCursorFE = dtgFemale.CurrentRow.Index
 
-        Dim rowCursor, rowCursorFE As Integer
-        rowCursor = dtgMale.CurrentRow.Index
-        rowCursorFE = dtgFemale.CurrentRow.Index
+            Dim myrow As DataRow = ds.Tables("PgisgaSave").NewRow
+            ' Stores the picker's displayed text in dd/MM/yyyy form, not its Value.
+            myrow("Pdate") = txtPdate.Text
+            myrow("Ptime") = txtPTime.Text
+            myrow("MaleManuyId") = MaleManuyIdChoose
+            myrow("MalePicMain") = MalePicMain
+            myrow("MaleFullName") = txtMaleName.Text
+            ' Column 5 is Gil, the age of the currently selected man.
+            myrow("MaleGil") = dtgMale(5, rowCursor).Value
+            myrow("FemaleManuyId") = FemaleManuyIdChoose
+            myrow("FemalePicMain") = FemalePicMain
+            myrow("FemaleFullName") = txtFemaleName.Text
+            myrow("FemaleGil") = dtgFemale(5, rowCursorFE).Value
+            myrow("Address") = txtAddress.Text
+            myrow("City") = cmbCity.Text
+            myrow("PlaceName") = txtPlaceName.Text
+            myrow("Remark") = txtRemark.Text
+            ' A new meeting is always saved as not yet held, with empty remarks for both sides.
+            myrow("Butza") = False
+            myrow("Sikum") = "עדיין לא התקיימה"
+            myrow("MaleRemark") = ""
+            myrow("FemaleRemark") = ""
 
-        Dim myrow As DataRow = ds.Tables("PgisgaSave").NewRow
-        ' Stores the picker's displayed text in dd/MM/yyyy form, not its Value.
-        myrow("Pdate") = txtPdate.Text
-        myrow("Ptime") = txtPTime.Text
-        myrow("MaleManuyId") = MaleManuyIdChoose
-        myrow("MalePicMain") = MalePicMain
-        myrow("MaleFullName") = txtMaleName.Text
-        ' Column 5 is Gil, the age of the currently selected man.
-        myrow("MaleGil") = dtgMale(5, rowCursor).Value
-        myrow("FemaleManuyId") = FemaleManuyIdChoose
-        myrow("FemalePicMain") = FemalePicMain
-        myrow("FemaleFullName") = txtFemaleName.Text
-        myrow("FemaleGil") = dtgFemale(5, rowCursorFE).Value
-        myrow("Address") = txtAddress.Text
-        myrow("City") = cmbCity.Text
-        myrow("PlaceName") = txtPlaceName.Text
-        myrow("Remark") = txtRemark.Text
-        ' A new meeting is always saved as not yet held, with empty remarks for both sides.
-        myrow("Butza") = False
-        myrow("Sikum") = "עדיין לא התקיימה"
-        myrow("MaleRemark") = ""
-        myrow("FemaleRemark") = ""
+            ds.Tables("PgisgaSave").Rows.Add(myrow)
+            da.Update(ds, "PgisgaSave")
 
-        ds.Tables("PgisgaSave").Rows.Add(myrow)
-        da.Update(ds, "PgisgaSave")
+            con.Close()
 
-        con.Close()
+            ' Appends a timestamped line to the shared activity log.
+            Peilut = Peilut & "שמר פגישה חדשה" & Now & vbCrLf
 
-        ' Appends a timestamped line to the shared activity log.
-        Peilut = Peilut & "שמר פגישה חדשה" & Now & vbCrLf
-
-        Me.Close()
+            Me.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Private Sub btnSave_MouseLeave(sender As System.Object, e As System.EventArgs) Handles btnSave.MouseLeave

@@ -153,8 +153,8 @@ Public Class frmPgishotList
             ' its row. Grid row n matches dataset row n.
             PathMale = ds.Tables("PgishotList").Rows(incDec).Item("MalePicMain")
             PathFemale = ds.Tables("PgishotList").Rows(incDec).Item("FemalePicMain")
-            ImageMale = Image.FromFile(PathMale)
-            ImageFemale = Image.FromFile(PathFemale)
+            ImageMale = TmunaLeReshima(PathMale, MalePic)
+            ImageFemale = TmunaLeReshima(PathFemale, FemalePic)
             imCol.Image = ImageMale
             imCol2.Image = ImageFemale
             With dtgPgishot.Rows(incDec)
@@ -203,21 +203,26 @@ Public Class frmPgishotList
             con.Close()
             Cursor = Cursors.Default
         Else
-            txtPdate.Text = Format(dsPG.Tables("Pgisha").Rows(0).Item("Pdate"), "dd/MM/yyyy")
-            ' HH:mm gives four digits, which fill the 00:00 mask exactly.
-            txtPTime.Text = Format(dsPG.Tables("Pgisha").Rows(0).Item("Ptime"), "HH:mm")
-            txtAddress.Text = dsPG.Tables("Pgisha").Rows(0).Item("Address")
-            ' cmbCity and cmbSikum are drop-down lists, so a stored value shows only if it matches
-            ' one of their items.
-            cmbCity.Text = dsPG.Tables("Pgisha").Rows(0).Item("City")
-            txtPlaceName.Text = dsPG.Tables("Pgisha").Rows(0).Item("PlaceName")
-            txtRemark.Text = dsPG.Tables("Pgisha").Rows(0).Item("Remark")
-            chkButza.Checked = dsPG.Tables("Pgisha").Rows(0).Item("Butza")
-            cmbSikum.Text = dsPG.Tables("Pgisha").Rows(0).Item("Sikum")
-            txtMaleRemark.Text = dsPG.Tables("Pgisha").Rows(0).Item("MaleRemark")
-            txtFemaleRemark.Text = dsPG.Tables("Pgisha").Rows(0).Item("FemaleRemark")
-            con.Close()
-            Cursor = Cursors.Default
+            ' An empty text field shows empty. Should a read still fail, Finally closes the
+            ' connection and resets the cursor.
+            Try
+                txtPdate.Text = Format(dsPG.Tables("Pgisha").Rows(0).Item("Pdate"), "dd/MM/yyyy")
+                ' HH:mm gives four digits, which fill the 00:00 mask exactly.
+                txtPTime.Text = Format(dsPG.Tables("Pgisha").Rows(0).Item("Ptime"), "HH:mm")
+                txtAddress.Text = dsPG.Tables("Pgisha").Rows(0).Item("Address").ToString
+                ' cmbCity and cmbSikum are drop-down lists, so a stored value shows only if it matches
+                ' one of their items.
+                cmbCity.Text = dsPG.Tables("Pgisha").Rows(0).Item("City").ToString
+                txtPlaceName.Text = dsPG.Tables("Pgisha").Rows(0).Item("PlaceName").ToString
+                txtRemark.Text = dsPG.Tables("Pgisha").Rows(0).Item("Remark").ToString
+                chkButza.Checked = dsPG.Tables("Pgisha").Rows(0).Item("Butza")
+                cmbSikum.Text = dsPG.Tables("Pgisha").Rows(0).Item("Sikum").ToString
+                txtMaleRemark.Text = dsPG.Tables("Pgisha").Rows(0).Item("MaleRemark").ToString
+                txtFemaleRemark.Text = dsPG.Tables("Pgisha").Rows(0).Item("FemaleRemark").ToString
+            Finally
+                con.Close()
+                Cursor = Cursors.Default
+            End Try
         End If
 
     End Sub

@@ -466,7 +466,7 @@ Partial Public Class frmSearch
         MotzaIdChoose = dtgMotza.Item(0, intCurrentRowIndex).Value.ToString
         MotzaNameChoose = dtgMotza.Item(1, intCurrentRowIndex).Value.ToString
         If MotzaNameChoose = "לא משנה" Then
-            MotzaNameChoose = "(Mishpachti <> 'לא משנה') "
+            MotzaNameChoose = "(Motza <> 'לא משנה') "
         Else : MotzaNameChoose = "(Motza = '" & MotzaNameChoose & "') "
         End If
 
@@ -508,7 +508,7 @@ Partial Public Class frmSearch
         DatIdChoose = dtgDat.Item(0, intCurrentRowIndex).Value.ToString
         DatNameChoose = dtgDat.Item(1, intCurrentRowIndex).Value.ToString
         If DatNameChoose = "לא משנה" Then
-            DatNameChoose = "(Safa <> 'לא משנה') "
+            DatNameChoose = "(Dat <> 'לא משנה') "
         Else : DatNameChoose = "(Dat = '" & DatNameChoose & "') "
         End If
 

@@ -236,6 +236,8 @@ Partial Public Class frmSearch
         Dim response As HttpWebResponse = request.GetResponse()
         Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
         Dim urlText As String = sr.ReadToEnd()
+        sr.Close()
+        response.Close()
         Dim currentVersionGlobal As String = Application.ProductVersion
         lblCurrentVersion.Text = currentVersionGlobal
         btnShidrug.Text = urlText
@@ -306,7 +308,14 @@ Partial Public Class frmSearch
 
         Catch ex As Exception
             con.Close()
-            TzorKotarotTable()
+            ' Where the table is there already, CREATE TABLE fails: the labels then keep the
+            ' headings read so far and their own texts.
+            Try
+                TzorKotarotTable()
+            Catch exTable As Exception
+                con.Close()
+                Exit Sub
+            End Try
             HaaleKotarot()
         End Try
         con.Close()

@@ -85,8 +85,12 @@ Public Class EmailTests
         Dim s = InEmail(0, Sub(m)
                                m.txtTo.Text = ""
                                m.btnSend.PerformClick()
+                               Assert.Contains("יש להוסיף נמענים לקבלת דואר אלקטרוני", TakeSaid())
+                               m.txtTo.Text = "avi@example.com,"
+                               m.btnSend.PerformClick()
+                               Assert.Contains("Exception", TakeSaid())
+                               Assert.True(m.Visible)
                            End Sub)
-        Assert.Contains("יש להוסיף נמענים לקבלת דואר אלקטרוני", TakeSaid())
         Assert.Empty(IO.Directory.GetFiles(Mail))
         Run(Sub() s.Close())
     End Sub
@@ -113,8 +117,10 @@ Public Class EmailTests
     <Fact>
     Public Sub TheQuestionnaireFillsTheBodyAndTheFormIsClearedOrClosed()
         Seed()
+        Exec("UPDATE tblBus SET Email = 'office@example.com'")
         Dim s = InEmail(0, Sub(m)
                                m.btnMiluyPratimManuy.PerformClick()
+                               Assert.EndsWith("ונשתמע בקרוב" & vbCrLf & vbCrLf & "office@example.com" & vbCrLf, m.txtMessage.Text)
                                Assert.Equal("הודעה עבור אבי לוי למילוי פרטים", m.txtSubject.Text)
                                Assert.Contains("לכבוד: אבי לוי", m.txtMessage.Text)
                                Assert.Contains("צבע עיניים" & vbCrLf & "צבע שיער" & vbCrLf & "סוג שיער", m.txtMessage.Text)

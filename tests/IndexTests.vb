@@ -47,6 +47,13 @@ Public Class IndexTests
                     x.txtSafa.Text = "צרפתית"
                     x.btnSaveSafa.PerformClick()
                     Assert.Contains("צרפתית", Column(x.dtgSafa))
+                    x.dtgSafa.CurrentCell = x.dtgSafa.Rows(4).Cells(1)
+                    Exec("DELETE FROM tblSafa WHERE Safa = 'צרפתית'")
+                    x.txtSafa.Text = "צרפתית חדשה"
+                    Assert.ThrowsAny(Of Exception)(Sub() x.btnUpdateSafa.PerformClick())
+                    x.txtSafa.Text = "צרפתית"
+                    x.btnSaveSafa.PerformClick()
+                    Assert.Contains("צרפתית", Column(x.dtgSafa))
                 End Sub)
         InNewCard(Sub(c)
                       Assert.Equal("חילוני,דתי,חרדי לאומי", Column(c.dtgDat))
@@ -110,8 +117,11 @@ Public Class IndexTests
         Assert.Equal(30L, r("MegilW")) : Assert.Equal(50L, r("AdGilW"))
         Assert.Equal(3L, r("DatIdW")) : Assert.Equal(3L, r("GufIdW")) : Assert.Equal(1L, r("SafaIdW"))
         Assert.Equal("רק מהמרכז", r("RemarkW"))
-        Exec("UPDATE tblManuy SET GufIdW = 2 WHERE Fname = 'אבי'")
-        Expect(Of frmMevukash)(Sub(m) Assert.Equal("30", m.lstMegil.Text))
+        Exec("UPDATE tblManuy SET GufIdW = 2, RemarkW = NULL WHERE Fname = 'אבי'")
+        Expect(Of frmMevukash)(Sub(m)
+                                   Assert.Equal("30", m.lstMegil.Text)
+                                   Assert.Equal("", m.txtRemarkW.Text)
+                               End Sub)
         Run(Sub() s.btnSaveSearchManuy.PerformClick())
         Run(Sub()
                 s.btnMevukash.PerformClick()

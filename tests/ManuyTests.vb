@@ -61,6 +61,8 @@ Public Class ManuyTests
                       c.txtBdate.Text = "01/01/1990"
                       Assert.Equal(CStr(Today.Year - 1990), c.txtGil.Text)
                       Assert.NotEqual("", c.txtHebrewBdate.Text)
+                      c.txtBdate.Text = Format(Today.AddYears(-30).AddDays(1), "dd/MM/yyyy")
+                      Assert.Equal("29", c.txtGil.Text)
                   End Sub)
     End Sub
 
@@ -77,6 +79,10 @@ Public Class ManuyTests
                       c.dtgGender.CurrentCell = c.dtgGender.Rows(0).Cells(1)
                       c.dtgDat.CurrentCell = c.dtgDat.Rows(2).Cells(1)
                       c.txtBdate.Text = "01/01/1990"
+                      ChoosePic(c, c.btnPicMain, Photo("gone.jpg"))
+                      IO.File.Delete(IO.Path.Combine(IO.Path.GetTempPath(), "gone.jpg"))
+                      Assert.ThrowsAny(Of Exception)(Sub() c.btnSave.PerformClick())
+                      Assert.Equal(Cursors.Default, c.Cursor)
                       ChoosePic(c, c.btnPicMain, one)
                       c.btnSave.PerformClick()
                       Assert.Contains("שמירת מנוי חדש בוצעה בהצלחה", TakeSaid())
@@ -110,7 +116,12 @@ Public Class ManuyTests
     Public Sub ExistingCardShowsTheSubscriberAndHidesTheIdentifyingFields()
         FreshDb()
         AddManuy("אבי", "לוי", 2, 30, datId:=4)
+        Exec("UPDATE tblManuy SET pic3 = '/tmp/no-such-photo.jpg', Paeil = 1")
         InExistingCard(0, Sub(c)
+                              Assert.Contains("תמונה לא נמצאה", TakeSaid())
+                              Assert.Equal(MalePic, c.pic3.ImageLocation)
+                              Assert.Equal(MalePic, c.pic10.ImageLocation)
+                              Assert.True(c.chkPaeil.Checked)
                               Assert.Equal("כרטיס מנוי של אבי לוי", c.Text)
                               Assert.Equal("לוי", c.txtLname.Text)
                               Assert.Equal("050-1234567", c.txtTel.Text)

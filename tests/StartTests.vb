@@ -46,6 +46,39 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub StartUnderAMonthFirstCultureComparesAndLogsTheDatesAsDates()
+        FreshDb("INSERT INTO tblEntries (KDate, KTime, SgiraTime) VALUES ('" & Format(Today, "yyyy-MM-dd") & " 00:00:00', '2000-01-01 10:00:00', '2000-01-01 10:00:00');")
+        Dim he = Globalization.CultureInfo.CurrentCulture
+        Dim f As frmMainRenterel = Nothing
+        Run(Sub() Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US"))
+        Try
+            Run(Sub()
+                    f = New frmMainRenterel
+                    f.Show()
+                End Sub)
+            Run(Sub() f.Close())
+        Finally
+            Run(Sub() Threading.Thread.CurrentThread.CurrentCulture = he)
+        End Try
+        Assert.DoesNotContain("שגיאת תאריך נוכחי", TakeSaid())
+        Assert.Equal(Today, Scalar("SELECT KDate FROM tblEntries WHERE KnisaId = 2"))
+    End Sub
+
+    <Fact>
+    Public Sub StartWithFewerThanSevenHeadingsKeepsTheLabelsItHasNoHeadingFor()
+        FreshDb("CREATE TABLE tblKotarot (KoteretId INTEGER PRIMARY KEY, Koteret TEXT);" &
+                "INSERT INTO tblKotarot VALUES (1, 'עיניים'), (2, 'שיער'), (3, 'גוון שיער');")
+        Start()
+        Dim s = SearchWindow()
+        Run(Sub() s.Show())
+        Run(Sub()
+                Assert.Equal("עיניים", Renterel.My.MyProject.Forms.frmIndex.lblEyes.Text)
+                s.Close()
+            End Sub)
+        Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM tblKotarot"))
+    End Sub
+
+    <Fact>
     Public Sub StartWithTheLogoMissingAsksToDownloadIt()
         FreshDb("UPDATE tblBus SET Logo = 'NoSuchLogo.jpg';")
         ' "Yes" downloads the placeholder logo anew, and the failed download (no network here) removes it.
