@@ -439,7 +439,7 @@ Partial Public Class frmSearch
         ' other name becomes an equality test.
         If MishpachtiNameChoose = "לא משנה" Then
             MishpachtiNameChoose = "(Mishpachti <> 'לא משנה') "
-        Else : MishpachtiNameChoose = "(Mishpachti = '" & MishpachtiNameChoose & "') "
+        Else : MishpachtiNameChoose = "(Mishpachti = '" & Replace(MishpachtiNameChoose, "'", "''") & "') "
         End If
 
         'Load Manuy List of the choosen Mishpachti
@@ -467,7 +467,7 @@ Partial Public Class frmSearch
         MotzaNameChoose = dtgMotza.Item(1, intCurrentRowIndex).Value.ToString
         If MotzaNameChoose = "לא משנה" Then
             MotzaNameChoose = "(Motza <> 'לא משנה') "
-        Else : MotzaNameChoose = "(Motza = '" & MotzaNameChoose & "') "
+        Else : MotzaNameChoose = "(Motza = '" & Replace(MotzaNameChoose, "'", "''") & "') "
         End If
 
         'Load Manuy List of the choosen Motza
@@ -488,7 +488,7 @@ Partial Public Class frmSearch
         SafaNameChoose = dtgSafa.Item(1, intCurrentRowIndex).Value.ToString
         If SafaNameChoose = "לא משנה" Then
             SafaNameChoose = "(Safa <> 'לא משנה') "
-        Else : SafaNameChoose = "(Safa = '" & SafaNameChoose & "') "
+        Else : SafaNameChoose = "(Safa = '" & Replace(SafaNameChoose, "'", "''") & "') "
         End If
 
         'Load Manuy List of the choosen Safa
@@ -509,7 +509,7 @@ Partial Public Class frmSearch
         DatNameChoose = dtgDat.Item(1, intCurrentRowIndex).Value.ToString
         If DatNameChoose = "לא משנה" Then
             DatNameChoose = "(Dat <> 'לא משנה') "
-        Else : DatNameChoose = "(Dat = '" & DatNameChoose & "') "
+        Else : DatNameChoose = "(Dat = '" & Replace(DatNameChoose, "'", "''") & "') "
         End If
 
         'Load Manuy List of the choosen Dat
@@ -530,7 +530,7 @@ Partial Public Class frmSearch
         HaskalaNameChoose = dtgHaskala.Item(1, intCurrentRowIndex).Value.ToString
         If HaskalaNameChoose = "לא משנה" Then
             HaskalaNameChoose = "(Haskala <> 'לא משנה') "
-        Else : HaskalaNameChoose = "(Haskala = '" & HaskalaNameChoose & "') "
+        Else : HaskalaNameChoose = "(Haskala = '" & Replace(HaskalaNameChoose, "'", "''") & "') "
         End If
 
         'Load Manuy List of the choosen Haskala
@@ -552,7 +552,7 @@ Partial Public Class frmSearch
         GufNameChoose = dtgGuf.Item(1, intCurrentRowIndex).Value.ToString
         If GufNameChoose = "לא משנה" Then
             GufNameChoose = "(Guf <> 'לא משנה') "
-        Else : GufNameChoose = "(Guf = '" & GufNameChoose & "') "
+        Else : GufNameChoose = "(Guf = '" & Replace(GufNameChoose, "'", "''") & "') "
         End If
 
         'Load Manuy List of the choosen Guf
