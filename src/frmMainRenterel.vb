@@ -365,8 +365,6 @@ Public Class frmMainRenterel
             LastKnisaDate = CDate(ds.Tables("Knisot").Rows(incDec).Item(1))
             Dim DateToday As Date
             DateToday = Date.Today
-            Dim TodayDay As String
-            TodayDay = Format(DateToday.Date, "dd/MM/yyyy")
             ' Stops the start when today is earlier than the last logged entry date. Exit Sub
             ' skips the insert below, so a backward date is never written to tblEntries. The dates
             ' are compared as dates, whatever the culture's day and month order.

@@ -90,22 +90,8 @@ Partial Public Class frmManuy
 
         NativManuyMain = ds.Tables("Manuy").Rows(0).Item("picMain")
         ' If the stored path fails to load, a message names the path and the gender default is
-        ' shown in its place. pic1 to pic10 below get the same fallback from HaaleTmuna.
-        Try
-            picMain.Load(NativManuyMain)
-        Catch ex As Exception
-            MsgBox("לא ניתן לאתר את התמונה:" & vbNewLine & NativManuyMain, vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "תמונה לא נמצאה")
-            ' GenderId 2 gets MalePic and every other value gets FemalePic. NativManuyMain then
-            ' holds the default path, not the one from the row.
-            If GenderIdShow = 2 Then
-                NativManuyMain = MalePic
-            Else
-                NativManuyMain = FemalePic
-            End If
-            ' This second Load has no handler of its own, so a missing default image raises from
-            ' here.
-            picMain.Load(NativManuyMain)
-        End Try
+        ' shown in its place. pic1 to pic10 below get the same fallback.
+        NativManuyMain = HaaleTmuna(picMain, NativManuyMain)
         picMain.SizeMode = PictureBoxSizeMode.Zoom
 
         NativManuy1 = ds.Tables("Manuy").Rows(0).Item("pic1")
@@ -153,19 +139,22 @@ Partial Public Class frmManuy
     End Sub
 
     ''' <summary>
-    ''' Shows a stored picture, as picMain does: a path that cannot be loaded is named in a message
-    ''' and the gender default is shown, and returned to be kept, in its place.
+    ''' Shows a stored picture: a path that cannot be loaded is named in a message and the gender
+    ''' default is shown, and returned to be kept, in its place.
     ''' </summary>
     Private Function HaaleTmuna(ByVal pic As PictureBox, ByVal Nativ As String) As String
         Try
             pic.Load(Nativ)
         Catch ex As Exception
             MsgBox("לא ניתן לאתר את התמונה:" & vbNewLine & Nativ, vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "תמונה לא נמצאה")
+            ' GenderId 2 gets MalePic and every other value gets FemalePic.
             If GenderIdShow = 2 Then
                 Nativ = MalePic
             Else
                 Nativ = FemalePic
             End If
+            ' This second Load has no handler of its own, so a missing default image raises from
+            ' here.
             pic.Load(Nativ)
         End Try
         Return Nativ
