@@ -1,6 +1,6 @@
 Imports System.IO
 Imports System.Data.SqlClient
-Imports Microsoft.ReportViewer.WinForms
+Imports Microsoft.Reporting.WinForms
 Imports System.Data.OleDb
 Imports System.Drawing.Color
 Imports System.Drawing
