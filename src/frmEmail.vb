@@ -34,8 +34,8 @@ Public Class frmEmail
         If Not IO.File.Exists(file) Then IO.File.Create(file).Dispose()
         Dim reader As New IO.StreamReader(file)
         Try
-            Me.txtSenderEmail.Text = CStr(reader.ReadLine)
-            Me.txtSismaEmail.Text = PtachSisma(CStr(reader.ReadLine))
+            Me.txtSenderEmail.Text = reader.ReadLine
+            Me.txtSismaEmail.Text = PtachSisma(reader.ReadLine)
             reader.Close()
         Catch ex As Exception
             Me.txtSenderEmail.Text = ""
