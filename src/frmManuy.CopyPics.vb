@@ -5,24 +5,24 @@ Partial Public Class frmManuy
 
 #Region " Variables Definitions "
     Private Enum EnumManuyIndicator As Byte
-        Roeh = 1
-        Zachai = 2
+        Hosafa = 1
+        Idkun = 2
     End Enum
 
 #End Region
 
     ''' <summary>
-    ''' Copies the photo of slot 4. ManuyIndicator picks the field: Roeh uses ShemTmuna4 and Zachai
+    ''' Copies the photo of slot 4. ManuyIndicator picks the field: Hosafa uses ShemTmuna4 and Idkun
     ''' uses NativManuy4. On a save, that field is replaced by the new path in Pics, and picLoad and
     ''' ShemPic hold the 400 by 400 copy.
     ''' </summary>
     Private Sub CopyPic4()
 
         ' Every skip below leaves through Exit Sub, so it also skips the 3-second sleep at the
-        ' end. The sleep runs only after a save, or when ManuyIndicator is neither Roeh nor
-        ' Zachai, and it blocks the calling thread.
+        ' end. The sleep runs only after a save, or when ManuyIndicator is neither Hosafa nor
+        ' Idkun, and it blocks the calling thread.
         Select Case ManuyIndicator
-            Case EnumManuyIndicator.Roeh
+            Case EnumManuyIndicator.Hosafa
 
                 ' Return If the pic wasn't uploaded
                 If ShemTmuna4 = MalePic Or _
@@ -33,7 +33,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(ShemTmuna4)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ' This Bitmap constructor stretches the image to exactly 400 by 400, so a photo
                 ' that isn't square loses its aspect ratio.
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
@@ -52,14 +52,14 @@ Partial Public Class frmManuy
                                         DatePart("d", Now) & ShaaNow & "." & KovetzExtension
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 ' The Pics folder under App_Path() must already exist or Save throws. After this
-                ' the field holds the copy's path, so a later Zachai call stops at the folder
+                ' the field holds the copy's path, so a later Idkun call stops at the folder
                 ' check instead of copying again.
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
                 ' Set the new pic path to be saved in the db
                 ShemTmuna4 = DestinationFile
 
-            Case EnumManuyIndicator.Zachai
+            Case EnumManuyIndicator.Idkun
 
                 ' Return If the pic wasn't uploaded
                 If NativManuy4 = MalePic Or _
@@ -72,15 +72,15 @@ Partial Public Class frmManuy
                 Dim shem As New FileInfo(NativManuy4)
                 Dim PicPath As String = shem.DirectoryName()
                 ' DirectoryName has no trailing separator, so the compare uses "Pics" without the
-                ' backslash that DestinationFile gets. Only the Zachai branch has this check, so a
-                ' Roeh photo already in Pics is loaded and saved again under a new name.
+                ' backslash that DestinationFile gets. Only the Idkun branch has this check, so a
+                ' Hosafa photo already in Pics is loaded and saved again under a new name.
                 If PicPath = App_Path() & "Pics" Then
                     Exit Sub
                 End If
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(NativManuy4)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
@@ -109,7 +109,7 @@ Partial Public Class frmManuy
     Private Sub CopyPic5()
 
         Select Case ManuyIndicator
-            Case EnumManuyIndicator.Roeh
+            Case EnumManuyIndicator.Hosafa
 
                 ' Return If the pic wasn't uploaded
                 If ShemTmuna5 = MalePic Or _
@@ -120,7 +120,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(ShemTmuna5)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
@@ -136,7 +136,7 @@ Partial Public Class frmManuy
                 ' Set the new pic path to be saved in the db
                 ShemTmuna5 = DestinationFile
 
-            Case EnumManuyIndicator.Zachai
+            Case EnumManuyIndicator.Idkun
 
                 ' Return If the pic wasn't uploaded
                 If NativManuy5 = MalePic Or _
@@ -154,7 +154,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(NativManuy5)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
@@ -183,7 +183,7 @@ Partial Public Class frmManuy
     Private Sub CopyPic6()
 
         Select Case ManuyIndicator
-            Case EnumManuyIndicator.Roeh
+            Case EnumManuyIndicator.Hosafa
 
                 ' Return If the pic wasn't uploaded
                 If ShemTmuna6 = MalePic Or _
@@ -194,7 +194,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(ShemTmuna6)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
@@ -210,7 +210,7 @@ Partial Public Class frmManuy
                 ' Set the new pic path to be saved in the db
                 ShemTmuna6 = DestinationFile
 
-            Case EnumManuyIndicator.Zachai
+            Case EnumManuyIndicator.Idkun
 
                 ' Return If the pic wasn't uploaded
                 If NativManuy6 = MalePic Or _
@@ -228,7 +228,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(NativManuy6)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
@@ -257,7 +257,7 @@ Partial Public Class frmManuy
     Private Sub CopyPic7()
 
         Select Case ManuyIndicator
-            Case EnumManuyIndicator.Roeh
+            Case EnumManuyIndicator.Hosafa
 
                 ' Return If the pic wasn't uploaded
                 If ShemTmuna7 = MalePic Or _
@@ -268,7 +268,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(ShemTmuna7)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
@@ -284,7 +284,7 @@ Partial Public Class frmManuy
                 ' Set the new pic path to be saved in the db
                 ShemTmuna7 = DestinationFile
 
-            Case EnumManuyIndicator.Zachai
+            Case EnumManuyIndicator.Idkun
 
                 ' Return If the pic wasn't uploaded
                 If NativManuy7 = MalePic Or _
@@ -302,7 +302,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(NativManuy7)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
@@ -331,7 +331,7 @@ Partial Public Class frmManuy
     Private Sub CopyPic8()
 
         Select Case ManuyIndicator
-            Case EnumManuyIndicator.Roeh
+            Case EnumManuyIndicator.Hosafa
 
                 ' Return If the pic wasn't uploaded
                 If ShemTmuna8 = MalePic Or _
@@ -342,7 +342,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(ShemTmuna8)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic
@@ -358,7 +358,7 @@ Partial Public Class frmManuy
                 ' Set the new pic path to be saved in the db
                 ShemTmuna8 = DestinationFile
 
-            Case EnumManuyIndicator.Zachai
+            Case EnumManuyIndicator.Idkun
 
                 ' Return If the pic wasn't uploaded
                 If NativManuy8 = MalePic Or _
@@ -376,7 +376,7 @@ Partial Public Class frmManuy
 
                 ' Resize the Image in the picturebox
                 picLoad.Image = Image.FromFile(NativManuy8)
-                Dim PicSize As New System.Drawing.Size(CInt(400), CInt(400))
+                Dim PicSize As New System.Drawing.Size(400, 400)
                 ShemPic = New System.Drawing.Bitmap(picLoad.Image, PicSize)
                 picLoad.Image.Dispose()
                 picLoad.Image = ShemPic

@@ -47,10 +47,10 @@ Partial Public Class frmManuy
             ' NakeTofes runs after all lookup lists are filled.
             NakeTofes()
 
-            ' For any ManuyIndicator other than 1 or 2, neither case runs and both buttons keep their
+            ' For any ManuyIndicator other than Hosafa or Idkun, neither case runs and both buttons keep their
             ' designer visibility.
             Select Case Variables.ManuyIndicator
-                Case 1
+                Case EnumManuyIndicator.Hosafa
                     'add maneuy  male
                     btnUpdate.Visible = False
                     ' A new record always starts with chkPaeil checked, and the user cannot change it
@@ -65,7 +65,7 @@ Partial Public Class frmManuy
                         btnSave.Visible = True
                     End If
 
-                Case 2
+                Case EnumManuyIndicator.Idkun
                     'it is update maneuy
                     btnSave.Visible = False
 

@@ -8,14 +8,14 @@ Partial Public Class frmManuy
 
     ''' <summary>
     ''' Copies picture 9 into the program's Pics folder as a 400 by 400 JPEG, then points the path
-    ''' variable at the copy. ManuyIndicator 1 works on ShemTmuna9 and 2 on NativManuy9. Any other
+    ''' variable at the copy. Hosafa works on ShemTmuna9 and Idkun on NativManuy9. Any other
     ''' value copies nothing.
     ''' </summary>
     Private Sub CopyPic9()
 
         Select Case Variables.ManuyIndicator
 
-            Case 1
+            Case EnumManuyIndicator.Hosafa
                 ' The MalePic, FemalePic and NoPic paths are never copied. Leaving here also skips
                 ' the pause at the end of the method.
                 If ShemTmuna9 = Variables.MalePic _
@@ -60,11 +60,11 @@ Partial Public Class frmManuy
                 ' The data is always written as JPEG, as the name's "jpg" says.
                 picLoad.Image.Save(DestinationFile, Imaging.ImageFormat.Jpeg)
 
-                ' From here on, later code sees the Pics copy. Case 1 has no Pics check, so
+                ' From here on, later code sees the Pics copy. Hosafa has no Pics check, so
                 ' calling this again makes another copy.
                 ShemTmuna9 = DestinationFile
 
-            Case 2
+            Case EnumManuyIndicator.Idkun
 
                 If NativManuy9 = Variables.MalePic _
            Or NativManuy9 = Variables.FemalePic _
@@ -130,7 +130,7 @@ Partial Public Class frmManuy
 
         Select Case Variables.ManuyIndicator
 
-            Case 1
+            Case EnumManuyIndicator.Hosafa
                 If ShemTmuna10 = Variables.MalePic _
             Or ShemTmuna10 = Variables.FemalePic _
             Or ShemTmuna10 = Variables.NoPic Then
@@ -167,7 +167,7 @@ Partial Public Class frmManuy
 
                 ShemTmuna10 = DestinationFile
 
-            Case 2
+            Case EnumManuyIndicator.Idkun
 
                 If NativManuy10 = Variables.MalePic _
            Or NativManuy10 = Variables.FemalePic _

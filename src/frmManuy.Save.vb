@@ -133,10 +133,10 @@ Partial Public Class frmManuy
     ''' the variable at the new file.
     ''' </summary>
     Private Sub CopyMainPic()
-        ' Case 1 works on the ShemTmuna variables and case 2 on the NativManuy variables. Any
+        ' Hosafa works on the ShemTmuna variables and Idkun on the NativManuy variables. Any
         ' other ManuyIndicator value copies nothing.
         Select Case ManuyIndicator
-            Case 1
+            Case EnumManuyIndicator.Hosafa
                 ' Placeholder pictures are never copied. The variable keeps the placeholder's
                 ' path, and that path is what gets saved.
                 If ShemTmunaMain = MalePic Or ShemTmunaMain = FemalePic Or ShemTmunaMain = NoPic Then
@@ -161,7 +161,7 @@ Partial Public Class frmManuy
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ShemTmunaMain = DestinationFile
-            Case 2
+            Case EnumManuyIndicator.Idkun
                 If NativManuyMain = MalePic Or NativManuyMain = FemalePic Or NativManuyMain = NoPic Then
                     Exit Sub
                 End If
@@ -198,7 +198,7 @@ Partial Public Class frmManuy
     ''' </summary>
     Private Sub CopyPic1()
         Select Case ManuyIndicator
-            Case 1
+            Case EnumManuyIndicator.Hosafa
                 If ShemTmuna1 = MalePic Or ShemTmuna1 = FemalePic Or ShemTmuna1 = NoPic Then
                     Exit Sub
                 End If
@@ -213,7 +213,7 @@ Partial Public Class frmManuy
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ShemTmuna1 = DestinationFile
-            Case 2
+            Case EnumManuyIndicator.Idkun
                 If NativManuy1 = MalePic Or NativManuy1 = FemalePic Or NativManuy1 = NoPic Then
                     Exit Sub
                 End If
@@ -241,7 +241,7 @@ Partial Public Class frmManuy
 
     Private Sub CopyPic2()
         Select Case ManuyIndicator
-            Case 1
+            Case EnumManuyIndicator.Hosafa
                 If ShemTmuna2 = MalePic Or ShemTmuna2 = FemalePic Or ShemTmuna2 = NoPic Then
                     Exit Sub
                 End If
@@ -256,7 +256,7 @@ Partial Public Class frmManuy
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ShemTmuna2 = DestinationFile
-            Case 2
+            Case EnumManuyIndicator.Idkun
                 If NativManuy2 = MalePic Or NativManuy2 = FemalePic Or NativManuy2 = NoPic Then
                     Exit Sub
                 End If
@@ -284,7 +284,7 @@ Partial Public Class frmManuy
 
     Private Sub CopyPic3()
         Select Case ManuyIndicator
-            Case 1
+            Case EnumManuyIndicator.Hosafa
                 If ShemTmuna3 = MalePic Or ShemTmuna3 = FemalePic Or ShemTmuna3 = NoPic Then
                     Exit Sub
                 End If
@@ -299,7 +299,7 @@ Partial Public Class frmManuy
                 DestinationFile = App_Path() & "Pics/" & ShemKovetzChadash
                 picLoad.Image.Save(DestinationFile, System.Drawing.Imaging.ImageFormat.Jpeg)
                 ShemTmuna3 = DestinationFile
-            Case 2
+            Case EnumManuyIndicator.Idkun
                 If NativManuy3 = MalePic Or NativManuy3 = FemalePic Or NativManuy3 = NoPic Then
                     Exit Sub
                 End If
