@@ -3,55 +3,6 @@ Imports System.Data.OleDb
 Partial Public Class frmIndex
     Inherits System.Windows.Forms.Form
 
-    'connection 
-
-    'dataset for filling the data grid
-
-    'dataAdapter used for connecting between the data grid and the database
-
-    'An sql line to pass commands to the database
-
-    'Row count of the last usage check
-#Region "Guf"
-    'dataset for filling the data grid
-
-    'dataAdapter used for connecting between the data grid and the database
-
-    'An sql line to pass commands to the database
-
-    'Variables for GufId and GufName
-#End Region
-
-#Region "HairColor"
-    'dataset for filling the data grid
-
-    'dataAdapter used for connecting between the data grid and the database
-
-    'An sql line to pass commands to the database
-
-    'Variables for HairColorId and HairColorName
-#End Region
-
-#Region "HairType"
-    'dataset for filling the data grid
-
-    'dataAdapter used for connecting between the data grid and the database
-
-    'An sql line to pass commands to the database
-
-    'Variables for HairTypeId and HairTypeName
-#End Region
-
-#Region "HairEyes"
-    'dataset for filling the data grid
-
-    'dataAdapter used for connecting between the data grid and the database
-
-    'An sql line to pass commands to the database
-
-    'Variables for EyesId and EyesName
-#End Region
-
 #Region "ManuyGufRegister"
 
     Private Sub btnDeleteGuf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteGuf.Click

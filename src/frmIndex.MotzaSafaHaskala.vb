@@ -2,12 +2,6 @@ Imports System.Data.OleDb
 Partial Public Class frmIndex
     Inherits System.Windows.Forms.Form
 
-    'מוצא
-    'שפת אם
-    'השכלה
-    'מבנה גוף
-    'כפילות
-
     Private Sub btnUpdateMotza_Click(sender As Object, e As EventArgs) Handles btnUpdateMotza.Click
         ' The "doesn't matter" entry is refused before the empty check, and for every action. The
         ' match is on exact text, so a copy with extra spaces is not caught here.

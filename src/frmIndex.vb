@@ -75,12 +75,7 @@ Partial Public Class frmIndex
     ''' </summary>
     Dim DatIdChoose As Integer
     Dim DatNameChoose As String
-#Region "dsMT,daMT,sqlMT"
-#End Region
-    ''' <summary>
-    ''' These fields sit after the region markers, not inside them, so collapsing a region hides
-    ''' none of them.
-    ''' </summary>
+
     Dim dsMT As New DataSet
     Dim daMT As New OleDbDataAdapter
     Dim sqlMT As String
@@ -88,8 +83,7 @@ Partial Public Class frmIndex
     Dim MaxRowsMT As Integer
     Dim MotzaIdChoose As Integer
     Dim MotzaNameChoose As String
-#Region "dsSF,daSF,sqlSF"
-#End Region
+
     Dim dsSF As New DataSet
     Dim daSF As New OleDbDataAdapter
     Dim sqlSF As String
@@ -97,8 +91,7 @@ Partial Public Class frmIndex
     Dim MaxRowsSF As Integer
     Dim SafaIdChoose As Integer
     Dim SafaNameChoose As String
-#Region "dsHS,daHS,sqlHS"
-#End Region
+
     Dim dsHS As New DataSet
     Dim daHS As New OleDbDataAdapter
     Dim sqlHS As String
@@ -106,8 +99,7 @@ Partial Public Class frmIndex
     Dim MaxRowsHS As Integer
     Dim HaskalaIdChoose As Integer
     Dim HaskalaNameChoose As String
-#Region "dsGF,daGF,sqlGF"
-#End Region
+
     Dim dsGF As New DataSet
     Dim daGF As New OleDbDataAdapter
     Dim sqlGF As String
@@ -115,8 +107,7 @@ Partial Public Class frmIndex
     Dim MaxRowsGF As Integer
     Dim GufIdChoose As Integer
     Dim GufNameChoose As String
-#Region "dsHC,daHC,sqlHC"
-#End Region
+
     Dim dsHC As New DataSet
     Dim daHC As New OleDbDataAdapter
     Dim sqlHC As String
@@ -124,8 +115,7 @@ Partial Public Class frmIndex
     Dim MaxRowsHC As Integer
     Dim HairColorIdChoose As Integer
     Dim HairColorNameChoose As String
-#Region "dsHT,daHT,sqlHT"
-#End Region
+
     Dim dsHT As New DataSet
     Dim daHT As New OleDbDataAdapter
     Dim sqlHT As String
@@ -133,8 +123,7 @@ Partial Public Class frmIndex
     Dim MaxRowsHT As Integer
     Dim HairTypeIdChoose As Integer
     Dim HairTypeNameChoose As String
-#Region "dsEY,daEY,sqlEY"
-#End Region
+
     Dim dsEY As New DataSet
     Dim daEY As New OleDbDataAdapter
     Dim sqlEY As String

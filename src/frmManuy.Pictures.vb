@@ -3,9 +3,6 @@ Imports System.IO
 Partial Public Class frmManuy
     Inherits System.Windows.Forms.Form
 
-
-    'Text Toch DB + Aliase
-
     ''' <summary>
     ''' Copies picture 9 into the program's Pics folder as a 400 by 400 JPEG, then points the path
     ''' variable at the copy. Hosafa works on ShemTmuna9 and Idkun on NativManuy9. Any other

@@ -3,36 +3,6 @@ Imports System.Data.OleDb
 Partial Public Class frmManuy
     Inherits System.Windows.Forms.Form
 
-#Region "Gender"
-#End Region
-
-#Region "Mishpachti"
-#End Region
-
-#Region "Motza"
-#End Region
-
-#Region "Safa"
-#End Region
-
-#Region "Dat"
-#End Region
-
-#Region "Haskala"
-#End Region
-
-#Region "Guf"
-#End Region
-
-#Region "Eyes"
-#End Region
-
-#Region "Pics"
-#End Region
-
-#Region "Baar Mizva"
-#End Region
-
     'Add Height List To Combobox
     Private Sub LoadGova()
         cmbGova.Items.Clear()
