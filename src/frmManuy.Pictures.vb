@@ -523,7 +523,6 @@ Partial Public Class frmManuy
     ''' </summary>
     Private Sub dtgHairColor_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgHairColor.CellEnter
         Dim Index As Integer = dtgHairColor.CurrentRow.Index
-        Dim Sideways As Integer = 0
 
         HairColorIdChoose = dtgHairColor(0, Index).Value.ToString
         HairColorNameChoose = dtgHairColor(1, Index).Value.ToString
@@ -534,7 +533,6 @@ Partial Public Class frmManuy
     ''' </summary>
     Private Sub dtgEyes_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgEyes.CellEnter
         Dim Index As Integer = dtgEyes.CurrentRow.Index
-        Dim Sideways As Integer = 0
 
         EyesIdChoose = dtgEyes(0, Index).Value.ToString
         EyesNameChoose = dtgEyes(1, Index).Value.ToString
@@ -553,7 +551,6 @@ Partial Public Class frmManuy
     ''' </summary>
     Private Sub dtgHairType_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgHairType.CellEnter
         Dim Index As Integer = dtgHairType.CurrentRow.Index
-        Dim Sideways As Integer = 0
 
         HairTypeIdChoose = dtgHairType(0, Index).Value.ToString
         HairTypeNameChoose = dtgHairType(1, Index).Value.ToString

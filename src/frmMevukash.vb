@@ -350,7 +350,6 @@ Public Class frmMevukash
 
     Private Sub dtgMishpachti_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgMishpachti.CellEnter
         Dim currentRow As Integer = dtgMishpachti.CurrentRow.Index
-        Dim currentCol As Integer = 0
         MishpachtiIdChoose = dtgMishpachti(0, currentRow).Value.ToString()
         MishpachtiNameChoose = dtgMishpachti(1, currentRow).Value.ToString()
     End Sub

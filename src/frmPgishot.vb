@@ -211,11 +211,9 @@ Public Class frmPgishot
     End Sub
 
     Private Sub dtgMale_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgMale.CellEnter
-        Dim ColCursor As Integer
         Dim rowCursor As Integer
 
         rowCursor = dtgMale.CurrentRow.Index
-        ColCursor = 0
         On Error Resume Next
         ' On Error Resume Next makes a failing cell read skip to the next line, so earlier values
         ' can remain. Column 1 holds ManuyId, column 7 the picture path, columns 2 and 3 the first
@@ -230,11 +228,9 @@ Public Class frmPgishot
     End Sub
 
     Private Sub dtgFemale_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgFemale.CellEnter
-        Dim ColCursor As Integer
         Dim rowCursor As Integer
 
         rowCursor = dtgFemale.CurrentRow.Index
-        ColCursor = 0
         On Error Resume Next
         FemaleManuyIdChoose = dtgFemale(1, rowCursor).Value.ToString()
         FemalePicMain = dtgFemale(7, rowCursor).Value.ToString()

@@ -249,7 +249,6 @@ Public Class frmPgishotList
 
     Private Sub dtgPgishot_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dtgPgishot.CellEnter
         Dim RowIndex As Integer = dtgPgishot.CurrentRow.Index
-        Dim ch As Integer = 0
         ' From here on, a failing line is skipped and the next one runs.
         On Error Resume Next
 

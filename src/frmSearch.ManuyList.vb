@@ -8,11 +8,9 @@ Partial Public Class frmSearch
     ''' </summary>
     Private Sub dtgManuyList_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgManuyList.CellEnter
         Dim intCurrentRowIndex As Integer
-        Dim C As Integer
         ' CurrentRow is read before the error handler is set, so it must not be Nothing when this
         ' runs.
         intCurrentRowIndex = dtgManuyList.CurrentRow.Index
-        C = 0
         ' From here on, an error in this handler skips to the next statement. An error in a helper
         ' called below, such as a missing photo file or an id with no row, ends that helper early,
         ' and the next helper still runs.
@@ -391,9 +389,7 @@ Partial Public Class frmSearch
 
     Private Sub dtgGender_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgGender.CellEnter
         Dim intCurrentRowIndex As Integer
-        Dim C As Integer
         intCurrentRowIndex = dtgGender.CurrentRow.Index
-        C = 0
 
         'Put in Varible the GenderId choosen
 
@@ -426,9 +422,7 @@ Partial Public Class frmSearch
     End Sub
     Private Sub dtgMishpachti_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgMishpachti.CellEnter
         Dim intCurrentRowIndex As Integer
-        Dim C As Integer
         intCurrentRowIndex = dtgMishpachti.CurrentRow.Index
-        C = 0
 
         'Put in Varible the MishpachtiId choosen
 
@@ -457,9 +451,7 @@ Partial Public Class frmSearch
     End Sub
     Private Sub dtgMotza_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgMotza.CellEnter
         Dim intCurrentRowIndex As Integer
-        Dim C As Integer
         intCurrentRowIndex = dtgMotza.CurrentRow.Index
-        C = 0
 
         'Put in Varible the MotzaId choosen
 
@@ -478,9 +470,7 @@ Partial Public Class frmSearch
     End Sub
     Private Sub dtgSafa_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgSafa.CellEnter
         Dim intCurrentRowIndex As Integer
-        Dim C As Integer
         intCurrentRowIndex = dtgSafa.CurrentRow.Index
-        C = 0
 
         'Put in Varible the SafaId choosen
 
@@ -499,9 +489,7 @@ Partial Public Class frmSearch
     End Sub
     Private Sub dtgDat_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgDat.CellEnter
         Dim intCurrentRowIndex As Integer
-        Dim C As Integer
         intCurrentRowIndex = dtgDat.CurrentRow.Index
-        C = 0
 
         'Put in Varible the DatId choosen
 
@@ -520,9 +508,7 @@ Partial Public Class frmSearch
     End Sub
     Private Sub dtgHaskala_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgHaskala.CellEnter
         Dim intCurrentRowIndex As Integer
-        Dim C As Integer
         intCurrentRowIndex = dtgHaskala.CurrentRow.Index
-        C = 0
 
         'Put in Varible the HaskalaId choosen
 
@@ -541,9 +527,7 @@ Partial Public Class frmSearch
     End Sub
     Private Sub dtgGuf_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgGuf.CellEnter
         Dim intCurrentRowIndex As Integer
-        Dim C As Integer
         intCurrentRowIndex = dtgGuf.CurrentRow.Index
-        C = 0
 
         'Put in Varible the GufId choosen
 

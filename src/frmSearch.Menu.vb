@@ -20,19 +20,19 @@ Partial Public Class frmSearch
     Private Sub HatzegYomDate() 'כל מה שקשור לתאריכים 	
         lblDate.Text = Format(Today.Date, "dd/MM/yyyy")
         Select Case Today.DayOfWeek
-            Case 0
+            Case DayOfWeek.Sunday
                 lblDay.Text = "יום ראשון"
-            Case 1
+            Case DayOfWeek.Monday
                 lblDay.Text = "יום שני"
-            Case 2
+            Case DayOfWeek.Tuesday
                 lblDay.Text = "יום שלישי"
-            Case 3
+            Case DayOfWeek.Wednesday
                 lblDay.Text = "יום רביעי"
-            Case 4
+            Case DayOfWeek.Thursday
                 lblDay.Text = "יום חמישי"
-            Case 5
+            Case DayOfWeek.Friday
                 lblDay.Text = "יום שישי"
-            Case 6
+            Case DayOfWeek.Saturday
                 lblDay.Text = "יום שבת"
         End Select
     End Sub

@@ -141,7 +141,6 @@ Public Class frmTizkorot
 
     Private Sub dtgTizkoret_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgTizkoret.CellEnter
         Dim curRow As Integer = dtgTizkoret.CurrentRow.Index
-        Dim curCol As Integer = 0
         On Error Resume Next
 
         ' On Error Resume Next lets a cell with no value leave the previous choice in place.
