@@ -5,32 +5,32 @@ Public Class frmMainRenterel
         ' The close time is written before the farewell message. A start refused for its date added
         ' no row of its own, so the last row, an earlier session's, keeps its close time.
         If ShgiatZmanIndicator = 0 Then AdkenZmanSgiratTochna()
-        Dim BaRishon As String = ""
-        BaRishon &= "תודה שהשתמשתם בתוכנה זוג - תוכנה לשידוכים" & vbNewLine
-        BaRishon &= "אנא ספרו גם לאחרים" & vbNewLine
-        BaRishon &= vbNewLine
-        BaRishon &= "חברת התוכנה" & vbNewLine
+        Dim Hodaa As String = ""
+        Hodaa &= "תודה שהשתמשתם בתוכנה זוג - תוכנה לשידוכים" & vbNewLine
+        Hodaa &= "אנא ספרו גם לאחרים" & vbNewLine
+        Hodaa &= vbNewLine
+        Hodaa &= "חברת התוכנה" & vbNewLine
         ' When SochenFullName holds the built-in default name, fixed contact lines replace the
         ' Sochen* values.
         If SochenFullName <> "ישראל ישראלי" Then
-            BaRishon &= SochenWebSite & vbNewLine
-            BaRishon &= SochenEmail & vbNewLine
-            BaRishon &= vbNewLine
+            Hodaa &= SochenWebSite & vbNewLine
+            Hodaa &= SochenEmail & vbNewLine
+            Hodaa &= vbNewLine
             ' Personal contact lines are shown only for Demo.
             If NihulModoulType = "Demo" Then
-                BaRishon &= SochenFullName & vbNewLine
-                BaRishon &= SochenPel & vbNewLine
+                Hodaa &= SochenFullName & vbNewLine
+                Hodaa &= SochenPel & vbNewLine
             End If
         Else
-            BaRishon &= "http://www.matchmaking-site.example/" & vbNewLine
-            BaRishon &= "support@matchmaking-site.example" & vbNewLine
-            BaRishon &= vbNewLine
+            Hodaa &= "http://www.matchmaking-site.example/" & vbNewLine
+            Hodaa &= "support@matchmaking-site.example" & vbNewLine
+            Hodaa &= vbNewLine
             If NihulModoulType = "Demo" Then
-                BaRishon &= "ישראל ישראלי" & vbNewLine
-                BaRishon &= "050-0000000 / 052-0000000" & vbNewLine
+                Hodaa &= "ישראל ישראלי" & vbNewLine
+                Hodaa &= "050-0000000 / 052-0000000" & vbNewLine
             End If
         End If
-        MsgBox(BaRishon, vbInformation + vbMsgBoxRight + vbMsgBoxRtlReading, "יציאה")
+        MsgBox(Hodaa, vbInformation + vbMsgBoxRight + vbMsgBoxRtlReading, "יציאה")
     End Sub
 
     ''' <summary>
@@ -121,16 +121,16 @@ Public Class frmMainRenterel
             imgLogo.SizeMode = PictureBoxSizeMode.Zoom
 
         Catch ex As Exception
-            Dim BaRishon As String = ""
-            BaRishon &= "שדרוג זה מחייב הורדת קובץ תמונה" & vbNewLine
-            BaRishon &= "המהווה ברירת מחדל ללוגו עסק" & vbNewLine
-            BaRishon &= "מאחר וקובץ זה אינו קיים בגרסה זו" & vbNewLine
-            BaRishon &= "יש לבצע הורדה מאתר התוכנה" & vbNewLine
-            BaRishon &= vbNewLine
-            BaRishon &= "האם ברצונך לבצע זאת כעת" & vbNewLine
+            Dim Hodaa As String = ""
+            Hodaa &= "שדרוג זה מחייב הורדת קובץ תמונה" & vbNewLine
+            Hodaa &= "המהווה ברירת מחדל ללוגו עסק" & vbNewLine
+            Hodaa &= "מאחר וקובץ זה אינו קיים בגרסה זו" & vbNewLine
+            Hodaa &= "יש לבצע הורדה מאתר התוכנה" & vbNewLine
+            Hodaa &= vbNewLine
+            Hodaa &= "האם ברצונך לבצע זאת כעת" & vbNewLine
 
-            Dim Result As Integer = MsgBox(BaRishon, vbQuestion + vbYesNo + vbMsgBoxRight + vbMsgBoxRtlReading, "קובץ לא קיים")
-            Dim NowReConnect As Process = Process.GetCurrentProcess()
+            Dim Result As Integer = MsgBox(Hodaa, vbQuestion + vbYesNo + vbMsgBoxRight + vbMsgBoxRtlReading, "קובץ לא קיים")
+            Dim NowProcess As Process = Process.GetCurrentProcess()
 
             If Result = vbYes Then
                 Try
@@ -143,14 +143,14 @@ Public Class frmMainRenterel
 
                     Me.Cursor = Cursors.Default
                     MsgBox("ההורדה מתבצעת כעת.", vbInformation + vbMsgBoxRight + vbMsgBoxRtlReading, "הורדה החלה")
-                Catch errr As Exception
-                    MsgBox(errr.Message, vbCritical)
+                Catch exDownload As Exception
+                    MsgBox(exDownload.Message, vbCritical)
                 End Try
             Else
                 MsgBox("התוכנה אנה יכולה להמשיך לפעול ללא הורדה זו ונאלצת להיסגר", vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "ביטול שדרוג")
                 ' Kill ends the process at once. FormClosing is not raised, so no close time is
                 ' written.
-                NowReConnect.Kill()
+                NowProcess.Kill()
             End If
 
 
@@ -259,9 +259,8 @@ Public Class frmMainRenterel
         Dim WritedVersion As String = SR.ReadToEnd()
         SR.Close()
         response.Close()
-        Dim CurrentVersion As String = Application.ProductVersion
 
-        lblCurrentVersion.Text = CurrentVersion
+        lblCurrentVersion.Text = Application.ProductVersion
         btnShidrug.text = WritedVersion
         If btnShidrug.Text = "" Then btnShidrug.Text = lblCurrentVersion.Text
         ' This is an exact text comparison with Application.ProductVersion. Any difference in the
@@ -274,17 +273,17 @@ Public Class frmMainRenterel
             btnShidrug.Enabled = True
             frmShonot.btnShadregNow.Enabled = True
             btnShidrug.Text = "שדרג תוכנה כעת"
-            Dim BaRishon As String = ""
-            BaRishon &= "שימו לב!" & vbNewLine
-            BaRishon &= "התוכנה עברה שדרוג נוסף" & vbNewLine
-            BaRishon &= "נא לחצו על שדרג כעת בחלק העליון השמאלי" & vbNewLine
-            BaRishon &= "ובמסך שונות לחצו על שדרג כעת בחלק העליון האמצעי" & vbNewLine
-            BaRishon &= "המתינו כ 2 דקות לביצוע השדרוג עד הסוף" & vbNewLine
-            BaRishon &= "נא בצעו גיבוי נתונים לפני השדרוג" & vbNewLine
-            BaRishon &= "בהצלחה" & vbNewLine
-            BaRishon &= "זוג" & vbNewLine
-            BaRishon &= "תוכנה לשידוכים"
-            txtHodaot.Text = BaRishon
+            Dim Hodaa As String = ""
+            Hodaa &= "שימו לב!" & vbNewLine
+            Hodaa &= "התוכנה עברה שדרוג נוסף" & vbNewLine
+            Hodaa &= "נא לחצו על שדרג כעת בחלק העליון השמאלי" & vbNewLine
+            Hodaa &= "ובמסך שונות לחצו על שדרג כעת בחלק העליון האמצעי" & vbNewLine
+            Hodaa &= "המתינו כ 2 דקות לביצוע השדרוג עד הסוף" & vbNewLine
+            Hodaa &= "נא בצעו גיבוי נתונים לפני השדרוג" & vbNewLine
+            Hodaa &= "בהצלחה" & vbNewLine
+            Hodaa &= "זוג" & vbNewLine
+            Hodaa &= "תוכנה לשידוכים"
+            txtHodaot.Text = Hodaa
         End If
 
     End Sub

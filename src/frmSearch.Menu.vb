@@ -238,8 +238,7 @@ Partial Public Class frmSearch
         Dim urlText As String = sr.ReadToEnd()
         sr.Close()
         response.Close()
-        Dim currentVersionGlobal As String = Application.ProductVersion
-        lblCurrentVersion.Text = currentVersionGlobal
+        lblCurrentVersion.Text = Application.ProductVersion
         btnShidrug.Text = urlText
         If btnShidrug.Text = "" Then
             btnShidrug.Text = lblCurrentVersion.Text
@@ -384,16 +383,16 @@ Partial Public Class frmSearch
             imgLogo.Load(LogoEsek)
             imgLogo.SizeMode = PictureBoxSizeMode.Zoom
         Catch ex As Exception
-            Dim urlText2 As String = ""
+            Dim Hodaa As String = ""
             Dim dir As String
             Dim Response As Integer
-            urlText2 &= "שדרוג זה מחייב הורדת קובץ תמונה" & vbNewLine
-            urlText2 &= "המהווה ברירת מחדל ללוגו עסק" & vbNewLine
-            urlText2 &= "מאחר וקובץ זה אינו קיים בגרסה זו" & vbNewLine
-            urlText2 &= "יש לבצע הורדה מאתר התוכנה" & vbNewLine
-            urlText2 &= vbNewLine
-            urlText2 &= "האם ברצונך לבצע זאת כעת" & vbNewLine
-            Response = MsgBox(urlText2, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "קובץ לא קיים")
+            Hodaa &= "שדרוג זה מחייב הורדת קובץ תמונה" & vbNewLine
+            Hodaa &= "המהווה ברירת מחדל ללוגו עסק" & vbNewLine
+            Hodaa &= "מאחר וקובץ זה אינו קיים בגרסה זו" & vbNewLine
+            Hodaa &= "יש לבצע הורדה מאתר התוכנה" & vbNewLine
+            Hodaa &= vbNewLine
+            Hodaa &= "האם ברצונך לבצע זאת כעת" & vbNewLine
+            Response = MsgBox(Hodaa, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "קובץ לא קיים")
             Dim NowProcess As Process = Process.GetCurrentProcess()
             If Response = vbYes Then ' User chose Yes.
                 Try
