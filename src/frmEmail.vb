@@ -81,7 +81,7 @@ Public Class frmEmail
     Private Sub btnBitul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBitul.Click
         ' 64 is the information icon, 1 is OK/Cancel, and 1048576 is right-to-left reading for the
         ' Hebrew text.
-        MsgBox("לא בוצעה אף פעולה", 64 + 1048576, "ביטול")
+        MsgBox("לא בוצעה אף פעולה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRtlReading, "ביטול")
         Me.Close()
     End Sub
 
@@ -101,7 +101,7 @@ Public Class frmEmail
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
         If String.IsNullOrEmpty(txtTo.Text) Then
             ' The flags are right-to-left reading, right alignment and the critical icon.
-            MsgBox("יש להוסיף נמענים לקבלת דואר אלקטרוני", 1048576 + 524288 + 16, "שגיאה")
+            MsgBox("יש להוסיף נמענים לקבלת דואר אלקטרוני", MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שגיאה")
             Exit Sub
         End If
 
@@ -143,7 +143,7 @@ Public Class frmEmail
             txtSismaEmail.Text)
 
             ' Port 587 is used together with EnableSsl, which upgrades the connection to TLS.
-            smtp.Port = "587"
+            smtp.Port = 587
             smtp.Send(message)
 
             Cursor.Current = Cursors.Default
@@ -154,7 +154,7 @@ Public Class frmEmail
                 Call ShmorSisma()
             End If
 
-            MsgBox("ההודעה נשלחה בהצלחה", 1048576 + 524288 + 64, "שליחה בוצעה")
+            MsgBox("ההודעה נשלחה בהצלחה", MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, "שליחה בוצעה")
             ' Appends a line with the current time to the activity text.
             Peilut &= "שלח אימייל בהצלחה מהתוכנה" & Now & vbCrLf
 

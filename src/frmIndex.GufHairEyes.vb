@@ -76,13 +76,13 @@ Partial Public Class frmIndex
 
                 ' MsgBox returns a MsgBoxResult. It is kept in a Long and compared with
                 ' MsgBoxResult.Yes.
-                Dim b As Long
+                Dim retMsg As Long
                 ' Display this message in a messagebox
-                b = MsgBox(confirmMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + +MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+                retMsg = MsgBox(confirmMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
 
                 ' Only an explicit Yes deletes. No closes the connection and leaves the record in
                 ' place.
-                If b = MsgBoxResult.Yes Then
+                If retMsg = MsgBoxResult.Yes Then
 
                     ' Earlier rows in dsGF are cleared so they do not mix with this fill.
                     dsGF.Clear()
@@ -324,11 +324,11 @@ Partial Public Class frmIndex
                 confirmMessage = confirmMessage & "האם לבצע פעולה זו" & vbNewLine
                 confirmMessage = confirmMessage & "" & vbNewLine
 
-                Dim a As Long
+                Dim retMsg As Long
                 ' Display this message in a messagebox
-                a = MsgBox(confirmMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + +MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+                retMsg = MsgBox(confirmMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
 
-                If a = MsgBoxResult.Yes Then
+                If retMsg = MsgBoxResult.Yes Then
 
                     dsHC.Clear()
 
@@ -554,11 +554,11 @@ Partial Public Class frmIndex
                 confirmMessage = confirmMessage & "האם לבצע פעולה זו" & vbNewLine
                 confirmMessage = confirmMessage & "" & vbNewLine
 
-                Dim a As Long
+                Dim retMsg As Long
                 ' Display this message in a messagebox
-                a = MsgBox(confirmMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + +MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+                retMsg = MsgBox(confirmMessage, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
 
-                If a = MsgBoxResult.Yes Then
+                If retMsg = MsgBoxResult.Yes Then
 
                     dsHT.Clear()
 

@@ -63,11 +63,11 @@ Partial Public Class frmIndex
                 Else
                     con.Close()
                     ' 48 is the exclamation icon and 64 the information icon.
-                    MsgBox("פעולת המחיקה בוטלה", 48, "ביטול מחיקה")
+                    MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
                     Exit Sub
                 End If
                 con.Close()
-                MsgBox("המחיקה בוצעה בהצלחה", 64, "מחיקה")
+                MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
                 ' YeshShinuy is set only after an actual delete, never on the blocked or cancelled
                 ' paths.
                 YeshShinuy = 1

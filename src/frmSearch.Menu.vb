@@ -405,12 +405,12 @@ Partial Public Class frmSearch
                     MsgBox("ההורדה מתבצעת כעת.", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "הורדה החלה")
                 Catch exDownload As Exception
                     Me.Cursor = Cursors.Default
-                    MsgBox(exDownload.Message, +MsgBoxStyle.Critical)
+                    MsgBox(exDownload.Message, MsgBoxStyle.Critical)
                 End Try
 
 
             Else ' User chose No.
-                MsgBox("התוכנה אנה יכולה להמשיך לפעול ללא הורדה זו ונאלצת להיסגר", +MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "ביטול שדרוג")
+                MsgBox("התוכנה אנה יכולה להמשיך לפעול ללא הורדה זו ונאלצת להיסגר", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "ביטול שדרוג")
                 NowProcess.Kill()
 
 
