@@ -39,7 +39,7 @@ Public Class frmPgishot
         LoadMale()
         MaleClick()
 
-        LoadFeMale()
+        LoadFemale()
         FemaleClick()
 
         con.Close()
@@ -53,7 +53,7 @@ Public Class frmPgishot
     End Sub
 
 
-    Private Sub LoadFeMale()
+    Private Sub LoadFemale()
         Dim dgvImgCol As New DataGridViewImageColumn
         Dim path As String
         Dim img As Image
@@ -248,7 +248,7 @@ Public Class frmPgishot
             sql = "SELECT Pdate,Ptime, MaleManuyId,MalePicMain,MaleFullName,MaleGil, FemaleManuyId,FemalePicMain,FemaleFullName,FemaleGil, Address,City,PlaceName,Remark,Butza,Sikum,MaleRemark,FemaleRemark FROM tblPgishot"
 
             da = New OleDbDataAdapter(sql, con)
-            da.Fill(ds, "PgisgaSave")
+            da.Fill(ds, "PgishaSave")
             ' The builder derives the INSERT from the SELECT above, so the row fields set below must
             ' match that column list.
             Dim cmdbl As New OleDbCommandBuilder(da)
@@ -257,7 +257,7 @@ Public Class frmPgishot
             rowCursor = dtgMale.CurrentRow.Index
             rowCursorFE = dtgFemale.CurrentRow.Index
 
-            Dim myrow As DataRow = ds.Tables("PgisgaSave").NewRow
+            Dim myrow As DataRow = ds.Tables("PgishaSave").NewRow
             ' Stores the picker's displayed text in dd/MM/yyyy form, not its Value.
             myrow("Pdate") = txtPdate.Text
             myrow("Ptime") = txtPTime.Text
@@ -280,8 +280,8 @@ Public Class frmPgishot
             myrow("MaleRemark") = ""
             myrow("FemaleRemark") = ""
 
-            ds.Tables("PgisgaSave").Rows.Add(myrow)
-            da.Update(ds, "PgisgaSave")
+            ds.Tables("PgishaSave").Rows.Add(myrow)
+            da.Update(ds, "PgishaSave")
 
             con.Close()
 

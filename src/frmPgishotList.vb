@@ -270,12 +270,12 @@ Public Class frmPgishotList
         dsUP.Clear()
         sqlUP = "SELECT PgishaId,Pdate,Ptime, MaleManuyId,MalePicMain,MaleFullName,MaleGil, FemaleManuyId,FemalePicMain,FemaleFullName,FemaleGil, Address,City,PlaceName,Remark,Butza,Sikum,MaleRemark,FemaleRemark FROM tblPgishot WHERE PgishaId = " & PgishaIdChoose
         daUP = New OleDbDataAdapter(sqlUP, con)
-        daUP.Fill(dsUP, "PgisgaUpdate")
+        daUP.Fill(dsUP, "PgishaUpdate")
         Dim cbUP As OleDbCommandBuilder
         ' The builder derives the UPDATE from this single-table SELECT and needs the key PgishaId
         ' in its column list. Rows(0) must exist, so PgishaIdChoose has to name a stored meeting.
         cbUP = New OleDbCommandBuilder(daUP)
-        With dsUP.Tables("PgisgaUpdate").Rows(0)
+        With dsUP.Tables("PgishaUpdate").Rows(0)
             .Item("Pdate") = txtPdate.Text
             .Item("Ptime") = txtPTime.Text
             .Item("Address") = txtAddress.Text
@@ -288,7 +288,7 @@ Public Class frmPgishotList
             .Item("FemaleRemark") = txtFemaleRemark.Text
 
         End With
-        daUP.Update(dsUP, "PgisgaUpdate")
+        daUP.Update(dsUP, "PgishaUpdate")
         con.Close()
         MsgBox("עדכון פרטי הפגישה בוצעה בהצלחה", vbInformation + vbMsgBoxRight + vbMsgBoxRtlReading, "עדכון")
         LoadPgishotList()
