@@ -79,8 +79,6 @@ Public Class frmEmail
 
 
     Private Sub btnBitul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBitul.Click
-        ' 64 is the information icon, 1 is OK/Cancel, and 1048576 is right-to-left reading for the
-        ' Hebrew text.
         MsgBox("לא בוצעה אף פעולה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRtlReading, "ביטול")
         Me.Close()
     End Sub
@@ -100,7 +98,6 @@ Public Class frmEmail
 
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
         If String.IsNullOrEmpty(txtTo.Text) Then
-            ' The flags are right-to-left reading, right alignment and the critical icon.
             MsgBox("יש להוסיף נמענים לקבלת דואר אלקטרוני", MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שגיאה")
             Exit Sub
         End If

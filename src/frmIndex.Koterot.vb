@@ -62,7 +62,6 @@ Partial Public Class frmIndex
                     daEY.Fill(dsEY, "Mechakeyes")
                 Else
                     con.Close()
-                    ' 48 is the exclamation icon and 64 the information icon.
                     MsgBox("פעולת המחיקה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
                     Exit Sub
                 End If
