@@ -26,9 +26,10 @@ Public Class StartTests
         Assert.Equal(7L, Scalar("SELECT COUNT(*) FROM tblKotarot"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM tblEntries"))
         Exec("UPDATE tblEntries SET SgiraTime = '2000-01-01 00:00:00'")
+        Dim beforeClose As Date = Now
         Run(Sub() f.Close())
         Assert.StartsWith("יציאה", TakeSaid())
-        Assert.Equal(Format(Now, "HH:mm"), Format(Scalar("SELECT SgiraTime FROM tblEntries"), "HH:mm"))
+        Assert.Contains(Format(Scalar("SELECT SgiraTime FROM tblEntries"), "HH:mm"), {Format(beforeClose, "HH:mm"), Format(Now, "HH:mm")})
     End Sub
 
     <Fact>
