@@ -29,11 +29,7 @@ Public Class ManuyTests
     End Sub
 
     Private Function Photo(name As String) As String
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), name)
-        Using b As New Bitmap(600, 300)
-            b.Save(path, Imaging.ImageFormat.Jpeg)
-        End Using
-        Return path
+        Return TempPicture(name, New Size(600, 300), Imaging.ImageFormat.Jpeg)
     End Function
 
     Private Sub AssertCopiedIntoPics(stored As Object)

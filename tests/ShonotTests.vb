@@ -4,14 +4,6 @@ Imports Renterel
 <Collection("UI")>
 Public Class ShonotTests
 
-    Private Function Png(name As String, size As Size) As String
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), name)
-        Using b As New Bitmap(size.Width, size.Height)
-            b.Save(file, Imaging.ImageFormat.Png)
-        End Using
-        Return file
-    End Function
-
     ''' <summary>Presses "בחר לוגו" and types the file into its file dialog and presses Open, or cancels where the file is Nothing.</summary>
     Private Sub ChooseLogo(b As frmBus, file As String)
         Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
@@ -27,7 +19,7 @@ Public Class ShonotTests
     <Fact>
     Public Sub BusinessDetailsAreStoredAndShownOnTheMainWindow()
         FreshDb()
-        Dim logo = Png("logo-office.png", New Size(120, 60))
+        Dim logo = TempPicture("logo-office.png", New Size(120, 60), Imaging.ImageFormat.Png)
         Dim main = Start()
         For Each shem In {"משרד שידוכים", "זוג מושלם"}
             Expect(Of frmBus)(Sub(b)
@@ -47,7 +39,7 @@ Public Class ShonotTests
         Dim stored = AppDomain.CurrentDomain.BaseDirectory & "Pics/logo-office.png"
         Assert.True(IO.File.Exists(stored))
         ' A logo chosen and left unsaved, then a cancelled choice, then the stored logo chosen from Pics itself.
-        Expect(Of frmBus)(Sub(b) ChooseLogo(b, Png("logo-other.png", New Size(30, 30))))
+        Expect(Of frmBus)(Sub(b) ChooseLogo(b, TempPicture("logo-other.png", New Size(30, 30), Imaging.ImageFormat.Png)))
         Run(Sub() main.btnEsek.PerformClick())
         For Each chosen In {Nothing, stored}
             Expect(Of frmBus)(Sub(b)

@@ -175,6 +175,15 @@ Public Module Ui
     Public Function Scalar(sql As String) As Object
         Return Query(sql).Rows(0)(0)
     End Function
+
+    ''' <summary>A blank picture of the given size, written in the given format to the temp folder.</summary>
+    Public Function TempPicture(name As String, size As Size, format As Imaging.ImageFormat) As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        Using b As New Bitmap(size.Width, size.Height)
+            b.Save(file, format)
+        End Using
+        Return file
+    End Function
 End Module
 
 ''' <summary>The tests share the one UI thread; it ends when they are done.</summary>
