@@ -24,6 +24,7 @@ Public Class ManuyTests
     ''' <summary>Chooses a picture with its button, answering the file dialog with the given file.</summary>
     Private Sub ChoosePic(card As frmManuy, button As Button, file As String)
         Dim ofd = CType(GetType(frmManuy).GetField("Ofd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(card), OpenFileDialog)
+        OnEmptyFolder(ofd)
         ExpectAny(Sub(d) ofd.FileName = file)
         button.PerformClick()
     End Sub

@@ -8,6 +8,7 @@ Public Class ShonotTests
     Private Sub ChooseLogo(b As frmBus, file As String)
         Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim ofd = GetType(frmBus).GetField("Ofd", flags).GetValue(b)
+        OnEmptyFolder(ofd)
         ExpectAny(Sub(d)
                       If file Is Nothing Then Return
                       CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(ofd), ComboBox).Text = file

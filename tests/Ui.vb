@@ -176,6 +176,16 @@ Public Module Ui
         Return Query(sql).Rows(0)(0)
     End Function
 
+    ''' <summary>
+    ''' Opens the file dialog on an empty folder. Mono's file dialog draws the thumbnails of the pictures in the folder
+    ''' that it shows (that of its FileName, else InitialDirectory) on a thread of its own, and closing the dialog while
+    ''' that thread waits for the form deadlocks.
+    ''' </summary>
+    Public Sub OnEmptyFolder(d As FileDialog)
+        d.FileName = ""
+        d.InitialDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "renterel-empty")).FullName
+    End Sub
+
     ''' <summary>A blank picture of the given size, written in the given format to the temp folder.</summary>
     Public Function TempPicture(name As String, size As Size, format As Imaging.ImageFormat) As String
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), name)
